@@ -17,6 +17,15 @@ Public NotInheritable Class frmAbout
     Private mouseOffset As Point
     Private isMouseDown As Boolean = False
 
+    Private Sub frmAbout_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        ' A left press starts the drag. The offset takes back the cursor's place on the form and
+        ' the fixed (4, 30) that MouseMove adds, so the form does not jump.
+        If e.Button = Windows.Forms.MouseButtons.Left Then
+            mouseOffset = New Point(-e.X - 4, -e.Y - 30)
+            isMouseDown = True
+        End If
+    End Sub
+
     Private Sub frmAbout_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
 
         If isMouseDown Then

@@ -276,7 +276,13 @@ Partial Public Class frmMain
 
     Private Sub WriteToErrorLog(ByVal index As Integer, text As String)
         Try
-
+            Select Case index
+                Case 0
+                    'Start the ErrorLog afresh
+                    My.Computer.FileSystem.WriteAllText(myErrorLogFile, "", False)
+                Case 1
+                    My.Computer.FileSystem.WriteAllText(myErrorLogFile, DateTime.Now.ToLocalTime & vbTab & text & vbCrLf, True)
+            End Select
 
         Catch ex As Exception
             NotifyMsg("Error in " & System.Reflection.MethodBase.GetCurrentMethod().Name & ", " & ex.Message, My.Resources.iconError)
@@ -394,7 +400,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Try
 
             'Send and receive data here

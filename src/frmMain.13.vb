@@ -10,7 +10,7 @@ Partial Public Class frmMain
     ''' no leading number into 0 (for example "abc" gives 0 and "12abc" gives 12), so clearing a box
     ''' stores 0.
     ''' </summary>
-    Private Sub Settings_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles myNumericUpDownTextBox_TempAlarmThreshold.TextChanged, myNumericUpDownTextBox_FanAlarmHysteresis.TextChanged, myNumericUpDownTextBox_P.TextChanged, myNumericUpDownTextBox_I.TextChanged, myNumericUpDownTextBox_D.TextChanged, TextBox_TempName.TextChanged, myNumericUpDownTextBox_ColorR.TextChanged, myNumericUpDownTextBox_ColorG.TextChanged, myNumericUpDownTextBox_ColorB.TextChanged, myNumericUpDownTextBox_LCDBacklight.TextChanged, myNumericUpDownTextBox_LCDContrast.TextChanged, myTextBox_LCDUser2.TextChanged
+    Private Sub Settings_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles myNumericUpDownTextBox_TempAlarmThreshold.TextChanged, myNumericUpDownTextBox_FanAlarmHysteresis.TextChanged, myNumericUpDownTextBox_P.TextChanged, myNumericUpDownTextBox_I.TextChanged, myNumericUpDownTextBox_D.TextChanged, TextBox_TempName.TextChanged, myNumericUpDownTextBox_ColorR.TextChanged, myNumericUpDownTextBox_ColorG.TextChanged, myNumericUpDownTextBox_ColorB.TextChanged, myNumericUpDownTextBox_LCDBacklight.TextChanged, myNumericUpDownTextBox_LCDContrast.TextChanged, myTextBox_LCDUser2.TextChanged, myNumericUpDownTextBox_TempDelay.TextChanged, TextBox_FanName.TextChanged, myNumericUpDownTextBox_FanAlarmThreshold.TextChanged, myNumericUpDownTextBox_Setpoint.TextChanged, myNumericUpDownTextBox_SensorInput.TextChanged, myNumericUpDownTextBox_LogInterval.TextChanged, myNumericUpDownTextBox_Statistics.TextChanged, myTextBox_LCDUser.TextChanged
         Try
             Select Case sender.name
                 ' A sender with no name matches nothing below and is ignored.
@@ -93,7 +93,7 @@ Partial Public Class frmMain
         End Try
     End Sub
 
-    Private Sub Timer_LogEntry_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer_LogEntry_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer_LogEntry.Tick
         Try
             ' The interval is recalculated on every tick, so a new LogInterval applies from the
             ' next tick. LogInterval is in seconds: 5 gives 5000 ms, and 0 or less falls back to
@@ -131,21 +131,21 @@ Partial Public Class frmMain
     ''' <summary>
     ''' This is Shared, so it reaches the form through the frmMain default instance. It dispatches
     ''' on the menu item's text via ToString, so renaming a menu item's Text breaks its action. The
-    ''' "Extreme" item maps to OperatingMode.Performance.
+    ''' "Extreme" item maps to MODE_PERFORMANCE.
     ''' </summary>
     Private Shared Sub SysTray_MenuClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
             If sender.ToString.Contains("Extreme") Then
                 frmMain.ClearMenuSelection(0)
-                frmMain.myRENSAZO.Software.RunningMode = OperatingMode.Performance
+                frmMain.myRENSAZO.Software.RunningMode = MODE_PERFORMANCE
             End If
             If sender.ToString.Contains("Silent") Then
                 frmMain.ClearMenuSelection(0)
-                frmMain.myRENSAZO.Software.RunningMode = OperatingMode.Silent
+                frmMain.myRENSAZO.Software.RunningMode = MODE_SILENT
             End If
             If sender.ToString.Contains("Custom") Then
                 frmMain.ClearMenuSelection(0)
-                frmMain.myRENSAZO.Software.RunningMode = OperatingMode.Custom
+                frmMain.myRENSAZO.Software.RunningMode = MODE_USER
             End If
             ' This runs on every click, so the mode check mark is always set again from
             ' RunningMode.
@@ -154,16 +154,16 @@ Partial Public Class frmMain
             If sender.ToString.Contains("Ocean") Then
                 ' Picking the skin that is already active does nothing, so there is no needless
                 ' restart.
-                If frmMain.myRENSAZO.Software.SelectedSkin <> MyApp.Ocean Then
+                If frmMain.myRENSAZO.Software.SelectedSkin <> SKIN_OCEAN Then
                     frmMain.ClearMenuSelection(1)
-                    frmMain.myRENSAZO.Software.SelectedSkin = MyApp.Ocean
+                    frmMain.myRENSAZO.Software.SelectedSkin = SKIN_OCEAN
                     Application.Restart()
                 End If
             End If
             If sender.ToString.Contains("Night") Then
-                If frmMain.myRENSAZO.Software.SelectedSkin <> MyApp.Night Then
+                If frmMain.myRENSAZO.Software.SelectedSkin <> SKIN_NIGHT Then
                     frmMain.ClearMenuSelection(1)
-                    frmMain.myRENSAZO.Software.SelectedSkin = MyApp.Night
+                    frmMain.myRENSAZO.Software.SelectedSkin = SKIN_NIGHT
                     Application.Restart()
                 End If
             End If
@@ -338,18 +338,18 @@ Partial Public Class frmMain
             If index = 1 Then
                 Debug.Print(myRENSAZO.Software.SelectedSkin)
                 Select Case myRENSAZO.Software.SelectedSkin
-                    Case MyApp.Night
+                    Case SKIN_NIGHT
                         itemNight.Checked = True
-                    Case MyApp.Ocean
+                    Case SKIN_OCEAN
                         itemOcean.Checked = True
                 End Select
             ElseIf index = 0 Then
                 Select Case myRENSAZO.Software.RunningMode
-                    Case OperatingMode.Performance
+                    Case MODE_PERFORMANCE
                         itemPerformance.Checked = True
-                    Case OperatingMode.Silent
+                    Case MODE_SILENT
                         itemSilent.Checked = True
-                    Case OperatingMode.Custom
+                    Case MODE_USER
                         itemUser.Checked = True
                 End Select
                 ' The knob is updated together with the mode check mark, so it follows mode

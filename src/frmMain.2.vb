@@ -60,6 +60,32 @@ Partial Public Class frmMain
         InitializeComponent()
     End Sub
 
+    Private Sub frmMain_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+        If e.Button = Windows.Forms.MouseButtons.Left Then
+            mouseOffset = New Point(-e.X - 4, -e.Y - 30)
+            isMouseDown = True
+        End If
+    End Sub
+
+    Private Sub frmMain_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
+        If isMouseDown Then
+            Dim mousePos As Point = Control.MousePosition
+            mousePos.Offset(mouseOffset.X + 4, mouseOffset.Y + 30)
+            Me.Location = mousePos
+        End If
+    End Sub
+
+    Private Sub frmMain_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
+        If e.Button = Windows.Forms.MouseButtons.Left Then
+            isMouseDown = False
+        End If
+    End Sub
+
+    ' The close button, Exit and a restart all close this form, so every setting outlives the run.
+    Private Sub frmMain_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
+        SaveMySettings()
+    End Sub
+
     <DebuggerNonUserCode()>
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         ' The Finally makes sure the base form is still disposed even if disposing the components

@@ -139,11 +139,11 @@ Partial Public Class frmMain
             ' There is no Case Else, so any other RunningMode leaves data(5) as it was before this
             ' Select.
             Select Case myRENSAZO.Software.RunningMode
-                Case RUNNING_MODE.EXTREME
+                Case MODE_PERFORMANCE
                     data(5) = 0 '0x00 0000 0000 - Using bit field(range 0x00 to 0x03)
-                Case RUNNING_MODE.SILENT
+                Case MODE_SILENT
                     data(5) = 1 '0x00 0000 0001 - Using bit field
-                Case RUNNING_MODE.USER
+                Case MODE_USER
                     ' A nonzero OEM entry makes user mode go to the device as 1, the same value
                     ' silent mode sends. A missing entry counts as 0.
                     If objIniFile.GetInteger("OEM", "OEM", 0) = 0 Then
@@ -240,7 +240,7 @@ Partial Public Class frmMain
     '-----------------------------------------------------------------------
     'Button Events
     '-----------------------------------------------------------------------
-    Private Sub MenuButtons_MouseClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_FW_SetMode.Click, SysInfoButton_VGA.MouseClick, SysInfoButton_SC.MouseClick, SysInfoButton_OS.MouseClick, SysInfoButton_MB.MouseClick, SysInfoButton_BIOS.MouseClick, SysInfoButton_CPU.MouseClick, LabelExtreme.MouseClick, LabelSilent.MouseClick, LabelUser.MouseClick
+    Private Sub MenuButtons_MouseClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_FW_SetMode.Click, SysInfoButton_VGA.MouseClick, SysInfoButton_SC.MouseClick, SysInfoButton_OS.MouseClick, SysInfoButton_MB.MouseClick, SysInfoButton_BIOS.MouseClick, SysInfoButton_CPU.MouseClick, LabelExtreme.MouseClick, LabelSilent.MouseClick, LabelUser.MouseClick, helpButton.MouseClick, minimizeButton.MouseClick, closeButton.MouseClick, menuButton_temperature.MouseClick, menuButton_fanrpm.MouseClick, menuButton_graphs.MouseClick, menuButton_fansettings.MouseClick, menuButton_settings.MouseClick, menuButton_temperaturesettings.MouseClick
         Try
 
             'reset all sub menus invisible
@@ -378,17 +378,17 @@ Partial Public Class frmMain
 
                 Case LabelExtreme.Name
                     ' Changing RunningMode alters byte 5 of the next user profile datagram.
-                    myRENSAZO.Software.RunningMode = RUNNING_MODE.EXTREME
+                    myRENSAZO.Software.RunningMode = MODE_PERFORMANCE
                     ClearMenuSelection(0)
                     UpdateSysTrayMenu(0)
 
                 Case LabelSilent.Name
-                    myRENSAZO.Software.RunningMode = RUNNING_MODE.SILENT
+                    myRENSAZO.Software.RunningMode = MODE_SILENT
                     ClearMenuSelection(0)
                     UpdateSysTrayMenu(0)
 
                 Case LabelUser.Name
-                    myRENSAZO.Software.RunningMode = RUNNING_MODE.USER
+                    myRENSAZO.Software.RunningMode = MODE_USER
                     ClearMenuSelection(0)
                     UpdateSysTrayMenu(0)
 
@@ -406,7 +406,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub Buttons_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_FW_SetMode.MouseLeave, SysInfoButton_VGA.MouseLeave, SysInfoButton_SC.MouseLeave, SysInfoButton_OS.MouseLeave, SysInfoButton_MB.MouseLeave, SysInfoButton_BIOS.MouseLeave, SysInfoButton_CPU.MouseLeave
+    Private Sub Buttons_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_FW_SetMode.MouseLeave, SysInfoButton_VGA.MouseLeave, SysInfoButton_SC.MouseLeave, SysInfoButton_OS.MouseLeave, SysInfoButton_MB.MouseLeave, SysInfoButton_BIOS.MouseLeave, SysInfoButton_CPU.MouseLeave, helpButton.MouseLeave, closeButton.MouseLeave, minimizeButton.MouseLeave, subMenuButton_F1.MouseLeave, subMenuButton_F2.MouseLeave, subMenuButton_T1.MouseLeave, subMenuButton_T2.MouseLeave, subMenuButton_Reset.MouseLeave, menuButton_temperature.MouseLeave, menuButton_fanrpm.MouseLeave, menuButton_graphs.MouseLeave, menuButton_fansettings.MouseLeave, menuButton_settings.MouseLeave, menuButton_temperaturesettings.MouseLeave
         Try
             Select Case sender.name
 
@@ -453,7 +453,7 @@ Partial Public Class frmMain
     End Sub
 
 
-    Private Sub Buttons_MouseUp(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_FW_SetMode.MouseUp, SysInfoButton_VGA.MouseUp, SysInfoButton_SC.MouseUp, SysInfoButton_OS.MouseUp, SysInfoButton_MB.MouseUp, SysInfoButton_BIOS.MouseUp, SysInfoButton_CPU.MouseUp
+    Private Sub Buttons_MouseUp(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_FW_SetMode.MouseUp, SysInfoButton_VGA.MouseUp, SysInfoButton_SC.MouseUp, SysInfoButton_OS.MouseUp, SysInfoButton_MB.MouseUp, SysInfoButton_BIOS.MouseUp, SysInfoButton_CPU.MouseUp, helpButton.MouseUp, closeButton.MouseUp, minimizeButton.MouseUp, subMenuButton_F1.MouseUp, subMenuButton_F2.MouseUp, subMenuButton_T1.MouseUp, subMenuButton_T2.MouseUp, subMenuButton_Reset.MouseUp, menuButton_temperature.MouseUp, menuButton_fanrpm.MouseUp, menuButton_graphs.MouseUp, menuButton_fansettings.MouseUp, menuButton_settings.MouseUp, menuButton_temperaturesettings.MouseUp
         Try
             Select Case sender.name
 

@@ -305,7 +305,7 @@ Partial Class frmMain
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackgroundImage = CType(resources.GetObject("$this.BackgroundImage"), System.Drawing.Image)
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
-        Me.ClientSize = New System.Drawing.Size(1292, 800)
+        Me.ClientSize = New System.Drawing.Size(480, 380)
         Me.Controls.Add(Me.PanelFanSettings)
         Me.Controls.Add(Me.LabelUser)
         Me.Controls.Add(Me.LabelSilent)

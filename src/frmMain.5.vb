@@ -13,7 +13,7 @@ Partial Public Class frmMain
     ' Ouputs: Nothing    
     ' Description:
     '       Handles the MouseEnter of all Buttons
-    Private Sub Buttons_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SysInfoButton_OS.MouseEnter, SysInfoButton_MB.MouseEnter, SysInfoButton_CPU.MouseEnter, SysInfoButton_BIOS.MouseEnter, SysInfoButton_VGA.MouseEnter, SysInfoButton_SC.MouseEnter, Button_FW_SetMode.MouseEnter
+    Private Sub Buttons_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SysInfoButton_OS.MouseEnter, SysInfoButton_MB.MouseEnter, SysInfoButton_CPU.MouseEnter, SysInfoButton_BIOS.MouseEnter, SysInfoButton_VGA.MouseEnter, SysInfoButton_SC.MouseEnter, Button_FW_SetMode.MouseEnter, helpButton.MouseEnter, closeButton.MouseEnter, minimizeButton.MouseEnter, subMenuButton_F1.MouseEnter, subMenuButton_F2.MouseEnter, subMenuButton_T1.MouseEnter, subMenuButton_T2.MouseEnter, subMenuButton_Reset.MouseEnter, menuButton_temperature.MouseEnter, menuButton_fanrpm.MouseEnter, menuButton_graphs.MouseEnter, menuButton_fansettings.MouseEnter, menuButton_settings.MouseEnter, menuButton_temperaturesettings.MouseEnter
         Try
 
             Select Case sender.name
@@ -47,7 +47,7 @@ Partial Public Class frmMain
     ' Ouputs: Nothing    
     ' Description:
     '       Handles the MouseDown of all Buttons
-    Private Sub Buttons_MouseDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SysInfoButton_OS.MouseDown, SysInfoButton_MB.MouseDown, SysInfoButton_CPU.MouseDown, SysInfoButton_BIOS.MouseDown, SysInfoButton_VGA.MouseDown, SysInfoButton_SC.MouseDown, Button_FW_SetMode.MouseDown
+    Private Sub Buttons_MouseDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SysInfoButton_OS.MouseDown, SysInfoButton_MB.MouseDown, SysInfoButton_CPU.MouseDown, SysInfoButton_BIOS.MouseDown, SysInfoButton_VGA.MouseDown, SysInfoButton_SC.MouseDown, Button_FW_SetMode.MouseDown, helpButton.MouseDown, closeButton.MouseDown, minimizeButton.MouseDown, subMenuButton_F1.MouseDown, subMenuButton_F2.MouseDown, subMenuButton_T1.MouseDown, subMenuButton_T2.MouseDown, subMenuButton_Reset.MouseDown, menuButton_temperature.MouseDown, menuButton_fanrpm.MouseDown, menuButton_graphs.MouseDown, menuButton_fansettings.MouseDown, menuButton_settings.MouseDown, menuButton_temperaturesettings.MouseDown
         Try
 
             ' Help, close and minimize each have their own pressed image. The fan and temperature
@@ -83,7 +83,7 @@ Partial Public Class frmMain
     ' Ouputs: Nothing    
     ' Description:
     '       Handles the MouseClick of Fan & Temperature buttons
-    Private Sub subMenuButtons_MouseClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub subMenuButtons_MouseClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles subMenuButton_F1.MouseClick, subMenuButton_F2.MouseClick, subMenuButton_T1.MouseClick, subMenuButton_T2.MouseClick, subMenuButton_Reset.MouseClick
         Try
             ' The Reset button has its own pressed image. Every other button here uses the common
             ' one.
@@ -151,7 +151,7 @@ Partial Public Class frmMain
     ' Ouputs: Nothing    
     ' Description:
     '       Handles the MouseMove of all NumericUpDowns
-    Private Sub button_NumericUpDown_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles myNumericUpDown_FanAlarmHysteresis.MouseMove, myNumericUpDown_LCDContrast.MouseMove, myNumericUpDown_LCDBacklight.MouseMove, myNumericUpDown_ColorR.MouseMove, myNumericUpDown_ColorG.MouseMove, myNumericUpDown_ColorB.MouseMove
+    Private Sub button_NumericUpDown_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles myNumericUpDown_FanAlarmHysteresis.MouseMove, myNumericUpDown_LCDContrast.MouseMove, myNumericUpDown_LCDBacklight.MouseMove, myNumericUpDown_ColorR.MouseMove, myNumericUpDown_ColorG.MouseMove, myNumericUpDown_ColorB.MouseMove, myNumericUpDown_LogInterval.MouseMove, myNumericUpDown_Statistics.MouseMove, myNumericUpDown_TempAlarmThreshold.MouseMove, myNumericUpDown_TempDelay.MouseMove, myNumericUpDown_FanAlarmThreshold.MouseMove, myNumericUpDown_Setpoint.MouseMove, myNumericUpDown_SensorInput.MouseMove
         Try
             ' While a spinner is held, the hover image is not drawn, so the pressed image stays
             ' visible.
@@ -172,7 +172,7 @@ Partial Public Class frmMain
     ' Ouputs: Nothing    
     ' Description:
     '       Handles the MouseDown of all NumericUpDowns
-    Private Sub button_NumericUpDown_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles myNumericUpDown_FanAlarmHysteresis.MouseDown, myNumericUpDown_LCDContrast.MouseDown, myNumericUpDown_LCDBacklight.MouseDown, myNumericUpDown_ColorR.MouseDown, myNumericUpDown_ColorG.MouseDown, myNumericUpDown_ColorB.MouseDown
+    Private Sub button_NumericUpDown_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles myNumericUpDown_FanAlarmHysteresis.MouseDown, myNumericUpDown_LCDContrast.MouseDown, myNumericUpDown_LCDBacklight.MouseDown, myNumericUpDown_ColorR.MouseDown, myNumericUpDown_ColorG.MouseDown, myNumericUpDown_ColorB.MouseDown, myNumericUpDown_LogInterval.MouseDown, myNumericUpDown_Statistics.MouseDown, myNumericUpDown_TempAlarmThreshold.MouseDown, myNumericUpDown_TempDelay.MouseDown, myNumericUpDown_FanAlarmThreshold.MouseDown, myNumericUpDown_Setpoint.MouseDown, myNumericUpDown_SensorInput.MouseDown
         Try
             ButtonPressed.Active = True ' mark button as pressed
             ' Sender and event args are kept so TimerButton can repeat the same step while the
@@ -261,7 +261,7 @@ Partial Public Class frmMain
     ' Ouputs: Nothing    
     ' Description:
     '       Handles the MouseLeave of all NumericUpDowns
-    Private Sub button_NumericUpDown_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles myNumericUpDown_FanAlarmHysteresis.MouseLeave, myNumericUpDown_LCDContrast.MouseLeave, myNumericUpDown_LCDBacklight.MouseLeave, myNumericUpDown_ColorR.MouseLeave, myNumericUpDown_ColorG.MouseLeave, myNumericUpDown_ColorB.MouseLeave
+    Private Sub button_NumericUpDown_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles myNumericUpDown_FanAlarmHysteresis.MouseLeave, myNumericUpDown_LCDContrast.MouseLeave, myNumericUpDown_LCDBacklight.MouseLeave, myNumericUpDown_ColorR.MouseLeave, myNumericUpDown_ColorG.MouseLeave, myNumericUpDown_ColorB.MouseLeave, myNumericUpDown_LogInterval.MouseLeave, myNumericUpDown_Statistics.MouseLeave, myNumericUpDown_TempAlarmThreshold.MouseLeave, myNumericUpDown_TempDelay.MouseLeave, myNumericUpDown_FanAlarmThreshold.MouseLeave, myNumericUpDown_Setpoint.MouseLeave, myNumericUpDown_SensorInput.MouseLeave
         Try
             ' Leaving the control clears the arrow image. ButtonPressed is not reset here.
             sender.image = Nothing

@@ -24,7 +24,14 @@ Partial Public Class frmMain
                                                                                                                    myNumericUpDown_ColorR.MouseUp, _
                                                                                                                    myNumericUpDown_FanAlarmHysteresis.MouseUp, _
                                                                                                                    myNumericUpDown_LCDBacklight.MouseUp, _
-                                                                                                                   myNumericUpDown_LCDContrast.MouseUp
+                                                                                                                   myNumericUpDown_LCDContrast.MouseUp, _
+                                                                                                                   myNumericUpDown_LogInterval.MouseUp, _
+                                                                                                                   myNumericUpDown_Statistics.MouseUp, _
+                                                                                                                   myNumericUpDown_TempAlarmThreshold.MouseUp, _
+                                                                                                                   myNumericUpDown_TempDelay.MouseUp, _
+                                                                                                                   myNumericUpDown_FanAlarmThreshold.MouseUp, _
+                                                                                                                   myNumericUpDown_Setpoint.MouseUp, _
+                                                                                                                   myNumericUpDown_SensorInput.MouseUp
         Try
             TimerButton.Enabled = False
             TimerButton.Interval = 250
@@ -87,7 +94,7 @@ Partial Public Class frmMain
     ''' CInt rounds the knob's Single value to the nearest whole mode. The menu is cleared before it
     ''' is rebuilt, so the old mode's selection never stays marked.
     ''' </summary>
-    Private Sub ModeKnob_PointerPositionChange(ByVal sender As System.Object, ByVal e As Dundas.Gauges.WinControl.PointerPositionChangeArg)
+    Private Sub ModeKnob_PointerPositionChange(ByVal sender As System.Object, ByVal e As Dundas.Gauges.WinControl.PointerPositionChangeArg) Handles ModeKnob.PointerPositionChange
         Try
             myRENSAZO.Software.RunningMode = CInt(ModeKnob.CircularGauges.Item("Default").Knobs.Item("Default").Value)
             Debug.Print("Mode = " & myRENSAZO.Software.RunningMode)
@@ -138,7 +145,19 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub myCheckBox_Click(ByVal sender As Object, ByVal e As EventArgs) Handles myCheckBox_EnableLEDNotify.Click, _
                                                                                        myCheckBox_FanAlarmEnabled.Click, _
-                                                                                       myCheckBox_TempAlarmEnabled.Click
+                                                                                       myCheckBox_TempAlarmEnabled.Click, _
+                                                                                       myCheckBox_DisplayInTaskbar.Click, _
+                                                                                       myCheckBox_Fahrenheit.Click, _
+                                                                                       myCheckBox_Minimized.Click, _
+                                                                                       myCheckBox_Startup.Click, _
+                                                                                       myCheckBox_EnableLog.Click, _
+                                                                                       myCheckBox_EnableLED.Click, _
+                                                                                       myCheckBox_EnableLCD.Click, _
+                                                                                       myCheckBox_LCDF1.Click, _
+                                                                                       myCheckBox_LCDF2.Click, _
+                                                                                       myCheckBox_LCDT1.Click, _
+                                                                                       myCheckBox_LCDT2.Click, _
+                                                                                       myCheckBox_LCDUser.Click
         Dim myTmp As RegistryKey
         Dim myKey As RegistryKey
         Try

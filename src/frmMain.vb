@@ -204,7 +204,7 @@ Partial Public Class frmMain
     'Temp4 = 7
     'Power LED = 8
     Dim myLogFile As String
-    Dim myErrorLogFile As String
+    Dim myErrorLogFile As String = "ErrorLog.log"
 
     'Shutdown variables
 

@@ -1,0 +1,101 @@
+Imports System.Reflection
+Imports GalnoRo
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' The program's main window as it runs, in a folder of its own with the device stand-in behind it:
+''' CCIVSettings.ini, settings.rensazo and the logs go in Folder, the device reads Folder/readings.txt
+''' and logs to Folder/device.log.
+''' </summary>
+Friend Class Panel
+    Implements IDisposable
+
+    Public ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+    Public Form As frmMain
+    Private ReadOnly saved As New Dictionary(Of FieldInfo, Object)
+
+    Public Sub New(Optional ByVal device As String = "ccv_1.0", Optional ByVal ini As String = Nothing)
+        Directory.CreateDirectory(Folder)
+        Environment.CurrentDirectory = Folder
+        Environment.SetEnvironmentVariable("CCV_DEVICE", device)
+        Environment.SetEnvironmentVariable("CCV_DEVICE_READINGS", Path.Combine(Folder, "readings.txt"))
+        Environment.SetEnvironmentVariable("CCV_DEVICE_LOG", Path.Combine(Folder, "device.log"))
+        If ini IsNot Nothing Then File.WriteAllText(Path.Combine(Folder, "CCIVSettings.ini"), ini)
+        ' The module's settings outlive a window, so each test gets them back as they were.
+        For Each f As FieldInfo In GetType(define).GetFields(BindingFlags.Public Or BindingFlags.Static)
+            If Not f.IsLiteral Then saved(f) = f.GetValue(Nothing)
+        Next
+        Form = Global.GalnoRo.My.MyProject.Forms.frmMain
+        ' The program looks for CCIVSettings.ini beside its exe; here that is Folder.
+        Field("objIniFile") = New IniFile(Path.Combine(Folder, "CCIVSettings.ini"))
+    End Sub
+
+    Public Sub Start()
+        Form.Show()
+        Application.DoEvents()
+    End Sub
+
+    Public Property Field(ByVal name As String) As Object
+        Get
+            Return GetType(frmMain).GetField(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(Form)
+        End Get
+        Set(ByVal value As Object)
+            GetType(frmMain).GetField(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).SetValue(Form, value)
+        End Set
+    End Property
+
+    Public ReadOnly Property Settings As myRENSAZOSettings
+        Get
+            Return CType(Field("myRENSAZO"), myRENSAZOSettings)
+        End Get
+    End Property
+
+    Public Function [Call](ByVal name As String, ParamArray args() As Object) As Object
+        Return GetType(frmMain).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Form, args)
+    End Function
+
+    ''' <summary>Raises a control's own event, so it reaches the handlers joined to it.</summary>
+    Public Shared Sub Raise(ByVal target As Object, ByVal onEvent As String, ByVal e As EventArgs)
+        target.GetType().GetMethod(onEvent, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {e})
+        Application.DoEvents()
+    End Sub
+
+    Public Shared Sub Click(ByVal target As Control, Optional ByVal y As Integer = 5)
+        Dim e As New MouseEventArgs(MouseButtons.Left, 1, 5, y, 0)
+        Raise(target, "OnMouseDown", e)
+        Raise(target, "OnMouseUp", e)
+        Raise(target, "OnClick", e)
+        Raise(target, "OnMouseClick", e)
+    End Sub
+
+    Public Sub Tick()
+        Raise(Form.Timer1, "OnTick", EventArgs.Empty)
+    End Sub
+
+    Public Sub Readings(ByVal fan As Integer, ByVal pump As Integer, ByVal temp As String)
+        File.WriteAllText(Path.Combine(Folder, "readings.txt"), "fan=" & fan & vbLf & "pump=" & pump & vbLf & "temp=" & temp & vbLf)
+    End Sub
+
+    Public Function DeviceLog() As String()
+        Dim file As String = Path.Combine(Folder, "device.log")
+        Return If(IO.File.Exists(file), IO.File.ReadAllLines(file), New String() {})
+    End Function
+
+    Public Function ErrorLog() As String
+        Return File.ReadAllText(Path.Combine(Folder, "ErrorLog.log"))
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Form.Close()
+        Form.Dispose()
+        Application.DoEvents()
+        USB.hUSBDevice = 0
+        For Each f In saved
+            f.Key.SetValue(Nothing, f.Value)
+        Next
+        Environment.CurrentDirectory = Path.GetTempPath()
+        Directory.Delete(Folder, True)
+    End Sub
+
+End Class
