@@ -11,11 +11,14 @@ Imports GalnoRo
 Friend Class Panel
     Implements IDisposable
 
-    Public ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+    Public ReadOnly Folder As String
     Public Form As frmMain
+    ''' <summary>Leaves Folder behind for the next start.</summary>
+    Public Keep As Boolean
     Private ReadOnly saved As New Dictionary(Of FieldInfo, Object)
 
-    Public Sub New(Optional ByVal device As String = "ccv_1.0", Optional ByVal ini As String = Nothing)
+    Public Sub New(Optional ByVal device As String = "ccv_1.0", Optional ByVal ini As String = Nothing, Optional ByVal reuse As String = Nothing)
+        Me.Folder = If(reuse, Path.Combine(Path.GetTempPath(), Path.GetRandomFileName()))
         Directory.CreateDirectory(Folder)
         Environment.CurrentDirectory = Folder
         Environment.SetEnvironmentVariable("CCV_DEVICE", device)
@@ -95,7 +98,7 @@ Friend Class Panel
             f.Key.SetValue(Nothing, f.Value)
         Next
         Environment.CurrentDirectory = Path.GetTempPath()
-        Directory.Delete(Folder, True)
+        If Not Keep Then Directory.Delete(Folder, True)
     End Sub
 
 End Class

@@ -1,0 +1,34 @@
+Public Class LcdTests
+
+    <Fact>
+    Public Sub DisplayRotatesThroughTheChosenScreens()
+        Using p As New Panel()
+            p.Readings(1350, 2000, "27.4")
+            p.Start()
+            ' The display shows the reading of the previous poll.
+            p.Tick()
+            Panel.Click(p.Form.myCheckBox_EnableLCD)
+            Panel.Click(p.Form.myCheckBox_LCDF1)
+            Panel.Click(p.Form.myCheckBox_LCDUser)
+            p.Form.myTextBox_LCDUser.Text = "HELLO"
+            For i = 1 To 3
+                p.Tick()
+            Next
+            Dim shown = p.DeviceLog().Where(Function(l) l.StartsWith("displine")).ToArray()
+            Assert.Equal({"displine 0 ""FAN SPEED           """, "displine 1 ""1,350 RPM//  200 RPM""",
+                          "displine 0 ""HELLO               """, "displine 1 ""  ChillControl IV   """,
+                          "displine 0 ""FAN SPEED           """, "displine 1 ""1,350 RPM//  200 RPM"""}, shown)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DisplayIsQuietWhileDisabled()
+        Using p As New Panel()
+            p.Start()
+            Panel.Click(p.Form.myCheckBox_LCDF1)
+            p.Tick()
+            Assert.DoesNotContain(p.DeviceLog(), Function(l) l.StartsWith("displine"))
+        End Using
+    End Sub
+
+End Class
