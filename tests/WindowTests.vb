@@ -1,0 +1,60 @@
+Public Class WindowTests
+
+    ''' <summary>Presses at (10, 10) on the form, moves the cursor to (300, 200) and lets go.</summary>
+    Friend Shared Sub Drag(ByVal form As Form)
+        Dim e As New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0)
+        Panel.Raise(form, "OnMouseDown", e)
+        Cursor.Position = New Point(300, 200)
+        Panel.Raise(form, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 0, 10, 10, 0))
+        Panel.Raise(form, "OnMouseUp", e)
+        Assert.Equal(New Point(290, 190), form.Location)
+        Cursor.Position = New Point(400, 300)
+        Panel.Raise(form, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 10, 10, 0))
+        Assert.Equal(New Point(290, 190), form.Location)
+    End Sub
+
+    <Fact>
+    Public Sub MainWindowCanBeDragged()
+        Using p As New Panel()
+            p.Start()
+            Drag(p.Form)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub MinimiseHidesAndCloseEndsTheWindow()
+        Using p As New Panel()
+            p.Start()
+            Panel.Click(p.Form.minimizeButton)
+            Assert.False(p.Form.Visible)
+            p.Form.Show()
+            Panel.Click(p.Form.closeButton)
+            Assert.True(p.Form.IsDisposed)
+            Assert.True(File.Exists(Path.Combine(p.Folder, "settings.rensazo")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub NotificationFadesInAndOutAndCloses()
+        Using p As New Panel()
+            p.Start()
+            Dim note = Global.GalnoRo.My.MyProject.Forms.frmNotification
+            p.Form.NotifyMsg("Test message", Global.GalnoRo.My.Resources.Resources.iconInfo)
+            Assert.Equal("Test message", note.lblNotifyMessage.Text)
+            Dim timer = note.myTimer
+            Dim opacity = note.Opacity
+            Panel.Raise(timer, "OnTick", EventArgs.Empty)
+            Assert.True(note.Opacity > opacity)
+            For i = 1 To 100
+                If note.IsDisposed Then Exit For
+                Panel.Raise(timer, "OnTick", EventArgs.Empty)
+            Next
+            Assert.True(note.IsDisposed)
+            p.Form.NotifyMsg("Second", Global.GalnoRo.My.Resources.Resources.iconInfo)
+            note = Global.GalnoRo.My.MyProject.Forms.frmNotification
+            Panel.Click(note.closeNotifyButton)
+            Assert.True(note.IsDisposed)
+        End Using
+    End Sub
+
+End Class
