@@ -122,6 +122,12 @@ Partial Public Class frmMain
             ' ***** ACTIVATE AND MINIMIZE 
             If myRENSAZO.Software.RunMinimized = False Then
                 Me.WindowState = FormWindowState.Normal
+                ' Mono restores a window that started minimised with its controls stacked in
+                ' reverse, the mode knob over the title-bar buttons. Bringing each to the front
+                ' from the last one up stacks them again as Controls orders them.
+                For i As Integer = 1 To Me.Controls.Count
+                    Me.Controls(Me.Controls.Count - 1).BringToFront()
+                Next
             Else
                 Me.Hide()
             End If
