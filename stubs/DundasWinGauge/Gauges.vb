@@ -258,7 +258,10 @@ Namespace Global.Dundas.Gauges.WinControl
             End Get
         End Property
 
-        Friend MustOverride Function Calculate(entries As List(Of KeyValuePair(Of Date, Double))) As Double
+        ' Only Min, Max and Average are read by the program.
+        Friend Overridable Function Calculate(entries As List(Of KeyValuePair(Of Date, Double))) As Double
+            Return Double.NaN
+        End Function
     End Class
 
     Public Class CalculatedValueMin
@@ -284,25 +287,13 @@ Namespace Global.Dundas.Gauges.WinControl
 
     Public Class CalculatedValueRateOfChange
         Inherits CalculatedValue
-        ''' <summary>Change per this many seconds.</summary>
         Public Property RateOfChangePeriod As Double
-
-        Friend Overrides Function Calculate(entries As List(Of KeyValuePair(Of Date, Double))) As Double
-            Dim first As KeyValuePair(Of Date, Double) = entries(0)
-            Dim last As KeyValuePair(Of Date, Double) = entries(entries.Count - 1)
-            If last.Key = first.Key Then Return 0
-            Return (last.Value - first.Value) / (last.Key - first.Key).TotalSeconds * RateOfChangePeriod
-        End Function
     End Class
 
     Public Class CalculatedValueLinear
         Inherits CalculatedValue
         Public Property Adder As Double
         Public Property Multiplier As Double
-
-        Friend Overrides Function Calculate(entries As List(Of KeyValuePair(Of Date, Double))) As Double
-            Return entries(entries.Count - 1).Value * Multiplier + Adder
-        End Function
     End Class
 
     Public Class NumericIndicator
