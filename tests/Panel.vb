@@ -90,7 +90,10 @@ Friend Class Panel
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Form.Close()
+        ' The window, and any notification or About box it left open.
+        For Each open As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+            open.Close()
+        Next
         Form.Dispose()
         Application.DoEvents()
         USB.hUSBDevice = 0

@@ -50,7 +50,6 @@ Public Class TrayTests
             Assert.False(p.Form.PanelTemperature.Visible)
             CType(p.Field("itemAbout"), MenuItem).PerformClick()
             Assert.True(Global.GalnoRo.My.MyProject.Forms.frmAbout.Visible)
-            Global.GalnoRo.My.MyProject.Forms.frmAbout.Close()
         End Using
     End Sub
 
