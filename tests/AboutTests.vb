@@ -18,4 +18,20 @@ Public Class AboutTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub WindowsOpenInTheOceanSkinWithAllTheirImages()
+        Using p As New Panel(ini:="[OEM]" & vbLf & "OEM=1" & vbLf & "[Layout]" & vbLf & "LayoutSkin=2" & vbLf)
+            p.Start()
+            Assert.Equal("Ocean", p.Form.SkinSelectBox.Text)
+            Assert.Same(p.Form.myGraphics.Frame, p.Form.BackgroundImage)
+            Dim about = Global.GalnoRo.My.MyProject.Forms.frmAbout
+            about.Show()
+            Assert.Same(p.Form.myGraphics.FrameAbout, about.BackgroundImage)
+            p.Form.NotifyMsg("Ocean", Global.GalnoRo.My.Resources.Resources.iconInfo)
+            Assert.Same(p.Form.myGraphics.FrameNotify, Global.GalnoRo.My.MyProject.Forms.frmNotification.BackgroundImage)
+            Assert.Equal(p.Form.myGraphics.Frame.Size, New Size(480, 380))
+            Assert.DoesNotContain("Error", p.ErrorLog())
+        End Using
+    End Sub
+
 End Class
