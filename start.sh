@@ -12,7 +12,7 @@ for v in CCV_DEVICE_READINGS CCV_DEVICE_LOG; do
 done
 # What Windows always has and Mono lacks: the per-user Run key (run on start-up) and xdg-open (Help).
 mkdir -p "$HOME/.mono/registry/CurrentUser/software/microsoft/windows/currentversion/run"
-command -v xdg-open >/dev/null || apt-get install -y xdg-utils >/dev/null
+command -v xdg-open >/dev/null || apt-get install -y xdg-utils >/dev/null || echo "Help needs xdg-open: apt-get install xdg-utils" >&2
 cd "$here/src/bin/Debug/net48"
 export MONO_IOMAP=all
 exec mono GalnoRo.exe "$@"
