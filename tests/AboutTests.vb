@@ -2,7 +2,7 @@ Public Class AboutTests
 
     <Fact>
     Public Sub AboutBoxNamesTheProductAndCanBeDraggedAndClosed()
-        Using p As New Panel()
+        Using p As New ControlPanel()
             p.Start()
             Dim about = Global.GalnoRo.My.MyProject.Forms.frmAbout
             about.Show()
@@ -13,14 +13,14 @@ Public Class AboutTests
             Assert.Equal("Copyright © Calvelin Inc.", about.LabelCopyright.Text)
             Assert.Equal("Calvelin Inc.", about.LabelCompanyName.Text)
             WindowTests.Drag(about)
-            Panel.Click(about.CloseButton)
+            ControlPanel.Click(about.CloseButton)
             Assert.False(about.Visible)
         End Using
     End Sub
 
     <Fact>
     Public Sub WindowsOpenInTheOceanSkinWithAllTheirImages()
-        Using p As New Panel(ini:="[OEM]" & vbLf & "OEM=1" & vbLf & "[Layout]" & vbLf & "LayoutSkin=2" & vbLf)
+        Using p As New ControlPanel(ini:="[OEM]" & vbLf & "OEM=1" & vbLf & "[Layout]" & vbLf & "LayoutSkin=2" & vbLf)
             p.Start()
             Assert.Equal("Ocean", p.Form.SkinSelectBox.Text)
             Assert.Same(p.Form.myGraphics.Frame, p.Form.BackgroundImage)

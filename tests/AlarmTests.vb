@@ -2,10 +2,10 @@ Public Class AlarmTests
 
     <Fact>
     Public Sub HotLiquidRaisesANotificationAboveThresholdAndDelay()
-        Using p As New Panel()
+        Using p As New ControlPanel()
             p.Readings(1350, 2000, "65.0")
             p.Start()
-            Panel.Click(p.Form.myCheckBox_TempAlarmEnabled)
+            ControlPanel.Click(p.Form.myCheckBox_TempAlarmEnabled)
             p.Tick()
             ' 65 is not above 60 + 5.
             Assert.DoesNotContain("upper alarm limit", p.ErrorLog())
@@ -18,10 +18,10 @@ Public Class AlarmTests
 
     <Fact>
     Public Sub SlowFanRaisesANotification()
-        Using p As New Panel()
+        Using p As New ControlPanel()
             p.Readings(149, 2000, "30.0")
             p.Start()
-            Panel.Click(p.Form.myCheckBox_FanAlarmEnabled)
+            ControlPanel.Click(p.Form.myCheckBox_FanAlarmEnabled)
             p.Tick()
             Assert.Contains("Fan Speed has gone below alarm limit.", p.ErrorLog())
         End Using
@@ -29,10 +29,10 @@ Public Class AlarmTests
 
     <Fact>
     Public Sub AlarmRepeatsEveryFifthTickWhileItLasts()
-        Using p As New Panel()
+        Using p As New ControlPanel()
             p.Readings(1350, 2000, "70.0")
             p.Start()
-            Panel.Click(p.Form.myCheckBox_TempAlarmEnabled)
+            ControlPanel.Click(p.Form.myCheckBox_TempAlarmEnabled)
             For i = 1 To 6
                 p.Tick()
             Next

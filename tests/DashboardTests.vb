@@ -2,7 +2,7 @@ Public Class DashboardTests
 
     <Fact>
     Public Sub ReadingsFromTheDeviceShowWithMinMaxAndAverage()
-        Using p As New Panel()
+        Using p As New ControlPanel()
             p.Readings(1350, 2000, "27.4")
             p.Start()
             p.Tick()

@@ -3,10 +3,10 @@ Public Class ErrorLogTests
     <Fact>
     Public Sub NotificationsAreLoggedWithDateAndTimeAndTheLogStartsAfresh()
         Dim folder As String
-        Using p As New Panel()
+        Using p As New ControlPanel()
             p.Readings(1350, 2000, "70.0")
             p.Start()
-            Panel.Click(p.Form.myCheckBox_TempAlarmEnabled)
+            ControlPanel.Click(p.Form.myCheckBox_TempAlarmEnabled)
             p.Tick()
             Dim line = p.ErrorLog().Split(CChar(vbLf))(0).Split(CChar(vbTab))
             Assert.Equal("Liquid Temperature has registered upper alarm limit." & vbCr, line(1))
@@ -14,7 +14,7 @@ Public Class ErrorLogTests
             folder = p.Folder
             p.Keep = True
         End Using
-        Using p As New Panel(reuse:=folder)
+        Using p As New ControlPanel(reuse:=folder)
             p.Start()
             Assert.Equal("", p.ErrorLog())
         End Using

@@ -1,6 +1,6 @@
 Public Class FirmwareTests
 
-    Private Shared Function BootloaderLine(ByVal p As Panel) As Boolean
+    Private Shared Function BootloaderLine(ByVal p As ControlPanel) As Boolean
         For i = 1 To 100
             If p.DeviceLog().Contains("bootloader started") Then Return True
             Threading.Thread.Sleep(100)
@@ -10,12 +10,12 @@ Public Class FirmwareTests
 
     <Fact>
     Public Sub SetModeAsksForTheBootloaderAndStartsIt()
-        Using p As New Panel()
+        Using p As New ControlPanel()
             ' The program starts USBBootloader.exe from its own folder.
             File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "USBBootloader.exe"), Path.Combine(p.Folder, "USBBootloader.exe"))
             p.Start()
             CType(p.Field("itemUpdate"), MenuItem).PerformClick()
-            Panel.Click(p.Form.Button_FW_SetMode)
+            ControlPanel.Click(p.Form.Button_FW_SetMode)
             Assert.StartsWith("runtime red=0 green=255 blue=0 b4=100 b5=100 b6=2 bootloader=yes", p.DeviceLog().First())
             Assert.True(BootloaderLine(p))
             Assert.True(p.Form.IsDisposed)
@@ -24,7 +24,7 @@ Public Class FirmwareTests
 
     <Fact>
     Public Sub DeviceInUpdateModeStartsTheBootloaderAtOnce()
-        Using p As New Panel(device:="ccv_1.0~")
+        Using p As New ControlPanel(device:="ccv_1.0~")
             File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "USBBootloader.exe"), Path.Combine(p.Folder, "USBBootloader.exe"))
             p.Start()
             Assert.True(BootloaderLine(p))

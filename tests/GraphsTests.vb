@@ -17,10 +17,10 @@ Public Class GraphsTests
 
     <Fact>
     Public Sub ChartsDrawTheLastMinuteAndFollowTheReadings()
-        Using p As New Panel()
+        Using p As New ControlPanel()
             p.Readings(1000, 2000, "30.0")
             p.Start()
-            Panel.Click(p.Form.menuButton_graphs)
+            ControlPanel.Click(p.Form.menuButton_graphs)
             Assert.True(p.Form.PanelGraphs.Visible)
             Dim colour = p.Form.myGraphics.ColorScheme.Chart.ChartSeries1Color.Color
             ' Two polls a second apart draw a short level line.

@@ -2,14 +2,14 @@ Public Class LcdTests
 
     <Fact>
     Public Sub DisplayRotatesThroughTheChosenScreens()
-        Using p As New Panel()
+        Using p As New ControlPanel()
             p.Readings(1350, 2000, "27.4")
             p.Start()
             ' The display shows the reading of the previous poll.
             p.Tick()
-            Panel.Click(p.Form.myCheckBox_EnableLCD)
-            Panel.Click(p.Form.myCheckBox_LCDF1)
-            Panel.Click(p.Form.myCheckBox_LCDUser)
+            ControlPanel.Click(p.Form.myCheckBox_EnableLCD)
+            ControlPanel.Click(p.Form.myCheckBox_LCDF1)
+            ControlPanel.Click(p.Form.myCheckBox_LCDUser)
             p.Form.myTextBox_LCDUser.Text = "HELLO"
             For i = 1 To 3
                 p.Tick()
@@ -23,9 +23,9 @@ Public Class LcdTests
 
     <Fact>
     Public Sub DisplayIsQuietWhileDisabled()
-        Using p As New Panel()
+        Using p As New ControlPanel()
             p.Start()
-            Panel.Click(p.Form.myCheckBox_LCDF1)
+            ControlPanel.Click(p.Form.myCheckBox_LCDF1)
             p.Tick()
             Assert.DoesNotContain(p.DeviceLog(), Function(l) l.StartsWith("displine"))
         End Using

@@ -2,9 +2,9 @@ Public Class LedTests
 
     <Fact>
     Public Sub ColourSpinnersPreviewAndSendTheColour()
-        Using p As New Panel()
+        Using p As New ControlPanel()
             p.Start()
-            Panel.Click(p.Form.myNumericUpDown_ColorR, 15)
+            ControlPanel.Click(p.Form.myNumericUpDown_ColorR, 15)
             Assert.Equal("20", p.Form.myNumericUpDownTextBox_ColorR.Text)
             Dim strip = CType(p.Form.PictureBox_LEDColor.BackgroundImage, Bitmap)
             Assert.Equal(Color.FromArgb(20, 25, 255).ToArgb(), strip.GetPixel(100, 10).ToArgb())
@@ -15,9 +15,9 @@ Public Class LedTests
 
     <Fact>
     Public Sub CustomLedSwitchSendsNoColourAndGreysThePreview()
-        Using p As New Panel()
+        Using p As New ControlPanel()
             p.Start()
-            Panel.Click(p.Form.myCheckBox_EnableLED)
+            ControlPanel.Click(p.Form.myCheckBox_EnableLED)
             Dim strip = CType(p.Form.PictureBox_LEDColor.BackgroundImage, Bitmap)
             Assert.Equal(Color.FromArgb(128, 128, 128).ToArgb(), strip.GetPixel(100, 10).ToArgb())
             p.Tick()

@@ -2,14 +2,14 @@ Public Class LoggingTests
 
     <Fact>
     Public Sub EnabledLogGetsAHeaderAndATimestampedLineEachInterval()
-        Using p As New Panel()
+        Using p As New ControlPanel()
             p.Readings(1350, 2000, "27.4")
             p.Start()
             p.Tick()
             p.Form.myNumericUpDownTextBox_LogInterval.Text = "5"
-            Panel.Click(p.Form.myCheckBox_EnableLog)
+            ControlPanel.Click(p.Form.myCheckBox_EnableLog)
             Assert.True(p.Form.Timer_LogEntry.Enabled)
-            Panel.Raise(p.Form.Timer_LogEntry, "OnTick", EventArgs.Empty)
+            ControlPanel.Raise(p.Form.Timer_LogEntry, "OnTick", EventArgs.Empty)
             Assert.Equal(5000, p.Form.Timer_LogEntry.Interval)
             Dim lines = File.ReadAllLines(Directory.GetFiles(p.Folder, "*.log").Single(Function(f) Not f.EndsWith("ErrorLog.log") And Not f.EndsWith("device.log")))
             Assert.StartsWith("Date", lines(0))

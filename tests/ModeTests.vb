@@ -2,15 +2,15 @@ Public Class ModeTests
 
     <Fact>
     Public Sub KnobClickSetsTheModeEverywhere()
-        Using p As New Panel()
+        Using p As New ControlPanel()
             p.Readings(1350, 2000, "30.0")
             p.Start()
             p.Tick()
             Dim knob = p.Form.ModeKnob
             ' Left of the knob's pivot (at 85 %, 50 % of the dial) is Silent.
             Dim e As New MouseEventArgs(MouseButtons.Left, 1, CInt(knob.Width * 0.77), CInt(knob.Height * 0.5), 0)
-            Panel.Raise(knob, "OnMouseDown", e)
-            Panel.Raise(knob, "OnMouseUp", e)
+            ControlPanel.Raise(knob, "OnMouseDown", e)
+            ControlPanel.Raise(knob, "OnMouseUp", e)
             Assert.Equal(MODE_SILENT, p.Settings.Software.RunningMode)
             Assert.True(CType(p.Field("itemSilent"), MenuItem).Checked)
             Assert.False(CType(p.Field("itemUser"), MenuItem).Checked)
@@ -22,9 +22,9 @@ Public Class ModeTests
 
     <Fact>
     Public Sub ModeLabelsAndTrayMenuSetTheMode()
-        Using p As New Panel()
+        Using p As New ControlPanel()
             p.Start()
-            Panel.Click(p.Form.LabelExtreme)
+            ControlPanel.Click(p.Form.LabelExtreme)
             Assert.Equal(MODE_PERFORMANCE, p.Settings.Software.RunningMode)
             Assert.Equal(2.0, CDbl(p.Form.ModeKnob.CircularGauges("Default").Knobs("Default").Value))
             CType(p.Field("itemUser"), MenuItem).PerformClick()

@@ -9,7 +9,7 @@ Public Class OemTests
 
     <Fact>
     Public Sub OemIniGivesFactoryValuesLedColourAndButtonRow()
-        Using p As New Panel(ini:=Ini)
+        Using p As New ControlPanel(ini:=Ini)
             p.Start()
             Assert.Equal("BLOWER", p.Form.TextBox_FanName.Text)
             Assert.Equal("300", p.Form.myNumericUpDownTextBox_FanAlarmThreshold.Text)

@@ -3,16 +3,16 @@ Public Class PersistenceTests
     <Fact>
     Public Sub SettingsChangedBeforeClosingAreThereAtTheNextStart()
         Dim folder As String
-        Using p As New Panel()
+        Using p As New ControlPanel()
             p.Start()
-            Panel.Click(p.Form.LabelSilent)
-            Panel.Click(p.Form.subMenuButton_F2)
+            ControlPanel.Click(p.Form.LabelSilent)
+            ControlPanel.Click(p.Form.subMenuButton_F2)
             p.Form.TextBox_FanName.Text = "RADIATOR"
-            Panel.Click(p.Form.closeButton)
+            ControlPanel.Click(p.Form.closeButton)
             folder = p.Folder
             p.Keep = True
         End Using
-        Using p As New Panel(reuse:=folder)
+        Using p As New ControlPanel(reuse:=folder)
             p.Start()
             Assert.Equal(MODE_SILENT, p.Settings.Software.RunningMode)
             Assert.Equal("RADIATOR", p.Settings.Fan(2).Name)
@@ -23,7 +23,7 @@ Public Class PersistenceTests
 
     <Fact>
     Public Sub FreshStartTakesTheFactoryValues()
-        Using p As New Panel()
+        Using p As New ControlPanel()
             p.Start()
             Assert.Equal("FAN SPEED", p.Form.TextBox_FanName.Text)
             Assert.Equal("LIQUID TEMPERATURE", p.Form.TextBox_TempName.Text)

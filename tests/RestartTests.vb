@@ -18,9 +18,9 @@ Public Class RestartTests
 
     ''' <summary>Where the middle of each control lies on the main window, once the settings panel shows.</summary>
     Private Shared Function Places(ByVal pick As Func(Of frmMain, Control())) As Point()
-        Using p As New Panel()
+        Using p As New ControlPanel()
             p.Start()
-            Panel.Click(p.Form.menuButton_settings)
+            ControlPanel.Click(p.Form.menuButton_settings)
             Return New Control() {p.Form.menuButton_settings}.Concat(pick(p.Form)).Select(
                 Function(c) p.Form.PointToClient(c.PointToScreen(New Point(c.Width \ 2, c.Height \ 2)))).ToArray()
         End Using

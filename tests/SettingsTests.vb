@@ -4,12 +4,12 @@ Public Class SettingsTests
 
     <Fact>
     Public Sub StatisticsPeriodBoundsMinMaxAndAverage()
-        Using p As New Panel()
+        Using p As New ControlPanel()
             p.Readings(1350, 2000, "40.0")
             p.Start()
             ' From the factory's 1 s up to 3 s.
-            Panel.Click(p.Form.myNumericUpDown_Statistics)
-            Panel.Click(p.Form.myNumericUpDown_Statistics)
+            ControlPanel.Click(p.Form.myNumericUpDown_Statistics)
+            ControlPanel.Click(p.Form.myNumericUpDown_Statistics)
             Assert.Equal("3", p.Form.myNumericUpDownTextBox_Statistics.Text)
             p.Tick()
             Threading.Thread.Sleep(1500)
@@ -23,13 +23,13 @@ Public Class SettingsTests
     Public Sub RunOnStartupSetsAndClearsTheRunKey()
         ' start.sh makes the per-user Run key that Mono lacks.
         Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Run").Close()
-        Using p As New Panel()
+        Using p As New ControlPanel()
             p.Start()
-            Panel.Click(p.Form.myCheckBox_Startup)
+            ControlPanel.Click(p.Form.myCheckBox_Startup)
             Using key = Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run")
                 Assert.Equal(Application.ExecutablePath, key.GetValue("RENSAZO Control Panel"))
             End Using
-            Panel.Click(p.Form.myCheckBox_Startup)
+            ControlPanel.Click(p.Form.myCheckBox_Startup)
             Using key = Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run")
                 Assert.Null(key.GetValue("RENSAZO Control Panel"))
             End Using
@@ -40,13 +40,13 @@ Public Class SettingsTests
     <Fact>
     Public Sub RunMinimizedIsKeptForTheNextStart()
         Dim folder As String
-        Using p As New Panel()
+        Using p As New ControlPanel()
             p.Start()
-            Panel.Click(p.Form.myCheckBox_Minimized)
+            ControlPanel.Click(p.Form.myCheckBox_Minimized)
             folder = p.Folder
             p.Keep = True
         End Using
-        Using p As New Panel(reuse:=folder)
+        Using p As New ControlPanel(reuse:=folder)
             p.Start()
             Assert.True(p.Settings.Software.RunMinimized)
             Assert.Same(p.Form.myGraphics.CheckBox.TickMark, p.Form.myCheckBox_Minimized.Image)

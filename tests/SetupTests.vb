@@ -2,9 +2,9 @@ Public Class SetupTests
 
     <Fact>
     Public Sub FanButtonsChooseTheFanThatIsNamed()
-        Using p As New Panel()
+        Using p As New ControlPanel()
             p.Start()
-            Panel.Click(p.Form.subMenuButton_F2)
+            ControlPanel.Click(p.Form.subMenuButton_F2)
             Assert.Equal("PUMP SPEED", p.Form.TextBox_FanName.Text)
             p.Form.TextBox_FanName.Text = "RADIATOR"
             Assert.Equal("RADIATOR", p.Settings.Fan(2).Name)
@@ -17,11 +17,11 @@ Public Class SetupTests
 
     <Fact>
     Public Sub SetpointSpinnerSendsTheNewSetpointToTheDevice()
-        Using p As New Panel()
+        Using p As New ControlPanel()
             p.Readings(1350, 2000, "30.0")
             p.Start()
             p.Tick()
-            Panel.Click(p.Form.myNumericUpDown_Setpoint)
+            ControlPanel.Click(p.Form.myNumericUpDown_Setpoint)
             Assert.Equal("41", p.Form.myNumericUpDownTextBox_Setpoint.Text)
             p.Tick()
             Assert.Equal("profile setpoint=41 mode=2 difference=9", p.DeviceLog().Last())
@@ -30,34 +30,34 @@ Public Class SetupTests
 
     <Fact>
     Public Sub SpinnersKeepWithinTheirLimits()
-        Using p As New Panel()
+        Using p As New ControlPanel()
             p.Start()
             p.Form.myNumericUpDownTextBox_Setpoint.Text = "60"
             p.Form.myNumericUpDownTextBox_SensorInput.Text = "85"
-            Panel.Click(p.Form.myNumericUpDown_Setpoint)
+            ControlPanel.Click(p.Form.myNumericUpDown_Setpoint)
             Assert.Equal(60.0F, p.Settings.Fan(1).Regulation.Setpoint)
             ' A lower setpoint drags the sensor input's upper limit (setpoint + 25) down with it.
-            Panel.Click(p.Form.myNumericUpDown_Setpoint, 15)
+            ControlPanel.Click(p.Form.myNumericUpDown_Setpoint, 15)
             Assert.Equal(59.0F, p.Settings.Fan(1).Regulation.Setpoint)
             Assert.Equal(84, p.Settings.Fan(1).Regulation.SensorInput)
-            Panel.Click(p.Form.myNumericUpDown_SensorInput)
+            ControlPanel.Click(p.Form.myNumericUpDown_SensorInput)
             Assert.Equal(84, p.Settings.Fan(1).Regulation.SensorInput)
             ' The alarm delay may not exceed the threshold less 20.
             p.Form.myNumericUpDownTextBox_TempAlarmThreshold.Text = "25"
             p.Form.myNumericUpDownTextBox_TempDelay.Text = "5"
-            Panel.Click(p.Form.myNumericUpDown_TempDelay)
+            ControlPanel.Click(p.Form.myNumericUpDown_TempDelay)
             Assert.Equal(5, p.Settings.Temperature(1).Alarm.Delay)
         End Using
     End Sub
 
     <Fact>
     Public Sub ResetRestoresTheDefaultsOfFanAndSensor()
-        Using p As New Panel()
+        Using p As New ControlPanel()
             p.Start()
             p.Form.myNumericUpDownTextBox_FanAlarmThreshold.Text = "900"
             p.Form.myNumericUpDownTextBox_TempAlarmThreshold.Text = "35"
             p.Form.myNumericUpDownTextBox_Setpoint.Text = "30"
-            Panel.Click(p.Form.subMenuButton_Reset)
+            ControlPanel.Click(p.Form.subMenuButton_Reset)
             Assert.Equal(200, p.Settings.Fan(1).Alarm.Threshold)
             Assert.Equal(60, p.Settings.Temperature(1).Alarm.Threshold)
             Assert.Equal(40.0F, p.Settings.Fan(1).Regulation.Setpoint)

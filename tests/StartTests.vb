@@ -45,7 +45,7 @@ Public Class StartTests
 
     <Fact>
     Public Sub WithoutADeviceTheProgramSaysSoAndEnds()
-        Using p As New Panel(device:=Nothing)
+        Using p As New ControlPanel(device:=Nothing)
             p.Start()
             Assert.Equal(0UI, USB.hUSBDevice)
             Dim said As String = Nothing
@@ -67,7 +67,7 @@ Public Class StartTests
 
     <Fact>
     Public Sub DemoModeShowsRandomReadings()
-        Using p As New Panel(device:=Nothing)
+        Using p As New ControlPanel(device:=Nothing)
             define.myDebugBool = True
             p.Start()
             Assert.True(p.Form.DemoText.Visible)

@@ -1,12 +1,12 @@
 Public Class TrayTests
 
-    Private Shared Function Icon(ByVal p As Panel) As NotifyIcon
+    Private Shared Function Icon(ByVal p As ControlPanel) As NotifyIcon
         Return CType(p.Field("SystrayIcons"), NotifyIcon())(1)
     End Function
 
     <Fact>
     Public Sub IconShowsTheTemperatureAndItsName()
-        Using p As New Panel()
+        Using p As New ControlPanel()
             p.Readings(1350, 2000, "27.4")
             p.Start()
             p.Tick()
@@ -29,18 +29,18 @@ Public Class TrayTests
 
     <Fact>
     Public Sub DoubleClickRestoresTheWindow()
-        Using p As New Panel()
+        Using p As New ControlPanel()
             p.Start()
-            Panel.Click(p.Form.minimizeButton)
+            ControlPanel.Click(p.Form.minimizeButton)
             Assert.False(p.Form.Visible)
-            Panel.Raise(Icon(p), "OnDoubleClick", EventArgs.Empty)
+            ControlPanel.Raise(Icon(p), "OnDoubleClick", EventArgs.Empty)
             Assert.True(p.Form.Visible)
         End Using
     End Sub
 
     <Fact>
     Public Sub MenuOpensAboutAndTheUpdatesPanel()
-        Using p As New Panel()
+        Using p As New ControlPanel()
             p.Start()
             Dim menu = Icon(p).ContextMenu
             Assert.Equal({"Mode selection...", "Skin selection...", "-", "About...", "Help...", "-", "Open Control Panel", "Restore factory default", "Updates SW/FW...", "-", "Exit"},

@@ -3,19 +3,19 @@ Public Class WindowTests
     ''' <summary>Presses at (10, 10) on the form, moves the cursor to (300, 200) and lets go.</summary>
     Friend Shared Sub Drag(ByVal form As Form)
         Dim e As New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0)
-        Panel.Raise(form, "OnMouseDown", e)
+        ControlPanel.Raise(form, "OnMouseDown", e)
         Cursor.Position = New Point(300, 200)
-        Panel.Raise(form, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 0, 10, 10, 0))
-        Panel.Raise(form, "OnMouseUp", e)
+        ControlPanel.Raise(form, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 0, 10, 10, 0))
+        ControlPanel.Raise(form, "OnMouseUp", e)
         Assert.Equal(New Point(290, 190), form.Location)
         Cursor.Position = New Point(400, 300)
-        Panel.Raise(form, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 10, 10, 0))
+        ControlPanel.Raise(form, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 10, 10, 0))
         Assert.Equal(New Point(290, 190), form.Location)
     End Sub
 
     <Fact>
     Public Sub MainWindowCanBeDragged()
-        Using p As New Panel()
+        Using p As New ControlPanel()
             p.Start()
             Drag(p.Form)
         End Using
@@ -23,12 +23,12 @@ Public Class WindowTests
 
     <Fact>
     Public Sub MinimiseHidesAndCloseEndsTheWindow()
-        Using p As New Panel()
+        Using p As New ControlPanel()
             p.Start()
-            Panel.Click(p.Form.minimizeButton)
+            ControlPanel.Click(p.Form.minimizeButton)
             Assert.False(p.Form.Visible)
             p.Form.Show()
-            Panel.Click(p.Form.closeButton)
+            ControlPanel.Click(p.Form.closeButton)
             Assert.True(p.Form.IsDisposed)
             Assert.True(File.Exists(Path.Combine(p.Folder, "settings.rensazo")))
         End Using
@@ -36,23 +36,23 @@ Public Class WindowTests
 
     <Fact>
     Public Sub NotificationFadesInAndOutAndCloses()
-        Using p As New Panel()
+        Using p As New ControlPanel()
             p.Start()
             Dim note = Global.GalnoRo.My.MyProject.Forms.frmNotification
             p.Form.NotifyMsg("Test message", Global.GalnoRo.My.Resources.Resources.iconInfo)
             Assert.Equal("Test message", note.lblNotifyMessage.Text)
             Dim timer = note.myTimer
             Dim opacity = note.Opacity
-            Panel.Raise(timer, "OnTick", EventArgs.Empty)
+            ControlPanel.Raise(timer, "OnTick", EventArgs.Empty)
             Assert.True(note.Opacity > opacity)
             For i = 1 To 100
                 If note.IsDisposed Then Exit For
-                Panel.Raise(timer, "OnTick", EventArgs.Empty)
+                ControlPanel.Raise(timer, "OnTick", EventArgs.Empty)
             Next
             Assert.True(note.IsDisposed)
             p.Form.NotifyMsg("Second", Global.GalnoRo.My.Resources.Resources.iconInfo)
             note = Global.GalnoRo.My.MyProject.Forms.frmNotification
-            Panel.Click(note.closeNotifyButton)
+            ControlPanel.Click(note.closeNotifyButton)
             Assert.True(note.IsDisposed)
         End Using
     End Sub

@@ -8,7 +8,7 @@ Imports GalnoRo
 ''' CCIVSettings.ini, settings.rensazo and the logs go in Folder, the device reads Folder/readings.txt
 ''' and logs to Folder/device.log.
 ''' </summary>
-Friend Class Panel
+Friend Class ControlPanel
     Implements IDisposable
 
     Public ReadOnly Folder As String
