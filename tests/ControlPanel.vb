@@ -34,6 +34,17 @@ Friend Class ControlPanel
         Field("objIniFile") = New IniFile(Path.Combine(Folder, "CCIVSettings.ini"))
     End Sub
 
+    ''' <summary>GalnoRo.exe under Mono as start.sh runs it, in folder, with the stand-in device's files there.</summary>
+    Public Shared Function Program(ByVal folder As String, ByVal device As String, ByVal args As String) As ProcessStartInfo
+        Dim start As New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "GalnoRo.exe") & """ " & args) With {
+            .UseShellExecute = False, .WorkingDirectory = folder}
+        start.EnvironmentVariables("MONO_IOMAP") = "all"
+        start.EnvironmentVariables("CCV_DEVICE") = device
+        start.EnvironmentVariables("CCV_DEVICE_READINGS") = Path.Combine(folder, "readings.txt")
+        start.EnvironmentVariables("CCV_DEVICE_LOG") = Path.Combine(folder, "device.log")
+        Return start
+    End Function
+
     Public Sub Start()
         Form.Show()
         Application.DoEvents()

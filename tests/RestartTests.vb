@@ -33,15 +33,9 @@ Public Class RestartTests
     Private Shared Function SavedOnRestart(ByVal places As Point(), ByVal keys As String) As myRENSAZOSettings
         Dim folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Directory.CreateDirectory(folder)
-        Dim start As New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "GalnoRo.exe") & """") With {
-            .UseShellExecute = False, .WorkingDirectory = folder}
-        start.EnvironmentVariables("MONO_IOMAP") = "all"
-        start.EnvironmentVariables("CCV_DEVICE") = "ccv_1.0"
-        start.EnvironmentVariables("CCV_DEVICE_READINGS") = Path.Combine(folder, "readings.txt")
-        start.EnvironmentVariables("CCV_DEVICE_LOG") = Path.Combine(folder, "device.log")
         ' Windows of this process's own that are still going.
         Dim before = Shell("xdotool", "search --name ""^ChillControl V$""").Split(CChar(vbLf))
-        Dim program = Process.Start(start)
+        Dim program = Process.Start(ControlPanel.Program(folder, "ccv_1.0", ""))
         Try
             Dim window As String = Nothing
             For i = 1 To 200

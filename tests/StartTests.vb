@@ -7,13 +7,8 @@ Public Class StartTests
     Private Shared Function RunUntil(ByVal device As String, ByVal args As String, ByVal done As Func(Of String, Boolean)) As Boolean
         Dim folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Directory.CreateDirectory(folder)
-        Dim start As New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "GalnoRo.exe") & """ " & args) With {
-            .UseShellExecute = False, .WorkingDirectory = folder}
-        start.EnvironmentVariables("MONO_IOMAP") = "all"
-        start.EnvironmentVariables("CCV_DEVICE") = device
-        start.EnvironmentVariables("CCV_DEVICE_LOG") = Path.Combine(folder, "device.log")
         Dim held = False
-        Using program = Process.Start(start)
+        Using program = Process.Start(ControlPanel.Program(folder, device, args))
             For i = 1 To 200
                 held = done(folder)
                 If held Or program.HasExited Then Exit For
