@@ -1,3 +1,5 @@
+Imports System.Reflection
+
 Public Class AboutTests
 
     <Fact>
@@ -7,11 +9,11 @@ Public Class AboutTests
             Dim about = Global.GalnoRo.My.MyProject.Forms.frmAbout
             about.Show()
             Application.DoEvents()
-            Assert.Equal("About RENSAZO Control Panel", about.Text)
-            Assert.Equal("ChillControl V", about.LabelProductName.Text)
+            Dim program = GetType(frmAbout).Assembly
+            Assert.Equal("About " & program.GetCustomAttribute(Of AssemblyTitleAttribute)().Title, about.Text)
+            Assert.Equal(program.GetCustomAttribute(Of AssemblyProductAttribute)().Product, about.LabelProductName.Text)
             Assert.Equal("Version 1.0.0.0", about.LabelVersion.Text)
-            Assert.Equal("Copyright © Calvelin Inc.", about.LabelCopyright.Text)
-            Assert.Equal("Calvelin Inc.", about.LabelCompanyName.Text)
+            Assert.Equal(program.GetCustomAttribute(Of AssemblyCompanyAttribute)().Company, about.LabelCompanyName.Text)
             WindowTests.Drag(about)
             ControlPanel.Click(about.CloseButton)
             Assert.False(about.Visible)

@@ -45,6 +45,34 @@ Friend Class ControlPanel
         Return start
     End Function
 
+    Public Shared Function Shell(ByVal command As String, ByVal args As String) As String
+        Dim start As New ProcessStartInfo(command, args) With {.UseShellExecute = False, .RedirectStandardOutput = True}
+        Using run = Process.Start(start)
+            Dim output = run.StandardOutput.ReadToEnd()
+            run.WaitForExit()
+            Return output.Trim()
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' Starts GalnoRo.exe in folder as Program does and waits for its window: the top-level window
+    ''' the new process added to the display. Returns where the window lies.
+    ''' </summary>
+    Public Shared Function Open(ByVal folder As String, ByRef started As Process) As Point
+        Dim shown = Function() Shell("xdotool", "search --onlyvisible --maxdepth 1 """"").Split(CChar(vbLf))
+        Dim before = shown()
+        started = Process.Start(Program(folder, "ccv_1.0", ""))
+        Dim window As String = Nothing
+        For i = 1 To 200
+            window = shown().FirstOrDefault(Function(w) w <> "" And Not before.Contains(w))
+            If window IsNot Nothing Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Threading.Thread.Sleep(2000)
+        Dim geometry = Shell("xdotool", "getwindowgeometry --shell " & window).Split(CChar(vbLf)).ToDictionary(Function(l) l.Split("="c)(0), Function(l) CInt(l.Split("="c)(1)))
+        Return New Point(geometry("X"), geometry("Y"))
+    End Function
+
     Public Sub Start()
         Form.Show()
         Application.DoEvents()

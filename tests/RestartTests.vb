@@ -7,15 +7,6 @@ Imports GalnoRo
 ''' </summary>
 Public Class RestartTests
 
-    Private Shared Function Shell(ByVal command As String, ByVal args As String) As String
-        Dim start As New ProcessStartInfo(command, args) With {.UseShellExecute = False, .RedirectStandardOutput = True}
-        Using run = Process.Start(start)
-            Dim output = run.StandardOutput.ReadToEnd()
-            run.WaitForExit()
-            Return output.Trim()
-        End Using
-    End Function
-
     ''' <summary>Where the middle of each control lies on the main window, once the settings panel shows.</summary>
     Private Shared Function Places(ByVal pick As Func(Of frmMain, Control())) As Point()
         Using p As New ControlPanel()
@@ -33,23 +24,14 @@ Public Class RestartTests
     Private Shared Function SavedOnRestart(ByVal places As Point(), ByVal keys As String) As myRENSAZOSettings
         Dim folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Directory.CreateDirectory(folder)
-        ' Windows of this process's own that are still going.
-        Dim before = Shell("xdotool", "search --name ""^ChillControl V$""").Split(CChar(vbLf))
-        Dim program = Process.Start(ControlPanel.Program(folder, "ccv_1.0", ""))
+        Dim program As Process = Nothing
         Try
-            Dim window As String = Nothing
-            For i = 1 To 200
-                window = Shell("xdotool", "search --onlyvisible --name ""^ChillControl V$""").Split(CChar(vbLf)).FirstOrDefault(Function(w) w <> "" And Not before.Contains(w))
-                If window IsNot Nothing Then Exit For
-                Threading.Thread.Sleep(100)
-            Next
-            Threading.Thread.Sleep(2000)
-            Dim geometry = Shell("xdotool", "getwindowgeometry --shell " & window).Split(CChar(vbLf)).ToDictionary(Function(l) l.Split("="c)(0), Function(l) CInt(l.Split("="c)(1)))
+            Dim window = ControlPanel.Open(folder, program)
             For Each place In places
-                Shell("xdotool", $"mousemove {geometry("X") + place.X} {geometry("Y") + place.Y} click 1")
+                ControlPanel.Shell("xdotool", $"mousemove {window.X + place.X} {window.Y + place.Y} click 1")
                 Threading.Thread.Sleep(1000)
             Next
-            If keys <> "" Then Shell("xdotool", "key " & keys)
+            If keys <> "" Then ControlPanel.Shell("xdotool", "key " & keys)
             Assert.True(program.WaitForExit(20000))
             Dim saved = Path.Combine(folder, "settings.rensazo")
             Using file As New FileStream(saved, FileMode.Open)
@@ -59,7 +41,7 @@ Public Class RestartTests
             ' The restarted copy works in the same folder.
             Threading.Thread.Sleep(3000)
             For Each running In Process.GetProcesses()
-                If Shell("readlink", "/proc/" & running.Id & "/cwd") = folder Then running.Kill()
+                If ControlPanel.Shell("readlink", "/proc/" & running.Id & "/cwd") = folder Then running.Kill()
             Next
             Directory.Delete(folder, True)
         End Try

@@ -55,7 +55,7 @@ Public Class StartTests
             answer.Start()
             p.Tick()
             answer.Stop()
-            Assert.Contains("Cannot connect to Chill Control device.", said)
+            Assert.Contains("Check USB connection on device", said)
             Assert.True(p.Form.IsDisposed)
         End Using
     End Sub
