@@ -106,6 +106,11 @@ Partial Public Class frmMain
     End Sub
 
     Private Shared Sub OpenHelp()
+        ' Mono on Linux never hands a web address on to xdg-open itself, so it is named here.
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            Process.Start("xdg-open", "http://www.help.example/ccvhelp")
+            Return
+        End If
         Process.Start("http://www.help.example/ccvhelp")
     End Sub
 #Region "SysTrayIcon"
