@@ -84,6 +84,9 @@ Partial Public Class frmMain
     ' The close button, Exit and a restart all close this form, so every setting outlives the run.
     Private Sub frmMain_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
         SaveMySettings()
+        ' A tray icon still shown when the program ends hangs Mono's shutdown where a system tray
+        ' is present, so it goes with the form.
+        If SystrayIcons(1) IsNot Nothing Then SystrayIcons(1).Dispose()
     End Sub
 
     <DebuggerNonUserCode()>

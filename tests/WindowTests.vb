@@ -35,6 +35,32 @@ Public Class WindowTests
     End Sub
 
     <Fact>
+    Public Sub CloseEndsTheProgramWhileATrayShowsItsIcon()
+        Dim close As Point
+        Using p As New ControlPanel()
+            p.Start()
+            close = p.Form.PointToClient(p.Form.closeButton.PointToScreen(New Point(10, 8)))
+        End Using
+        Dim folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Directory.CreateDirectory(folder)
+        Dim program As Process = Nothing
+        ' A system tray on the display, as a desktop has one; the program's icon docks in it.
+        Using tray = Process.Start(New ProcessStartInfo("trayer") With {.UseShellExecute = False})
+            Try
+                Threading.Thread.Sleep(1000)
+                Dim window = ControlPanel.Open(folder, program)
+                ControlPanel.Shell("xdotool", $"mousemove {window.X + close.X} {window.Y + close.Y} click 1")
+                Assert.True(program.WaitForExit(5000))
+                Assert.Equal(0, program.ExitCode)
+            Finally
+                tray.Kill()
+                If Not program.HasExited Then program.Kill()
+                Directory.Delete(folder, True)
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub NotificationFadesInAndOutAndCloses()
         Using p As New ControlPanel()
             p.Start()
