@@ -303,6 +303,9 @@ Partial Class frmMain
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        ' Mono measures this font larger than 6 x 13 and would scale every control placed here, but
+        ' not those InitializeButtons places at run time; taking its own measure as the base keeps both at 1:1.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then Me.AutoScaleDimensions = Me.CurrentAutoScaleDimensions
         Me.BackgroundImage = CType(resources.GetObject("$this.BackgroundImage"), System.Drawing.Image)
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
         Me.ClientSize = New System.Drawing.Size(480, 380)

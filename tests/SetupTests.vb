@@ -57,7 +57,10 @@ Public Class SetupTests
             p.Form.myNumericUpDownTextBox_FanAlarmThreshold.Text = "900"
             p.Form.myNumericUpDownTextBox_TempAlarmThreshold.Text = "35"
             p.Form.myNumericUpDownTextBox_Setpoint.Text = "30"
-            ControlPanel.Click(p.Form.subMenuButton_Reset)
+            ' Nothing on the page covers the button.
+            Dim reset = p.Form.subMenuButton_Reset
+            Assert.Same(reset, p.Form.PanelFanSettings.GetChildAtPoint(New Point(reset.Left + reset.Width \ 2, reset.Top + reset.Height \ 2)))
+            ControlPanel.Click(reset)
             Assert.Equal(200, p.Settings.Fan(1).Alarm.Threshold)
             Assert.Equal(60, p.Settings.Temperature(1).Alarm.Threshold)
             Assert.Equal(40.0F, p.Settings.Fan(1).Regulation.Setpoint)
