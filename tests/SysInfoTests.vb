@@ -15,15 +15,19 @@ Public Class SysInfoTests
     End Sub
 
     <Fact>
-    Public Sub EachButtonFillsTheBoxWithoutAnError()
+    Public Sub EachButtonFillsTheBoxWithItsBlock()
         Using p As New ControlPanel()
             p.Start()
-            For Each button In {p.Form.SysInfoButton_OS, p.Form.SysInfoButton_MB, p.Form.SysInfoButton_BIOS, p.Form.SysInfoButton_VGA, p.Form.SysInfoButton_SC}
-                ControlPanel.Click(button)
-                Assert.DoesNotContain("Please wait...", p.Form.InfoBoxmain.Items.Cast(Of String)())
+            ' A machine without DMI tables or a DRM card still has a board, a BIOS and the screen's adapter.
+            For Each block In {Tuple.Create(p.Form.SysInfoButton_OS, "Operating System", "BootDevice: "), Tuple.Create(p.Form.SysInfoButton_MB, "Motherboard", "Caption: Base Board"),
+                               Tuple.Create(p.Form.SysInfoButton_BIOS, "BIOS", "BIOSVersion: "), Tuple.Create(p.Form.SysInfoButton_VGA, "Video Controller", "AcceleratorCapabilities: ")}
+                ControlPanel.Click(block.Item1)
+                Dim lines = p.Form.InfoBoxmain.Items.Cast(Of String)().ToList()
+                Assert.Equal(" Win32 " & block.Item2 & " Information... ", lines(1))
+                Assert.StartsWith(block.Item3, lines(4))
             Next
-            ControlPanel.Click(p.Form.SysInfoButton_OS)
-            Assert.Contains(" Win32 Operating System Information... ", p.Form.InfoBoxmain.Items.Cast(Of String)())
+            ControlPanel.Click(p.Form.SysInfoButton_SC)
+            Assert.DoesNotContain("Please wait...", p.Form.InfoBoxmain.Items.Cast(Of String)())
             Assert.Equal("", p.ErrorLog())
         End Using
     End Sub

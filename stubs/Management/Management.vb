@@ -181,7 +181,7 @@ Namespace Global.System.Management
                     {"SMBIOSBIOSVersion", Function(r) Dmi("bios_version")},
                     {"SMBIOSMajorVersion", Function(r) SmbiosVersion(0)},
                     {"SMBIOSMinorVersion", Function(r) SmbiosVersion(1)},
-                    {"SMBIOSPresent", Function(r) True},
+                    {"SMBIOSPresent", Function(r) Directory.Exists("/sys/firmware/dmi/tables")},
                     {"SoftwareElementID", Function(r) Dmi("bios_version")},
                     {"SoftwareElementState", Function(r) 3US}}}}, ' running
             {"Win32_VideoController", New WmiClass With {
@@ -261,15 +261,17 @@ Namespace Global.System.Management
             Return {r}
         End Function
 
-        ' The board and its BIOS, when the firmware gave Linux DMI tables.
+        ' The board and its BIOS: WMI always answers one of each, filled from DMI tables where the
+        ' firmware gave Linux any.
         Private Function Firmware() As IEnumerable(Of Src)
-            Return Enumerable.Repeat(New Src, If(Directory.Exists("/sys/class/dmi/id"), 1, 0))
+            Return {New Src}
         End Function
 
         ' One per DRM card (card0, card1..., not its connectors such as card0-HDMI-A-1); the
-        ' current mode comes from the card's framebuffer, when it has one.
+        ' current mode comes from the card's framebuffer, when it has one. With no DRM card, WMI
+        ' still answers the adapter the desktop is drawn on: the screen, with its mode.
         Private Function VideoControllers() As IEnumerable(Of Src)
-            Return Dirs("/sys/class/drm", "card*").Where(Function(d) Regex.IsMatch(Path.GetFileName(d), "^card\d+$")).Select(
+            Dim cards = Dirs("/sys/class/drm", "card*").Where(Function(d) Regex.IsMatch(Path.GetFileName(d), "^card\d+$")).Select(
                 Function(d)
                     Dim r = Device(d & "/device", Path.GetFileName(d))
                     Dim fb = Dirs(d & "/device/graphics", "fb*").FirstOrDefault()
@@ -281,6 +283,10 @@ Namespace Global.System.Management
                     r("colors") = If(r("bpp") Is Nothing, Nothing, CStr(1UL << CInt(r("bpp"))))
                     Return r
                 End Function).ToList()
+            If cards.Count > 0 Then Return cards
+            Dim screen = Windows.Forms.Screen.PrimaryScreen
+            Return {New Src From {{"DeviceID", "VideoController1"}, {"width", CStr(screen.Bounds.Width)}, {"height", CStr(screen.Bounds.Height)},
+                                  {"bpp", CStr(screen.BitsPerPixel)}, {"colors", CStr(1UL << screen.BitsPerPixel)}}}
         End Function
 
         ' One per ALSA card in /proc/asound/cards, whose entries read
