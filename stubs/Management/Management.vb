@@ -329,6 +329,7 @@ Namespace Global.System.Management
         End Function
 
         Private Function ConfigManagerErrorCode(r As Src) As Object
+            If r("MODALIAS") Is Nothing Then Return Nothing ' not a device Linux lists: the screen
             Return If(r("DRIVER") Is Nothing, 28UI, 0UI) ' no driver installed, or working
         End Function
 
