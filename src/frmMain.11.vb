@@ -125,6 +125,11 @@ Partial Public Class frmMain
             Else
                 myGraph.FillRegion(brush2, reg)
             End If
+            myGraph.Dispose()
+            reg.Dispose()
+            brush.Dispose()
+            brush2.Dispose()
+            If PictureBox_LEDColor.BackgroundImage IsNot Nothing Then PictureBox_LEDColor.BackgroundImage.Dispose()
             PictureBox_LEDColor.BackgroundImage = canvas
             PictureBox_LEDColor.Refresh()
 

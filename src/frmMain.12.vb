@@ -61,10 +61,10 @@ Partial Public Class frmMain
 
     Private Sub SaveMySettings()
         Try
-            Dim myFileStream As New FileStream("settings.rensazo", FileMode.Create)
-            Dim myBinaryFormatter As New BinaryFormatter()
-            myBinaryFormatter.Serialize(myFileStream, myRENSAZO)
-            myFileStream.Close()
+            Using myFileStream As New FileStream("settings.rensazo", FileMode.Create)
+                Dim myBinaryFormatter As New BinaryFormatter()
+                myBinaryFormatter.Serialize(myFileStream, myRENSAZO)
+            End Using
         Catch ex As Exception
             NotifyMsg("Error in " & System.Reflection.MethodBase.GetCurrentMethod().Name & ", " & ex.Message, My.Resources.iconError)
         End Try
@@ -72,10 +72,10 @@ Partial Public Class frmMain
 
     Private Sub LoadMySettings()
         Try
-            Dim myFileStream As New FileStream("settings.rensazo", FileMode.Open)
-            Dim myBinaryFormatter As New BinaryFormatter()
-            myRENSAZO = myBinaryFormatter.Deserialize(myFileStream)
-            myFileStream.Close()
+            Using myFileStream As New FileStream("settings.rensazo", FileMode.Open)
+                Dim myBinaryFormatter As New BinaryFormatter()
+                myRENSAZO = myBinaryFormatter.Deserialize(myFileStream)
+            End Using
         Catch ex As Exception
             LoadFactoryDefaults()
 
@@ -285,7 +285,9 @@ Partial Public Class frmMain
             End Select
 
         Catch ex As Exception
-            NotifyMsg("Error in " & System.Reflection.MethodBase.GetCurrentMethod().Name & ", " & ex.Message, My.Resources.iconError)
+            ' NotifyMsg writes to this log first, so a log that cannot be written is not reported
+            ' through it.
+            Debug.Print("Error in " & System.Reflection.MethodBase.GetCurrentMethod().Name & ", " & ex.Message)
         End Try
     End Sub
 
@@ -370,20 +372,20 @@ Partial Public Class frmMain
                 myRENSAZO.Temperature(i).Alarm.Delay = myRENSAZO.Temperature(i).Alarm.Delay / 1.8
                 myRENSAZO.Fan(i).Regulation.SensorInput = (myRENSAZO.Fan(i).Regulation.SensorInput - 32) / 1.8
 
-                TEMP_ALARM_ON_HIGH = TEMP_ALARM_ON_HIGH
-                TEMP_ALARM_ON_LOW = TEMP_ALARM_ON_LOW
-                TEMP_ALARM_OFF_HIGH = TEMP_ALARM_OFF_HIGH
-                TEMP_ALARM_OFF_LOW = TEMP_ALARM_OFF_LOW
-                TEMP_SETPOINT_HIGH = TEMP_SETPOINT_HIGH
-                TEMP_SETPOINT_LOW = TEMP_SETPOINT_LOW
+                TEMP_ALARM_ON_HIGH = (TEMP_ALARM_ON_HIGH - 32) / 1.8
+                TEMP_ALARM_ON_LOW = (TEMP_ALARM_ON_LOW - 32) / 1.8
+                TEMP_ALARM_OFF_HIGH = (TEMP_ALARM_OFF_HIGH - 32) / 1.8
+                TEMP_ALARM_OFF_LOW = (TEMP_ALARM_OFF_LOW - 32) / 1.8
+                TEMP_SETPOINT_HIGH = (TEMP_SETPOINT_HIGH - 32) / 1.8
+                TEMP_SETPOINT_LOW = (TEMP_SETPOINT_LOW - 32) / 1.8
 
-                TEMP_SENSORINPUT_HIGH = TEMP_SENSORINPUT_HIGH
-                TEMP_SENSORINPUT_LOW = TEMP_SENSORINPUT_LOW
+                TEMP_SENSORINPUT_HIGH = TEMP_SENSORINPUT_HIGH / 1.8
+                TEMP_SENSORINPUT_LOW = TEMP_SENSORINPUT_LOW / 1.8
 
-                TEMP_HUD_LOW = TEMP_HUD_LOW
-                TEMP_HUD_CAUTION = TEMP_HUD_CAUTION
-                TEMP_HUD_WARNING = TEMP_HUD_WARNING
-                TEMP_HUD_HIGH = TEMP_HUD_HIGH
+                TEMP_HUD_LOW = (TEMP_HUD_LOW - 32) / 1.8
+                TEMP_HUD_CAUTION = (TEMP_HUD_CAUTION - 32) / 1.8
+                TEMP_HUD_WARNING = (TEMP_HUD_WARNING - 32) / 1.8
+                TEMP_HUD_HIGH = (TEMP_HUD_HIGH - 32) / 1.8
 
             Next
 
@@ -411,6 +413,7 @@ Partial Public Class frmMain
                     While MsgBox("Cannot connect to Chill Control device." & vbCr & "Check USB connection on device and" & vbCr & "restart the Chill Control Application", MsgBoxStyle.Exclamation, Me.Text) <> MsgBoxResult.Ok
                     End While
                     Me.Close()
+                    Exit Sub
 
                 Else
                     ReadRandomData()

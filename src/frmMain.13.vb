@@ -89,7 +89,7 @@ Partial Public Class frmMain
             frmNotification.myNOTIFYSHOW = 1000
             frmNotification.Show()
         Catch ex As Exception
-            NotifyMsg("Error in " & System.Reflection.MethodBase.GetCurrentMethod().Name & ", " & ex.Message, My.Resources.iconError)
+            WriteToErrorLog(1, "Error in " & System.Reflection.MethodBase.GetCurrentMethod().Name & ", " & ex.Message)
         End Try
     End Sub
 
@@ -328,7 +328,10 @@ Partial Public Class frmMain
                 bmp.Dispose()
                 g.Dispose()
                 ico.Dispose()
+                drawFont.Dispose()
             End If
+            drawBrush.Dispose()
+            myPen.Dispose()
         Catch ex As Exception
             NotifyMsg("Error in " & System.Reflection.MethodBase.GetCurrentMethod().Name & ", " & ex.Message, My.Resources.iconError)
             WriteToErrorLog(1, ex.Message)

@@ -286,8 +286,8 @@ Partial Public Class frmMain
                 USB.Status = USB.SI_Write(USB.hUSBDevice, bData(0), BytesWriteRequest, BytesSucceed, 0)
 
                 System.Diagnostics.Process.Start("USBBootloader.exe")
-                ' Close does not end this method; the code below still runs in this call.
                 Me.Close()
+                Exit Sub
 
             End If
 
@@ -299,6 +299,7 @@ Partial Public Class frmMain
 
                 Timer1.Stop()
                 Me.Close()
+                Exit Sub
 
 
             End If
@@ -615,7 +616,7 @@ Partial Public Class frmMain
 
                 WriteToErrorLog(1, "BytesSucceed" & Str(BytesSucceed))
                 WriteToErrorLog(1, "BytesWriteRequest" & Str(BytesWriteRequest))
-                WriteToErrorLog(1, "Status" & Str(USB.Status))
+                WriteToErrorLog(1, "Status" & Str(myStatus))
                 WriteToErrorLog(1, "SI_SUCCESS" & Str(USB.SI_SUCCESS))
 
                 NotifyMsg("Error writing runtime settings to device. Wrote " & Str(BytesSucceed) & " of " & Str(BytesWriteRequest) & " bytes. Application is aborting. Reset hardware and try again.", My.Resources.iconError)

@@ -233,14 +233,14 @@ Partial Public Class frmMain
                     Change_NumericUpDown(myRENSAZO.Fan(myRENSAZO.Software.FanIndex).Alarm.Delay, (myRENSAZO.Fan(myRENSAZO.Software.FanIndex).Alarm.Threshold), 0, 5 * value)
                 Case myNumericUpDown_Setpoint.Name
                     Change_NumericUpDown(myRENSAZO.Fan(myRENSAZO.Software.FanIndex).Regulation.Setpoint, define.TEMP_SETPOINT_HIGH, define.TEMP_SETPOINT_LOW, value)
-                    ' The SensorInput limits are TEMP_SENSORINPUT_LOW/HIGH offset by Fan(1)'s
+                    ' The SensorInput limits are TEMP_SENSORINPUT_LOW/HIGH offset by the same fan's
                     ' setpoint. They shift with the setpoint, so SensorInput is checked again with
                     ' a step of 0 after the setpoint changes.
-                    Change_NumericUpDown(myRENSAZO.Fan(myRENSAZO.Software.FanIndex).Regulation.SensorInput, (define.TEMP_SENSORINPUT_HIGH + myRENSAZO.Fan(1).Regulation.Setpoint), (define.TEMP_SENSORINPUT_LOW + myRENSAZO.Fan(1).Regulation.Setpoint), 0)
+                    Change_NumericUpDown(myRENSAZO.Fan(myRENSAZO.Software.FanIndex).Regulation.SensorInput, (define.TEMP_SENSORINPUT_HIGH + myRENSAZO.Fan(myRENSAZO.Software.FanIndex).Regulation.Setpoint), (define.TEMP_SENSORINPUT_LOW + myRENSAZO.Fan(myRENSAZO.Software.FanIndex).Regulation.Setpoint), 0)
                 Case myNumericUpDown_SensorInput.Name
                     ' These are the same setpoint-relative limits used when the setpoint changes,
                     ' so both paths keep SensorInput within one range.
-                    Change_NumericUpDown(myRENSAZO.Fan(myRENSAZO.Software.FanIndex).Regulation.SensorInput, (define.TEMP_SENSORINPUT_HIGH + myRENSAZO.Fan(1).Regulation.Setpoint), (define.TEMP_SENSORINPUT_LOW + myRENSAZO.Fan(1).Regulation.Setpoint), value)
+                    Change_NumericUpDown(myRENSAZO.Fan(myRENSAZO.Software.FanIndex).Regulation.SensorInput, (define.TEMP_SENSORINPUT_HIGH + myRENSAZO.Fan(myRENSAZO.Software.FanIndex).Regulation.Setpoint), (define.TEMP_SENSORINPUT_LOW + myRENSAZO.Fan(myRENSAZO.Software.FanIndex).Regulation.Setpoint), value)
             End Select
             ' All three views are refreshed whichever value changed, so dependent limits like
             ' Delay and SensorInput show their checked values.

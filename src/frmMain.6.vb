@@ -193,8 +193,9 @@ Partial Public Class frmMain
                     Dim AppName As String = "RENSAZO Control Panel"
                     If myRENSAZO.Software.RunOnStartup = True Then
                         myKey.SetValue(AppName, Application.ExecutablePath)
-                    Else : myKey.DeleteValue(AppName)
+                    Else : myKey.DeleteValue(AppName, False)
                     End If
+                    myKey.Close()
                 Case myCheckBox_EnableLog.Name
 
                     myRENSAZO.Software.EnableLog = state

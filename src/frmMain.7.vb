@@ -281,7 +281,7 @@ Partial Public Class frmMain
                     position.X += 33
                 End If
 
-                If 1 = ObjIniFile.GetInteger("MainButtons", "FanRPMButton", 0) Then
+                If 1 = ObjIniFile.GetInteger("MainButtons", "FanRPMButton", 1) Then
                 Else
                     position.X += 32
                 End If
@@ -301,7 +301,7 @@ Partial Public Class frmMain
                     position.X += 33
                 End If
 
-                If 1 = ObjIniFile.GetInteger("MainButtons", "SystemInfoButton", 0) Then
+                If 1 = ObjIniFile.GetInteger("MainButtons", "SystemInfoButton", 1) Then
                 Else
                     position.X += 32
                 End If

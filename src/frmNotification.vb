@@ -14,8 +14,8 @@ Public Class frmNotification
     Private Sub frmNotification_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Bottom-right corner of the primary screen's working area, clear of the taskbar.
-        Me.Left = SystemInformation.WorkingArea.Size.Width - Me.Size.Width
-        Me.Top = SystemInformation.WorkingArea.Size.Height - Me.Size.Height
+        Me.Left = SystemInformation.WorkingArea.Right - Me.Size.Width
+        Me.Top = SystemInformation.WorkingArea.Bottom - Me.Size.Height
 
         Me.closeNotifyButton.BackgroundImage = frmMain.myGraphics.Buttons.Notify
         Me.lblNotifyMessage.ForeColor = Color.White

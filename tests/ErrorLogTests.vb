@@ -20,4 +20,16 @@ Public Class ErrorLogTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AnErrorLogThatCannotBeWrittenStillLetsTheNotificationShow()
+        Using p As New ControlPanel()
+            Directory.CreateDirectory(Path.Combine(p.Folder, "ErrorLog.log"))
+            p.Readings(1350, 2000, "70.0")
+            p.Start()
+            ControlPanel.Click(p.Form.myCheckBox_TempAlarmEnabled)
+            p.Tick()
+            Assert.Equal("Liquid Temperature has registered upper alarm limit.", Global.GalnoRo.My.MyProject.Forms.frmNotification.lblNotifyMessage.Text)
+        End Using
+    End Sub
+
 End Class

@@ -18,6 +18,8 @@ Public Class FirmwareTests
             ControlPanel.Click(p.Form.Button_FW_SetMode)
             Assert.StartsWith("runtime red=0 green=255 blue=0 b4=100 b5=100 b6=2 bootloader=yes", p.DeviceLog().First())
             Assert.True(BootloaderLine(p))
+            ' Nothing more goes to a device that is now in its bootloader.
+            Assert.Equal(2, p.DeviceLog().Length)
             Assert.True(p.Form.IsDisposed)
         End Using
     End Sub

@@ -40,6 +40,13 @@ Public Class SetupTests
             ControlPanel.Click(p.Form.myNumericUpDown_Setpoint, 15)
             Assert.Equal(59.0F, p.Settings.Fan(1).Regulation.Setpoint)
             Assert.Equal(84, p.Settings.Fan(1).Regulation.SensorInput)
+            ' The second fan's sensor input follows its own setpoint.
+            ControlPanel.Click(p.Form.subMenuButton_F2)
+            p.Form.myNumericUpDownTextBox_Setpoint.Text = "30"
+            p.Form.myNumericUpDownTextBox_SensorInput.Text = "40"
+            ControlPanel.Click(p.Form.myNumericUpDown_SensorInput)
+            Assert.Equal(41, p.Settings.Fan(2).Regulation.SensorInput)
+            ControlPanel.Click(p.Form.subMenuButton_F1)
             ControlPanel.Click(p.Form.myNumericUpDown_SensorInput)
             Assert.Equal(84, p.Settings.Fan(1).Regulation.SensorInput)
             ' The alarm delay may not exceed the threshold less 20.
