@@ -958,10 +958,10 @@ Partial Class frmMain
         Me.TempGauge2.LinearGauges.Add(LinearGauge1)
         Me.TempGauge2.Location = New System.Drawing.Point(235, 3)
         Me.TempGauge2.Name = "TempGauge2"
-        InitializeComponentPart2()
-        InitializeComponentPart3()
-        InitializeComponentPart4()
-        InitializeComponentPart5()
+        InitializeGraphsAndSettings()
+        InitializeMenuAndSystemInfo()
+        InitializeFanSetup()
+        InitializeLayout()
     End Sub
 
 End Class

@@ -5,7 +5,7 @@ Partial Class frmMain
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart2()
+    Private Sub InitializeGraphsAndSettings()
         Dim val1 As New Dundas.Gauges.WinControl.NumericIndicator
         Dim val2 As New Dundas.Gauges.WinControl.NumericIndicator
         Dim val3 As New Dundas.Gauges.WinControl.NumericIndicator
