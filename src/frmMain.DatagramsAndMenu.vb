@@ -379,18 +379,18 @@ Partial Public Class frmMain
                 Case LabelExtreme.Name
                     ' Changing RunningMode alters byte 5 of the next user profile datagram.
                     myRENSAZO.Software.RunningMode = MODE_PERFORMANCE
-                    ClearMenuSelection(0)
-                    UpdateSysTrayMenu(0)
+                    ClearMenuSelection(SUBMENU_MODE)
+                    UpdateSysTrayMenu(SUBMENU_MODE)
 
                 Case LabelSilent.Name
                     myRENSAZO.Software.RunningMode = MODE_SILENT
-                    ClearMenuSelection(0)
-                    UpdateSysTrayMenu(0)
+                    ClearMenuSelection(SUBMENU_MODE)
+                    UpdateSysTrayMenu(SUBMENU_MODE)
 
                 Case LabelUser.Name
                     myRENSAZO.Software.RunningMode = MODE_USER
-                    ClearMenuSelection(0)
-                    UpdateSysTrayMenu(0)
+                    ClearMenuSelection(SUBMENU_MODE)
+                    UpdateSysTrayMenu(SUBMENU_MODE)
 
             End Select
 

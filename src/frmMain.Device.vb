@@ -58,7 +58,7 @@ Partial Public Class frmMain
             myStopWatch = Stopwatch.StartNew
 
             'Delete any old data from ErrorLog
-            WriteToErrorLog(0, "")
+            WriteToErrorLog(LOG_HEADER, "")
 
             'Instantiate arrays (to avoid Nullreference errors)
             ReDim myRENSAZO.Temperature(2)
@@ -112,7 +112,7 @@ Partial Public Class frmMain
                 Timer_LogEntry.Interval = myRENSAZO.Software.LogInterval * 1000
 
                 ' Log the FirstEntry
-                WriteToLog(0)
+                WriteToLog(LOG_HEADER)
 
             End If
 
@@ -260,14 +260,14 @@ Partial Public Class frmMain
                 bData(2) = 255
                 bData(3) = 0
 
-                ' Any RunningMode other than 0, 1 or 2 leaves bytes 4 to 6 at zero.
+                ' Any other RunningMode leaves bytes 4 to 6 at zero.
                 Select Case myRENSAZO.Software.RunningMode
 
-                    Case 2 ' Custom settings, oem-style
+                    Case MODE_PERFORMANCE
                         bData(6) = 0
-                    Case 1
+                    Case MODE_SILENT
                         bData(6) = 1
-                    Case 0
+                    Case MODE_USER
 
                         If objIniFile.GetInteger("OEM", "OEM", 0) = 0 Then
                             bData(6) = 2
@@ -385,11 +385,11 @@ Partial Public Class frmMain
             ' One retry after a failed read. A second failure stops polling and closes the form.
             If BytesSucceed <> BytesReadRequest Or USB.Status <> USB.SI_SUCCESS Then
 
-                WriteToErrorLog(1, "Try again")
-                WriteToErrorLog(1, "BytesSucceed" & Str(BytesSucceed))
-                WriteToErrorLog(1, "BytesReadRequest" & Str(BytesReadRequest))
-                WriteToErrorLog(1, "Status" & Str(USB.Status))
-                WriteToErrorLog(1, "SI_SUCCESS" & Str(USB.SI_SUCCESS))
+                WriteToErrorLog(LOG_ENTRY, "Try again")
+                WriteToErrorLog(LOG_ENTRY, "BytesSucceed" & Str(BytesSucceed))
+                WriteToErrorLog(LOG_ENTRY, "BytesReadRequest" & Str(BytesReadRequest))
+                WriteToErrorLog(LOG_ENTRY, "Status" & Str(USB.Status))
+                WriteToErrorLog(LOG_ENTRY, "SI_SUCCESS" & Str(USB.SI_SUCCESS))
 
                 BytesSucceed = 0
                 MemSet(bData, 0, maxBufferSize)
@@ -400,10 +400,10 @@ Partial Public Class frmMain
                 Debug.Print(BytesReadRequest)
                 Debug.Print(USB.Status)
                 Debug.Print(USB.SI_SUCCESS)
-                WriteToErrorLog(1, "BytesSucceed" & Str(BytesSucceed))
-                WriteToErrorLog(1, "BytesReadRequest" & Str(BytesReadRequest))
-                WriteToErrorLog(1, "Status" & Str(USB.Status))
-                WriteToErrorLog(1, "SI_SUCCESS" & Str(USB.SI_SUCCESS))
+                WriteToErrorLog(LOG_ENTRY, "BytesSucceed" & Str(BytesSucceed))
+                WriteToErrorLog(LOG_ENTRY, "BytesReadRequest" & Str(BytesReadRequest))
+                WriteToErrorLog(LOG_ENTRY, "Status" & Str(USB.Status))
+                WriteToErrorLog(LOG_ENTRY, "SI_SUCCESS" & Str(USB.SI_SUCCESS))
                 If BytesSucceed <> BytesReadRequest Or USB.Status <> USB.SI_SUCCESS Then
 
                     Timer1.Stop()
@@ -413,10 +413,10 @@ Partial Public Class frmMain
                     Debug.Print(BytesReadRequest)
                     Debug.Print(USB.Status)
                     Debug.Print(USB.SI_SUCCESS)
-                    WriteToErrorLog(1, "BytesSucceed" & Str(BytesSucceed))
-                    WriteToErrorLog(1, "BytesReadRequest" & Str(BytesReadRequest))
-                    WriteToErrorLog(1, "Status" & Str(USB.Status))
-                    WriteToErrorLog(1, "SI_SUCCESS" & Str(USB.SI_SUCCESS))
+                    WriteToErrorLog(LOG_ENTRY, "BytesSucceed" & Str(BytesSucceed))
+                    WriteToErrorLog(LOG_ENTRY, "BytesReadRequest" & Str(BytesReadRequest))
+                    WriteToErrorLog(LOG_ENTRY, "Status" & Str(USB.Status))
+                    WriteToErrorLog(LOG_ENTRY, "SI_SUCCESS" & Str(USB.SI_SUCCESS))
 
                     NotifyMsg("Error reading USB. Read " & Str(BytesSucceed) & " of " & Str(BytesReadRequest) & " bytes. Application is aborting. Reset hardware and try again.", My.Resources.iconError)
                     Me.Close()
@@ -576,11 +576,11 @@ Partial Public Class frmMain
 
             Select Case myRENSAZO.Software.RunningMode
 
-                Case 2 ' Custom settings, oem-style
+                Case MODE_PERFORMANCE
                     data(6) = 0
-                Case 1
+                Case MODE_SILENT
                     data(6) = 1
-                Case 0
+                Case MODE_USER
 
                     If objIniFile.GetInteger("OEM", "OEM", 0) = 0 Then
                         data(6) = 2
@@ -614,10 +614,10 @@ Partial Public Class frmMain
             If BytesSucceed <> BytesWriteRequest Or myStatus <> USB.SI_SUCCESS Then
                 Timer1.Stop()
 
-                WriteToErrorLog(1, "BytesSucceed" & Str(BytesSucceed))
-                WriteToErrorLog(1, "BytesWriteRequest" & Str(BytesWriteRequest))
-                WriteToErrorLog(1, "Status" & Str(myStatus))
-                WriteToErrorLog(1, "SI_SUCCESS" & Str(USB.SI_SUCCESS))
+                WriteToErrorLog(LOG_ENTRY, "BytesSucceed" & Str(BytesSucceed))
+                WriteToErrorLog(LOG_ENTRY, "BytesWriteRequest" & Str(BytesWriteRequest))
+                WriteToErrorLog(LOG_ENTRY, "Status" & Str(myStatus))
+                WriteToErrorLog(LOG_ENTRY, "SI_SUCCESS" & Str(USB.SI_SUCCESS))
 
                 NotifyMsg("Error writing runtime settings to device. Wrote " & Str(BytesSucceed) & " of " & Str(BytesWriteRequest) & " bytes. Application is aborting. Reset hardware and try again.", My.Resources.iconError)
                 Me.Close()

@@ -13,12 +13,12 @@ Partial Public Class frmMain
             ' An unknown skin number only writes to the debug output, which is compiled out of
             ' release builds. The box keeps its previous colour and text.
             Select Case myRENSAZO.Software.SelectedSkin
-                Case 1
+                Case SKIN_NIGHT
                     SkinSelectBox.BackColor = myGraphics.ColorScheme.General.Background.Color
-                    SkinSelectBox.Text = "Night"
-                Case 2
+                    SkinSelectBox.Text = myNIGHT
+                Case SKIN_OCEAN
                     SkinSelectBox.BackColor = myGraphics.ColorScheme.General.Background.Color
-                    SkinSelectBox.Text = "Ocean"
+                    SkinSelectBox.Text = myOCEAN
                 Case Else
                     Debug.Print("No such skin")
             End Select
@@ -135,7 +135,7 @@ Partial Public Class frmMain
 
         Catch ex As Exception
             NotifyMsg("Error in " & System.Reflection.MethodBase.GetCurrentMethod().Name & ", " & ex.Message, My.Resources.iconError)
-            WriteToErrorLog(1, ex.Message)
+            WriteToErrorLog(LOG_ENTRY, ex.Message)
         End Try
     End Sub
 
@@ -276,13 +276,13 @@ Partial Public Class frmMain
     Private Sub UpdateLEDSettings(ByVal index As Integer)
         Try
             Select Case index
-                Case 1
+                Case LED_ERROR
 
-                Case 2
+                Case LED_WARNING
 
-                Case 3
+                Case LED_NOTIFICATION
 
-                Case 4
+                Case LED_NORMAL
 
             End Select
         Catch ex As Exception

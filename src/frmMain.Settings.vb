@@ -30,16 +30,16 @@ Partial Public Class frmMain
             'Check for current state
             Select Case myRENSAZO.Software.RunningMode
 
-                Case 0 'User
+                Case MODE_USER
                     ModeKnob.Labels("User").TextColor = myGraphics.ColorScheme.Knob.Text.Color
 
                     LabelUser.ForeColor = Color.White
 
-                Case 1 'Silent
+                Case MODE_SILENT
                     ModeKnob.Labels("Silent").TextColor = myGraphics.ColorScheme.Knob.Text.Color
                     LabelSilent.ForeColor = Color.White
 
-                Case 2 'Performance (Extreme)
+                Case MODE_PERFORMANCE
                     ModeKnob.Labels("Performance").TextColor = myGraphics.ColorScheme.Knob.Text.Color
                     LabelExtreme.ForeColor = Color.White
 
@@ -122,9 +122,9 @@ Partial Public Class frmMain
 
             Next
 
-            myRENSAZO.Software.SelectedSkin = 1
+            myRENSAZO.Software.SelectedSkin = SKIN_NIGHT
 
-            myRENSAZO.Software.RunningMode = 0
+            myRENSAZO.Software.RunningMode = MODE_USER
 
             myRENSAZO.Software.RunMinimized = False
             myRENSAZO.Software.RunOnStartup = False
@@ -160,10 +160,10 @@ Partial Public Class frmMain
             myRENSAZO.Temperature(2).Name = "SOUND LEVEL"
 
         Else 'Load default settings from preferences.ini
-            If 2 = objIniFile.GetInteger("Layout", "LayoutSkin", 1) Then
-                myRENSAZO.Software.SelectedSkin = 2
+            If SKIN_OCEAN = objIniFile.GetInteger("Layout", "LayoutSkin", SKIN_NIGHT) Then
+                myRENSAZO.Software.SelectedSkin = SKIN_OCEAN
             Else
-                myRENSAZO.Software.SelectedSkin = 1
+                myRENSAZO.Software.SelectedSkin = SKIN_NIGHT
             End If
 
             myRENSAZO.Software.RunningMode = objIniFile.GetInteger("Layout", "StartUpState", 1)
@@ -244,7 +244,7 @@ Partial Public Class frmMain
 
                 Select Case index
 
-                    Case 0
+                    Case LOG_HEADER
                         'Create LOG file
                         Dim dt As DateTime = DateTime.Now
                         myLogFile = dt.Year & IIf(dt.Month < 10, "0" & dt.Month, dt.Month) & _
@@ -259,7 +259,7 @@ Partial Public Class frmMain
                                                             "Noise" & vbTab & _
                                                             "Fan Speed" & vbTab & _
                                                             "Pump Speed" & vbCrLf, False)
-                    Case 1
+                    Case LOG_ENTRY
                         My.Computer.FileSystem.WriteAllText(myLogFile, DateTime.Now.ToLocalTime & _
                                                             vbTab & FormatNumber(TempGauge1.Values("Default").Value, 1) & _
                                                             vbTab & vbTab & vbTab & FormatNumber(TempGauge2.Values("Default").Value, 1) & _
@@ -277,10 +277,10 @@ Partial Public Class frmMain
     Private Sub WriteToErrorLog(ByVal index As Integer, text As String)
         Try
             Select Case index
-                Case 0
+                Case LOG_HEADER
                     'Start the ErrorLog afresh
                     My.Computer.FileSystem.WriteAllText(myErrorLogFile, "", False)
-                Case 1
+                Case LOG_ENTRY
                     My.Computer.FileSystem.WriteAllText(myErrorLogFile, DateTime.Now.ToLocalTime & vbTab & text & vbCrLf, True)
             End Select
 

@@ -99,8 +99,8 @@ Partial Public Class frmMain
             myRENSAZO.Software.RunningMode = CInt(ModeKnob.CircularGauges.Item("Default").Knobs.Item("Default").Value)
             Debug.Print("Mode = " & myRENSAZO.Software.RunningMode)
             'update the Contextmenu
-            ClearMenuSelection(0)
-            UpdateSysTrayMenu(0)
+            ClearMenuSelection(SUBMENU_MODE)
+            UpdateSysTrayMenu(SUBMENU_MODE)
         Catch ex As Exception
             NotifyMsg("Error in " & System.Reflection.MethodBase.GetCurrentMethod.Name & ", " & ex.Message, My.Resources.iconError)
         End Try
@@ -113,18 +113,18 @@ Partial Public Class frmMain
     Private Sub SkinSelectionChange(ByVal sender As Object, ByVal e As EventArgs) Handles SkinSelectBox.DropDownClosed
         Try
             Select Case SkinSelectBox.SelectedItem
-                Case "Night"
-                    If myRENSAZO.Software.SelectedSkin <> 1 Then
-                        ClearMenuSelection(1) 'clear out everything except the temp setpoint
-                        myRENSAZO.Software.SelectedSkin = 1
+                Case myNIGHT
+                    If myRENSAZO.Software.SelectedSkin <> SKIN_NIGHT Then
+                        ClearMenuSelection(SUBMENU_SKIN) 'clear out everything except the temp setpoint
+                        myRENSAZO.Software.SelectedSkin = SKIN_NIGHT
                         Application.Restart()
                     Else
                         If SkinSelectBox.Focused = True Then System.Windows.Forms.SendKeys.Send("{TAB}") 'this will unfocus the box and return highlighted text back to normal
                     End If
-                Case "Ocean"
-                    If myRENSAZO.Software.SelectedSkin <> 2 Then
-                        ClearMenuSelection(1) 'clear out everything except the temp setpoint
-                        myRENSAZO.Software.SelectedSkin = 2
+                Case myOCEAN
+                    If myRENSAZO.Software.SelectedSkin <> SKIN_OCEAN Then
+                        ClearMenuSelection(SUBMENU_SKIN) 'clear out everything except the temp setpoint
+                        myRENSAZO.Software.SelectedSkin = SKIN_OCEAN
                         Application.Restart()
                     Else
                         If SkinSelectBox.Focused = True Then System.Windows.Forms.SendKeys.Send("{TAB}") 'this will unfocus the box and return highlighted text back to normal
@@ -212,7 +212,7 @@ Partial Public Class frmMain
                     End If
                     'if EnableLog changes, either switch on or off logging and write log file title
                     Timer_LogEntry.Enabled = myRENSAZO.Software.EnableLog
-                    WriteToLog(0)
+                    WriteToLog(LOG_HEADER)
                 Case myCheckBox_EnableLED.Name
 
                     myRENSAZO.Software.LCDLEDDisplays.LEDActive = state
@@ -283,15 +283,15 @@ Partial Public Class frmMain
 
 
     ''' <summary>
-    ''' Only skins 1 and 2 are drawn. Any other SelectedSkin value runs no skin routine.
+    ''' Only SKIN_NIGHT and SKIN_OCEAN are drawn. Any other SelectedSkin value runs no skin routine.
     ''' </summary>
     Private Sub InitializeSkin()
         Debug.Print(myRENSAZO.Software.SelectedSkin)
         Try
             Select Case myRENSAZO.Software.SelectedSkin
-                Case 1
+                Case SKIN_NIGHT
                     InitializeSkin_NIGHT()
-                Case 2
+                Case SKIN_OCEAN
                     InitializeSkin_OCEAN()
             End Select
         Catch ex As Exception

@@ -82,14 +82,14 @@ Partial Public Class frmMain
     ''' </summary>
     Public Sub NotifyMsg(ByVal txt As String, ByVal img As Image)
         Try
-            WriteToErrorLog(1, txt)
+            WriteToErrorLog(LOG_ENTRY, txt)
             frmNotification.NotifyMsgIcon.Image = img
             frmNotification.lblNotifyMessage.Text = txt
             frmNotification.BackgroundImage = myGraphics.FrameNotify
             frmNotification.myNOTIFYSHOW = 1000
             frmNotification.Show()
         Catch ex As Exception
-            WriteToErrorLog(1, "Error in " & System.Reflection.MethodBase.GetCurrentMethod().Name & ", " & ex.Message)
+            WriteToErrorLog(LOG_ENTRY, "Error in " & System.Reflection.MethodBase.GetCurrentMethod().Name & ", " & ex.Message)
         End Try
     End Sub
 
@@ -99,7 +99,7 @@ Partial Public Class frmMain
             ' next tick. LogInterval is in seconds: 5 gives 5000 ms, and 0 or less falls back to
             ' 1000 ms.
             Timer_LogEntry.Interval = IIf(myRENSAZO.Software.LogInterval < 1, 1000, myRENSAZO.Software.LogInterval * 1000)
-            WriteToLog(1)
+            WriteToLog(LOG_ENTRY)
         Catch ex As Exception
             NotifyMsg("Error in " & System.Reflection.MethodBase.GetCurrentMethod().Name & ", " & ex.Message, My.Resources.iconError)
         End Try
@@ -115,16 +115,16 @@ Partial Public Class frmMain
     End Sub
 #Region "SysTrayIcon"
     ''' <summary>
-    ''' Index 0 clears the operating mode items and index 1 the skin items; any other index does
+    ''' SUBMENU_MODE clears the operating mode items and SUBMENU_SKIN the skin items; any other index does
     ''' nothing. Call this before UpdateSysTrayMenu so that only one item per group stays checked.
     ''' </summary>
     Private Sub ClearMenuSelection(ByVal index As Integer)
         Try
-            If index = 0 Then
+            If index = SUBMENU_MODE Then
                 itemPerformance.Checked = False
                 itemSilent.Checked = False
                 itemUser.Checked = False
-            ElseIf index = 1 Then
+            ElseIf index = SUBMENU_SKIN Then
                 itemNight.Checked = False
                 itemOcean.Checked = False
             End If
@@ -140,61 +140,61 @@ Partial Public Class frmMain
     ''' </summary>
     Private Shared Sub SysTray_MenuClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
-            If sender.ToString.Contains("Extreme") Then
-                frmMain.ClearMenuSelection(0)
+            If sender.ToString.Contains(myPERFORMANCE) Then
+                frmMain.ClearMenuSelection(SUBMENU_MODE)
                 frmMain.myRENSAZO.Software.RunningMode = MODE_PERFORMANCE
             End If
-            If sender.ToString.Contains("Silent") Then
-                frmMain.ClearMenuSelection(0)
+            If sender.ToString.Contains(mySILENT) Then
+                frmMain.ClearMenuSelection(SUBMENU_MODE)
                 frmMain.myRENSAZO.Software.RunningMode = MODE_SILENT
             End If
-            If sender.ToString.Contains("Custom") Then
-                frmMain.ClearMenuSelection(0)
+            If sender.ToString.Contains(myUSER) Then
+                frmMain.ClearMenuSelection(SUBMENU_MODE)
                 frmMain.myRENSAZO.Software.RunningMode = MODE_USER
             End If
             ' This runs on every click, so the mode check mark is always set again from
             ' RunningMode.
-            frmMain.UpdateSysTrayMenu(0)
+            frmMain.UpdateSysTrayMenu(SUBMENU_MODE)
 
-            If sender.ToString.Contains("Ocean") Then
+            If sender.ToString.Contains(myOCEAN) Then
                 ' Picking the skin that is already active does nothing, so there is no needless
                 ' restart.
                 If frmMain.myRENSAZO.Software.SelectedSkin <> SKIN_OCEAN Then
-                    frmMain.ClearMenuSelection(1)
+                    frmMain.ClearMenuSelection(SUBMENU_SKIN)
                     frmMain.myRENSAZO.Software.SelectedSkin = SKIN_OCEAN
                     Application.Restart()
                 End If
             End If
-            If sender.ToString.Contains("Night") Then
+            If sender.ToString.Contains(myNIGHT) Then
                 If frmMain.myRENSAZO.Software.SelectedSkin <> SKIN_NIGHT Then
-                    frmMain.ClearMenuSelection(1)
+                    frmMain.ClearMenuSelection(SUBMENU_SKIN)
                     frmMain.myRENSAZO.Software.SelectedSkin = SKIN_NIGHT
                     Application.Restart()
                 End If
             End If
             ' The skin check mark is set again from SelectedSkin after every click.
-            frmMain.UpdateSysTrayMenu(1)
+            frmMain.UpdateSysTrayMenu(SUBMENU_SKIN)
 
-            If sender.ToString.Contains("System Info...") Then
+            If sender.ToString.Contains(mySYSINFO) Then
             End If
-            If sender.ToString.Contains("About...") Then
+            If sender.ToString.Contains(myABOUT) Then
                 frmAbout.Show()
             End If
-            If sender.ToString.Contains("Help...") Then
+            If sender.ToString.Contains(myHELP) Then
                 OpenHelp()
 
             End If
-            If sender.ToString.Contains("Open Control Panel") Then
+            If sender.ToString.Contains(myOPEN) Then
                 frmMain.Show()
             End If
             ' The defaults must be saved before Restart, because Restart ends this process.
-            If sender.ToString.Contains("Restore factory default") Then
+            If sender.ToString.Contains(myRESTORE) Then
                 frmMain.LoadFactoryDefaults()
                 frmMain.SaveMySettings()
                 Application.Restart()
             End If
             ' The other panels are hidden so that only the firmware update panel is visible.
-            If sender.ToString.Contains("Updates SW/FW...") Then
+            If sender.ToString.Contains(myUPDATE) Then
                 frmMain.PanelTemperature.Hide()
                 frmMain.PanelFanRPM.Hide()
                 frmMain.PanelGraphs.Hide()
@@ -203,7 +203,7 @@ Partial Public Class frmMain
                 frmMain.PanelSettings.Hide()
                 frmMain.PanelFWUpdate.Show()
             End If
-            If sender.ToString.Contains("Exit") Then
+            If sender.ToString.Contains(myEXIT) Then
                 Application.Exit()
             End If
         Catch ex As Exception
@@ -271,8 +271,8 @@ Partial Public Class frmMain
 
             SystrayIcons(1).ContextMenu = myMenu
             ' The check marks start from the saved mode and skin.
-            UpdateSysTrayMenu(0)
-            UpdateSysTrayMenu(1)
+            UpdateSysTrayMenu(SUBMENU_MODE)
+            UpdateSysTrayMenu(SUBMENU_SKIN)
         Catch ex As Exception
             NotifyMsg("Error in " & System.Reflection.MethodBase.GetCurrentMethod().Name & ", " & ex.Message, My.Resources.iconError)
         End Try
@@ -334,7 +334,7 @@ Partial Public Class frmMain
             myPen.Dispose()
         Catch ex As Exception
             NotifyMsg("Error in " & System.Reflection.MethodBase.GetCurrentMethod().Name & ", " & ex.Message, My.Resources.iconError)
-            WriteToErrorLog(1, ex.Message)
+            WriteToErrorLog(LOG_ENTRY, ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -343,7 +343,7 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub UpdateSysTrayMenu(ByVal index As Integer)
         Try
-            If index = 1 Then
+            If index = SUBMENU_SKIN Then
                 Debug.Print(myRENSAZO.Software.SelectedSkin)
                 Select Case myRENSAZO.Software.SelectedSkin
                     Case SKIN_NIGHT
@@ -351,7 +351,7 @@ Partial Public Class frmMain
                     Case SKIN_OCEAN
                         itemOcean.Checked = True
                 End Select
-            ElseIf index = 0 Then
+            ElseIf index = SUBMENU_MODE Then
                 Select Case myRENSAZO.Software.RunningMode
                     Case MODE_PERFORMANCE
                         itemPerformance.Checked = True

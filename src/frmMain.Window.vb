@@ -24,27 +24,27 @@ Partial Public Class frmMain
     Public shutdowntime As Integer = 10
 
     Private myMenu As New ContextMenu()
-    Private itemMode As New MenuItem("Mode selection...")
-    Private itemPerformance As New MenuItem("Extreme")
-    Private itemSilent As New MenuItem("Silent")
-    Private itemUser As New MenuItem("Custom")
-    Private itemSkin As New MenuItem("Skin selection...")
-    Private itemNight As New MenuItem("Night")
-    Private itemOcean As New MenuItem("Ocean")
+    Private itemMode As New MenuItem(myMODE)
+    Private itemPerformance As New MenuItem(myPERFORMANCE)
+    Private itemSilent As New MenuItem(mySILENT)
+    Private itemUser As New MenuItem(myUSER)
+    Private itemSkin As New MenuItem(mySKIN)
+    Private itemNight As New MenuItem(myNIGHT)
+    Private itemOcean As New MenuItem(myOCEAN)
     ''' <summary>
     ''' WinForms draws a MenuItem whose text is a single "-" as a separator line, not as a clickable
     ''' entry.
     ''' </summary>
     Private itemLine As New MenuItem("-")
-    Private itemSystemInfo As New MenuItem("System Info...")
-    Private itemAbout As New MenuItem("About...")
-    Private itemHelp As New MenuItem("Help...")
+    Private itemSystemInfo As New MenuItem(mySYSINFO)
+    Private itemAbout As New MenuItem(myABOUT)
+    Private itemHelp As New MenuItem(myHELP)
     Private itemLine2 As New MenuItem("-")
-    Private itemOpen As New MenuItem("Open Control Panel")
-    Private itemRestore As New MenuItem("Restore factory default")
-    Private itemUpdate As New MenuItem("Updates SW/FW...")
+    Private itemOpen As New MenuItem(myOPEN)
+    Private itemRestore As New MenuItem(myRESTORE)
+    Private itemUpdate As New MenuItem(myUPDATE)
     Private itemLine3 As New MenuItem("-")
-    Private itemExit As New MenuItem("Exit")
+    Private itemExit As New MenuItem(myEXIT)
 
     Private random As New System.Random()
     Private SettingsChanged As Boolean = True
