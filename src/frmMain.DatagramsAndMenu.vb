@@ -49,7 +49,7 @@ Partial Public Class frmMain
         'lineno: SCP Display lines 
 
         Datagram_pc2scp_displine = Nothing
-        Dim inc As Byte = Nothing
+        Dim inc As Byte
 
 
         Try

@@ -157,7 +157,7 @@ Partial Public Class frmMain
 
             If USB.Status = USB.SI_SUCCESS Then
                 USB.Status = USB.SI_GetNumDevices(DevNum)
-                Debug.Print("DevNum = ", Val(DevNum))
+                Debug.Print("DevNum = ", DevNum)
 
                 'find product strings
                 If USB.Status = USB.SI_SUCCESS Then
@@ -426,25 +426,25 @@ Partial Public Class frmMain
             Else
 
                 ' Direct Assignment
-                FanGauge1.Values("Default").value = CDbl(bData(0) * 256 + bData(1))
-                FanGauge2.Values("Default").value = CDbl(bData(8) * 256 + bData(9))
+                FanGauge1.Values("Default").value = bData(0) * 256 + bData(1)
+                FanGauge2.Values("Default").value = bData(8) * 256 + bData(9)
 
                 If myRENSAZO.Software.ConvertToFahrenheit Then
 
-                    TempGaugeCollection(2).values("Default").value = CDbl((CDbl(FanGauge1.Values("Default").value) * CDbl(0.021)) + CDbl(2.6))
+                    TempGaugeCollection(2).values("Default").value = FanGauge1.Values("Default").value * 0.021 + 2.6
                     ' Only temperature 1 comes from the device: byte 10 is whole degrees and byte
                     ' 14 tenths. For example 27 and 4 give 27.4 °C, or 81.32 °F.
                     For I = 1 To 1
 
-                        myTemperature = CDbl(Trim(Str(bData(9 + I)))) + CDbl(Trim(Str(bData(13 + I)))) / 10
-                        TempGaugeCollection(I).values("Default").value = ((CDbl(myTemperature) * CDbl(1.8)) + CDbl(32))
+                        myTemperature = bData(9 + I) + bData(13 + I) / 10
+                        TempGaugeCollection(I).values("Default").value = myTemperature * 1.8 + 32
                     Next
                 Else
-                    TempGaugeCollection(2).values("Default").value = CDbl((CDbl(FanGauge1.Values("Default").value) * CDbl(0.021)) + CDbl(2.6))
+                    TempGaugeCollection(2).values("Default").value = FanGauge1.Values("Default").value * 0.021 + 2.6
                     For I = 1 To 1
 
                         'bData(10)=temperature int, bData(14)=temperature dec
-                        TempGaugeCollection(I).values("Default").value = CSng(CDbl(Trim(Str(bData(9 + I)))) + CDbl(Trim(Str(bData(13 + I)))) / 10)
+                        TempGaugeCollection(I).values("Default").value = CSng(bData(9 + I) + bData(13 + I) / 10)
                     Next
 
                 End If
@@ -452,7 +452,7 @@ Partial Public Class frmMain
 
                 ' In both units gauge 2 ends up as fan 1 RPM / 45, replacing the value set above;
                 ' 1350 RPM gives 30.
-                TempGaugeCollection(2).values("Default").value = CDbl(FanGauge1.Values("Default").value / 45)
+                TempGaugeCollection(2).values("Default").value = FanGauge1.Values("Default").value / 45
             End If
 
             If SettingsChanged = True Then
@@ -484,27 +484,17 @@ Partial Public Class frmMain
 
                 'DEMO MODE - Generate Random data
 
-                Dim FanRPM1 As Double = random.Next(1200, 1500)
-                Dim FanRPM2 As Double = random.Next(2600, 2700)
-                Dim Temp1 As Double = random.Next(770, 860)
-                Dim Temp2 As Double = random.Next(200, 300)
-
-                FanGauge1.Values("Default").value = FanRPM1
-                FanGauge2.Values("Default").value = FanRPM2
-                TempGauge1.Values("Default").value = Temp1 / 10
-                TempGauge2.Values("Default").value = (CDbl(FanGauge1.Values("Default").value) * CDbl(0.021)) + CDbl(2.6)
+                FanGauge1.Values("Default").value = random.Next(1200, 1500)
+                FanGauge2.Values("Default").value = random.Next(2600, 2700)
+                TempGauge1.Values("Default").value = random.Next(770, 860) / 10
+                TempGauge2.Values("Default").value = FanGauge1.Values("Default").value * 0.021 + 2.6
 
             Else
 
-                Dim FanRPM1 As Double = random.Next(1200, 1500)
-                Dim FanRPM2 As Double = random.Next(2000, 2100)
-                Dim Temp1 As Double = random.Next(250, 300)
-                Dim Temp2 As Double = random.Next(250, 300)
-
-                FanGauge1.Values("Default").value = FanRPM1
-                FanGauge2.Values("Default").value = FanRPM2
-                TempGauge1.Values("Default").value = Temp1 / 10
-                TempGauge2.Values("Default").value = (CDbl(FanGauge1.Values("Default").value) * CDbl(0.021)) + CDbl(2.6)
+                FanGauge1.Values("Default").value = random.Next(1200, 1500)
+                FanGauge2.Values("Default").value = random.Next(2000, 2100)
+                TempGauge1.Values("Default").value = random.Next(250, 300) / 10
+                TempGauge2.Values("Default").value = FanGauge1.Values("Default").value * 0.021 + 2.6
 
 
             End If

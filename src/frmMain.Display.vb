@@ -227,8 +227,8 @@ Partial Public Class frmMain
 
         ' These are declared as Object, so every member below is resolved at run time. VB late
         ' binding ignores case, so "values" and "Values" reach the same member.
-        Dim percobj As New Object
-        Dim FancObj As New Object
+        Dim tempGauge As Object
+        Dim fanGauge As Object
 
         Try
 
@@ -237,34 +237,32 @@ Partial Public Class frmMain
             ' from 0. That is why Series(ii - 1) is used.
             For ii As Integer = 1 To 2
 
-                percobj = TempGaugeCollection(ii)
-                percobj.NumericIndicators("Caption").OffString = myRENSAZO.Temperature(ii).Name & StrDup(20, " ")
+                tempGauge = TempGaugeCollection(ii)
+                tempGauge.NumericIndicators("Caption").OffString = myRENSAZO.Temperature(ii).Name & StrDup(20, " ")
                 ' The Statistics setting is read as seconds, so 60 gives a minimum, maximum and
                 ' average over the last minute.
-                percobj.Values("Default").CalculatedValues("Min").Period = myRENSAZO.Software.Statistics
-                percobj.values("Default").calculatedValues("Min").periodtype = Dundas.Gauges.WinControl.DurationType.Seconds
-                percobj.Values("Default").CalculatedValues("Max").Period = myRENSAZO.Software.Statistics
-                percobj.values("Default").calculatedValues("Max").periodtype = Dundas.Gauges.WinControl.DurationType.Seconds
-                percobj.Values("Default").CalculatedValues("Average").Period = myRENSAZO.Software.Statistics
-                percobj.values("Default").calculatedValues("Average").periodtype = Dundas.Gauges.WinControl.DurationType.Seconds
-                percobj = Nothing
+                tempGauge.Values("Default").CalculatedValues("Min").Period = myRENSAZO.Software.Statistics
+                tempGauge.values("Default").calculatedValues("Min").periodtype = Dundas.Gauges.WinControl.DurationType.Seconds
+                tempGauge.Values("Default").CalculatedValues("Max").Period = myRENSAZO.Software.Statistics
+                tempGauge.values("Default").calculatedValues("Max").periodtype = Dundas.Gauges.WinControl.DurationType.Seconds
+                tempGauge.Values("Default").CalculatedValues("Average").Period = myRENSAZO.Software.Statistics
+                tempGauge.values("Default").calculatedValues("Average").periodtype = Dundas.Gauges.WinControl.DurationType.Seconds
 
 
-                FancObj = FanGaugeCollection(ii)
-                FanGaugeCollection(ii).NumericIndicators("Caption").OffString = myRENSAZO.Fan(ii).Name & StrDup(20, " ")
-                FancObj.Values("Default").CalculatedValues("Min").Period = myRENSAZO.Software.Statistics
-                FancObj.values("Default").calculatedValues("Min").periodtype = Dundas.Gauges.WinControl.DurationType.Seconds
-                FancObj.Values("Default").CalculatedValues("Max").Period = myRENSAZO.Software.Statistics
-                FancObj.values("Default").calculatedValues("Max").periodtype = Dundas.Gauges.WinControl.DurationType.Seconds
-                FancObj.Values("Default").CalculatedValues("Average").Period = myRENSAZO.Software.Statistics
-                FancObj.values("Default").calculatedValues("Average").periodtype = Dundas.Gauges.WinControl.DurationType.Seconds
-                FancObj = Nothing
+                fanGauge = FanGaugeCollection(ii)
+                fanGauge.NumericIndicators("Caption").OffString = myRENSAZO.Fan(ii).Name & StrDup(20, " ")
+                fanGauge.Values("Default").CalculatedValues("Min").Period = myRENSAZO.Software.Statistics
+                fanGauge.values("Default").calculatedValues("Min").periodtype = Dundas.Gauges.WinControl.DurationType.Seconds
+                fanGauge.Values("Default").CalculatedValues("Max").Period = myRENSAZO.Software.Statistics
+                fanGauge.values("Default").calculatedValues("Max").periodtype = Dundas.Gauges.WinControl.DurationType.Seconds
+                fanGauge.Values("Default").CalculatedValues("Average").Period = myRENSAZO.Software.Statistics
+                fanGauge.values("Default").calculatedValues("Average").periodtype = Dundas.Gauges.WinControl.DurationType.Seconds
             Next
 
             For ii As Integer = 1 To 1
                 ' Only the first series of each chart gets a legend name.
-                CType(Me.TempChart.Series(ii - 1), DataPointAttributes).LegendText = myRENSAZO.Temperature(ii).Name
-                CType(Me.FanChart.Series(ii - 1), DataPointAttributes).LegendText = myRENSAZO.Fan(ii).Name
+                Me.TempChart.Series(ii - 1).LegendText = myRENSAZO.Temperature(ii).Name
+                Me.FanChart.Series(ii - 1).LegendText = myRENSAZO.Fan(ii).Name
             Next
 
 

@@ -467,7 +467,7 @@ Partial Public Class frmMain
     Catch ex As Exception
       ' An exception stops styling at the failing step, so later gauges keep their designer
       ' settings. The message names this method through reflection.
-      NotifyMsg("Error in " & System.Reflection.MethodInfo.GetCurrentMethod.Name & ", " & ex.Message, My.Resources.Resources.iconError)
+      NotifyMsg("Error in " & System.Reflection.MethodInfo.GetCurrentMethod.Name & ", " & ex.Message, My.Resources.iconError)
     End Try
   End Sub
 

@@ -224,7 +224,7 @@ Partial Public Class frmMain
             Debug.Print(0 = objIniFile.GetInteger("OEM", "OEM", 1))
             ' An OEM value of 0, or a missing key, gives the fixed four-button row. Any other
             ' value builds the row from the MainButtons keys.
-            If 0 = ObjIniFile.GetInteger("OEM", "OEM", 0) Then
+            If 0 = objIniFile.GetInteger("OEM", "OEM", 0) Then
                 position.X = 35
                 position.Y = 355
 
@@ -276,32 +276,32 @@ Partial Public Class frmMain
                 ' two omissions add 65. The default for each key here must match the default in
                 ' the placement pass below, or a missing key shifts the row for a button that is
                 ' still placed.
-                If 1 = ObjIniFile.GetInteger("MainButtons", "TemperatureButton", 1) Then
+                If 1 = objIniFile.GetInteger("MainButtons", "TemperatureButton", 1) Then
                 Else
                     position.X += 33
                 End If
 
-                If 1 = ObjIniFile.GetInteger("MainButtons", "FanRPMButton", 1) Then
+                If 1 = objIniFile.GetInteger("MainButtons", "FanRPMButton", 1) Then
                 Else
                     position.X += 32
                 End If
 
-                If 1 = ObjIniFile.GetInteger("MainButtons", "StatisticGrafButton", 1) Then
+                If 1 = objIniFile.GetInteger("MainButtons", "StatisticGrafButton", 1) Then
                 Else
                     position.X += 33
                 End If
 
-                If 1 = ObjIniFile.GetInteger("MainButtons", "FanSensorSettingButton", 0) Then
+                If 1 = objIniFile.GetInteger("MainButtons", "FanSensorSettingButton", 0) Then
                 Else
                     position.X += 32
                 End If
 
-                If 1 = ObjIniFile.GetInteger("MainButtons", "SettingsButton", 0) Then
+                If 1 = objIniFile.GetInteger("MainButtons", "SettingsButton", 0) Then
                 Else
                     position.X += 33
                 End If
 
-                If 1 = ObjIniFile.GetInteger("MainButtons", "SystemInfoButton", 1) Then
+                If 1 = objIniFile.GetInteger("MainButtons", "SystemInfoButton", 1) Then
                 Else
                     position.X += 32
                 End If
@@ -314,7 +314,7 @@ Partial Public Class frmMain
 
                 ' Buttons tested as "0 =" are placed unless their key is exactly 0. Buttons tested
                 ' as "1 =" further down are placed only when their key is exactly 1.
-                If 0 = ObjIniFile.GetInteger("MainButtons", "TemperatureButton", 1) Then
+                If 0 = objIniFile.GetInteger("MainButtons", "TemperatureButton", 1) Then
                 Else
                     With menuButton_temperature
                         .BackgroundImage = myGraphics.MenuButtons.Temperature
@@ -323,7 +323,7 @@ Partial Public Class frmMain
                     End With
                 End If
 
-                If 0 = ObjIniFile.GetInteger("MainButtons", "FanRPMButton", 1) Then
+                If 0 = objIniFile.GetInteger("MainButtons", "FanRPMButton", 1) Then
                 Else
                     With menuButton_fanrpm
                         .BackgroundImage = myGraphics.MenuButtons.FanRPM
@@ -332,7 +332,7 @@ Partial Public Class frmMain
                     End With
                 End If
 
-                If 0 = ObjIniFile.GetInteger("MainButtons", "StatisticGrafButton", 1) Then
+                If 0 = objIniFile.GetInteger("MainButtons", "StatisticGrafButton", 1) Then
                 Else
                     With menuButton_graphs
                         .BackgroundImage = myGraphics.MenuButtons.Graphs
@@ -341,7 +341,7 @@ Partial Public Class frmMain
                     End With
                 End If
 
-                If 1 = ObjIniFile.GetInteger("MainButtons", "FanSensorSettingButton", 0) Then
+                If 1 = objIniFile.GetInteger("MainButtons", "FanSensorSettingButton", 0) Then
                     With menuButton_fansettings
                         .BackgroundImage = myGraphics.MenuButtons.FanSetup
                         .Location = position
@@ -350,7 +350,7 @@ Partial Public Class frmMain
                 Else
                 End If
 
-                If 1 = ObjIniFile.GetInteger("MainButtons", "SettingsButton", 0) Then
+                If 1 = objIniFile.GetInteger("MainButtons", "SettingsButton", 0) Then
                     With menuButton_settings
                         .BackgroundImage = myGraphics.MenuButtons.SoftwareSetup
                         .Location = position
@@ -359,7 +359,7 @@ Partial Public Class frmMain
                 Else
                 End If
 
-                If 0 = ObjIniFile.GetInteger("MainButtons", "SystemInfoButton", 1) Then
+                If 0 = objIniFile.GetInteger("MainButtons", "SystemInfoButton", 1) Then
                 Else
                     With menuButton_temperaturesettings
                         .BackgroundImage = myGraphics.MenuButtons.TemperatureSetup

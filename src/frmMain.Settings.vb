@@ -179,11 +179,11 @@ Partial Public Class frmMain
 
 
             'FAN SETTINGS
-            myRENSAZO.Fan(1).Alarm.Threshold = objIniFile.GetInteger("FanSettings", "FanAlarmOnThreshold1", "200")
-            myRENSAZO.Fan(2).Alarm.Threshold = objIniFile.GetInteger("FanSettings", "FanAlarmOnThreshold2", "200")
+            myRENSAZO.Fan(1).Alarm.Threshold = objIniFile.GetInteger("FanSettings", "FanAlarmOnThreshold1", 200)
+            myRENSAZO.Fan(2).Alarm.Threshold = objIniFile.GetInteger("FanSettings", "FanAlarmOnThreshold2", 200)
 
-            myRENSAZO.Fan(1).Alarm.Delay = objIniFile.GetInteger("FanSettings", "Fan1AlarmHysteresisValue", "50")
-            myRENSAZO.Fan(2).Alarm.Delay = objIniFile.GetInteger("FanSettings", "Fan2AlarmHysteresisValue", "50")
+            myRENSAZO.Fan(1).Alarm.Delay = objIniFile.GetInteger("FanSettings", "Fan1AlarmHysteresisValue", 50)
+            myRENSAZO.Fan(2).Alarm.Delay = objIniFile.GetInteger("FanSettings", "Fan2AlarmHysteresisValue", 50)
 
             myRENSAZO.Fan(1).Alarm.Enabled = objIniFile.GetBoolean("FanSettings", "FanEnableSurveillance1", False)
             myRENSAZO.Fan(2).Alarm.Enabled = objIniFile.GetBoolean("FanSettings", "FanEnableSurveillance2", False)

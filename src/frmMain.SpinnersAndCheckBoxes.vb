@@ -158,12 +158,11 @@ Partial Public Class frmMain
                                                                                        myCheckBox_LCDT1.Click, _
                                                                                        myCheckBox_LCDT2.Click, _
                                                                                        myCheckBox_LCDUser.Click
-        Dim myTmp As RegistryKey
         Dim myKey As RegistryKey
         Try
             ' state must be read before the image is swapped on the next line. Swapping them in
             ' the other order would store the opposite value.
-            Dim state As Boolean = IIf(sender.image Is Nothing, True, False)
+            Dim state As Boolean = sender.image Is Nothing
             sender.image = IIf(sender.image Is Nothing, myGraphics.CheckBox.TickMark, Nothing)
             Select Case sender.name
                 Case myCheckBox_DisplayInTaskbar.Name
@@ -186,10 +185,9 @@ Partial Public Class frmMain
                     myRENSAZO.Software.RunMinimized = state
                 Case myCheckBox_Startup.Name
                     myRENSAZO.Software.RunOnStartup = state
-                    myTmp = Registry.CurrentUser
                     ' This is the per-user Run key. The same AppName must be used for both
                     ' SetValue and DeleteValue, or the old entry is left behind.
-                    myKey = myTmp.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
+                    myKey = Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
                     Dim AppName As String = "RENSAZO Control Panel"
                     If myRENSAZO.Software.RunOnStartup = True Then
                         myKey.SetValue(AppName, Application.ExecutablePath)

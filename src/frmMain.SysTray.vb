@@ -286,8 +286,7 @@ Partial Public Class frmMain
             Dim g As Graphics
             Dim bmp As Bitmap
             Dim Hicon As IntPtr
-            Dim xx As String = "xx"
-            Dim val As Double = Nothing
+            Dim val As Double
             Dim drawFont As Drawing.Font
 
             Dim drawBrush As SolidBrush = New SolidBrush(myGraphics.ColorScheme.SysTray.NotifyIconColor.Color)
@@ -314,7 +313,7 @@ Partial Public Class frmMain
                 End If
                 ' NaN or a negative reading is shown as "xx" instead of a number.
                 If Double.IsNaN(val) Or val < 0 Then
-                    g.DrawString(xx, drawFont, drawBrush, -1, 1)
+                    g.DrawString("xx", drawFont, drawBrush, -1, 1)
                 Else
                     g.DrawString(System.Math.Round(val), drawFont, drawBrush, -1, 1)
                 End If
