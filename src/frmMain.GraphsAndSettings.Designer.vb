@@ -6,152 +6,152 @@ Partial Class frmMain
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeGraphsAndSettings()
-        Dim val1 As New Dundas.Gauges.WinControl.NumericIndicator
-        Dim val2 As New Dundas.Gauges.WinControl.NumericIndicator
-        Dim val3 As New Dundas.Gauges.WinControl.NumericIndicator
-        Dim val4 As New Dundas.Gauges.WinControl.NumericIndicator
-        Dim val5 As New Dundas.Gauges.WinControl.NumericIndicator
-        Dim val6 As New Dundas.Gauges.WinControl.InputValue
-        Dim val7 As New Dundas.Gauges.WinControl.CalculatedValueAverage
-        Dim val8 As New Dundas.Gauges.WinControl.CalculatedValueMin
-        Dim val9 As New Dundas.Gauges.WinControl.CalculatedValueMax
-        Dim val10 As New Dundas.Gauges.WinControl.LinearGauge
-        Dim val11 As New Dundas.Gauges.WinControl.LinearRange
-        Dim val12 As New Dundas.Gauges.WinControl.LinearRange
-        Dim val13 As New Dundas.Gauges.WinControl.NumericIndicator
-        Dim val14 As New Dundas.Gauges.WinControl.NumericIndicator
-        Dim val15 As New Dundas.Gauges.WinControl.NumericIndicator
-        Dim val16 As New Dundas.Gauges.WinControl.NumericIndicator
-        Dim val17 As New Dundas.Gauges.WinControl.NumericIndicator
-        Dim val18 As New Dundas.Gauges.WinControl.InputValue
-        Dim val19 As New Dundas.Gauges.WinControl.CalculatedValueAverage
-        Dim val20 As New Dundas.Gauges.WinControl.CalculatedValueMin
-        Dim val21 As New Dundas.Gauges.WinControl.CalculatedValueMax
-        Dim val22 As New Dundas.Gauges.WinControl.CalculatedValueLinear
-        Dim val23 As New Dundas.Charting.WinControl.ChartArea
-        Dim val24 As New Dundas.Charting.WinControl.Legend
-        Dim val25 As New Dundas.Charting.WinControl.Series
-        Dim val26 As New Dundas.Charting.WinControl.Title
-        Dim val27 As New Dundas.Charting.WinControl.ChartArea
-        Dim val28 As New Dundas.Charting.WinControl.Legend
-        Dim val29 As New Dundas.Charting.WinControl.Series
-        Dim val30 As New Dundas.Charting.WinControl.Title
+        Dim NumericIndicator1 As New Dundas.Gauges.WinControl.NumericIndicator
+        Dim NumericIndicator2 As New Dundas.Gauges.WinControl.NumericIndicator
+        Dim NumericIndicator3 As New Dundas.Gauges.WinControl.NumericIndicator
+        Dim NumericIndicator4 As New Dundas.Gauges.WinControl.NumericIndicator
+        Dim NumericIndicator5 As New Dundas.Gauges.WinControl.NumericIndicator
+        Dim InputValue1 As New Dundas.Gauges.WinControl.InputValue
+        Dim CalculatedValueAverage1 As New Dundas.Gauges.WinControl.CalculatedValueAverage
+        Dim CalculatedValueMin1 As New Dundas.Gauges.WinControl.CalculatedValueMin
+        Dim CalculatedValueMax1 As New Dundas.Gauges.WinControl.CalculatedValueMax
+        Dim LinearGauge1 As New Dundas.Gauges.WinControl.LinearGauge
+        Dim LinearRange1 As New Dundas.Gauges.WinControl.LinearRange
+        Dim LinearRange2 As New Dundas.Gauges.WinControl.LinearRange
+        Dim NumericIndicator6 As New Dundas.Gauges.WinControl.NumericIndicator
+        Dim NumericIndicator7 As New Dundas.Gauges.WinControl.NumericIndicator
+        Dim NumericIndicator8 As New Dundas.Gauges.WinControl.NumericIndicator
+        Dim NumericIndicator9 As New Dundas.Gauges.WinControl.NumericIndicator
+        Dim NumericIndicator10 As New Dundas.Gauges.WinControl.NumericIndicator
+        Dim InputValue2 As New Dundas.Gauges.WinControl.InputValue
+        Dim CalculatedValueAverage2 As New Dundas.Gauges.WinControl.CalculatedValueAverage
+        Dim CalculatedValueMin2 As New Dundas.Gauges.WinControl.CalculatedValueMin
+        Dim CalculatedValueMax2 As New Dundas.Gauges.WinControl.CalculatedValueMax
+        Dim CalculatedValueLinear1 As New Dundas.Gauges.WinControl.CalculatedValueLinear
+        Dim ChartArea1 As New Dundas.Charting.WinControl.ChartArea
+        Dim Legend1 As New Dundas.Charting.WinControl.Legend
+        Dim Series1 As New Dundas.Charting.WinControl.Series
+        Dim Title1 As New Dundas.Charting.WinControl.Title
+        Dim ChartArea2 As New Dundas.Charting.WinControl.ChartArea
+        Dim Legend2 As New Dundas.Charting.WinControl.Legend
+        Dim Series2 As New Dundas.Charting.WinControl.Series
+        Dim Title2 As New Dundas.Charting.WinControl.Title
         '
         'TempGauge2.NumericIndicators
         '
-        val1.BackColor = System.Drawing.Color.Transparent
-        val1.BackGradientEndColor = System.Drawing.Color.Transparent
-        val1.BackGradientType = Dundas.Gauges.WinControl.GradientType.None
-        val1.BorderColor = System.Drawing.Color.Transparent
-        val1.BorderWidth = 0
-        val1.DecimalColor = System.Drawing.Color.Orange
-        val1.Decimals = 0
-        val1.DigitColor = System.Drawing.Color.Orange
-        val1.Digits = 4
-        val1.LedDimColor = System.Drawing.Color.FromArgb(CType(CType(20, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), _
+        NumericIndicator1.BackColor = System.Drawing.Color.Transparent
+        NumericIndicator1.BackGradientEndColor = System.Drawing.Color.Transparent
+        NumericIndicator1.BackGradientType = Dundas.Gauges.WinControl.GradientType.None
+        NumericIndicator1.BorderColor = System.Drawing.Color.Transparent
+        NumericIndicator1.BorderWidth = 0
+        NumericIndicator1.DecimalColor = System.Drawing.Color.Orange
+        NumericIndicator1.Decimals = 0
+        NumericIndicator1.DigitColor = System.Drawing.Color.Orange
+        NumericIndicator1.Digits = 4
+        NumericIndicator1.LedDimColor = System.Drawing.Color.FromArgb(CType(CType(20, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), _
                     Integer), CType(CType(0, Byte), Integer))
-        val1.Location.X = 48.0!
-        val1.Location.Y = 20.0!
-        val1.Name = "Current"
-        val1.Parent = ""
-        val1.ShowSign = Dundas.Gauges.WinControl.ShowSign.None
-        val1.Size.Height = 35.0!
-        val1.Size.Width = 50.0!
-        val1.ValueSource = "Default"
-        val2.BackColor = System.Drawing.Color.Transparent
-        val2.BackGradientEndColor = System.Drawing.Color.Transparent
-        val2.BackGradientType = Dundas.Gauges.WinControl.GradientType.None
-        val2.BorderColor = System.Drawing.Color.Transparent
-        val2.BorderWidth = 0
-        val2.DecimalColor = System.Drawing.Color.Orange
-        val2.DigitColor = System.Drawing.Color.Orange
-        val2.Digits = 10
-        val2.LedDimColor = System.Drawing.Color.FromArgb(CType(CType(20, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), _
+        NumericIndicator1.Location.X = 48.0!
+        NumericIndicator1.Location.Y = 20.0!
+        NumericIndicator1.Name = "Current"
+        NumericIndicator1.Parent = ""
+        NumericIndicator1.ShowSign = Dundas.Gauges.WinControl.ShowSign.None
+        NumericIndicator1.Size.Height = 35.0!
+        NumericIndicator1.Size.Width = 50.0!
+        NumericIndicator1.ValueSource = "Default"
+        NumericIndicator2.BackColor = System.Drawing.Color.Transparent
+        NumericIndicator2.BackGradientEndColor = System.Drawing.Color.Transparent
+        NumericIndicator2.BackGradientType = Dundas.Gauges.WinControl.GradientType.None
+        NumericIndicator2.BorderColor = System.Drawing.Color.Transparent
+        NumericIndicator2.BorderWidth = 0
+        NumericIndicator2.DecimalColor = System.Drawing.Color.Orange
+        NumericIndicator2.DigitColor = System.Drawing.Color.Orange
+        NumericIndicator2.Digits = 10
+        NumericIndicator2.LedDimColor = System.Drawing.Color.FromArgb(CType(CType(20, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), _
                     Integer), CType(CType(0, Byte), Integer))
-        val2.Location.X = 1.999999!
-        val2.Location.Y = 19.99999!
-        val2.Name = "Min"
-        val2.Parent = ""
-        val2.ShowDecimalPoint = True
-        val2.ShowSign = Dundas.Gauges.WinControl.ShowSign.None
-        val2.Size.Height = 25.0!
-        val2.Size.Width = 45.0!
-        val2.ValueSource = "Default.Min"
-        val3.BackColor = System.Drawing.Color.Transparent
-        val3.BackGradientEndColor = System.Drawing.Color.Transparent
-        val3.BackGradientType = Dundas.Gauges.WinControl.GradientType.None
-        val3.BorderColor = System.Drawing.Color.Transparent
-        val3.BorderWidth = 0
-        val3.DecimalColor = System.Drawing.Color.Orange
-        val3.DigitColor = System.Drawing.Color.Orange
-        val3.Digits = 10
-        val3.LedDimColor = System.Drawing.Color.FromArgb(CType(CType(20, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), _
+        NumericIndicator2.Location.X = 1.999999!
+        NumericIndicator2.Location.Y = 19.99999!
+        NumericIndicator2.Name = "Min"
+        NumericIndicator2.Parent = ""
+        NumericIndicator2.ShowDecimalPoint = True
+        NumericIndicator2.ShowSign = Dundas.Gauges.WinControl.ShowSign.None
+        NumericIndicator2.Size.Height = 25.0!
+        NumericIndicator2.Size.Width = 45.0!
+        NumericIndicator2.ValueSource = "Default.Min"
+        NumericIndicator3.BackColor = System.Drawing.Color.Transparent
+        NumericIndicator3.BackGradientEndColor = System.Drawing.Color.Transparent
+        NumericIndicator3.BackGradientType = Dundas.Gauges.WinControl.GradientType.None
+        NumericIndicator3.BorderColor = System.Drawing.Color.Transparent
+        NumericIndicator3.BorderWidth = 0
+        NumericIndicator3.DecimalColor = System.Drawing.Color.Orange
+        NumericIndicator3.DigitColor = System.Drawing.Color.Orange
+        NumericIndicator3.Digits = 10
+        NumericIndicator3.LedDimColor = System.Drawing.Color.FromArgb(CType(CType(20, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), _
                     Integer), CType(CType(0, Byte), Integer))
-        val3.Location.X = 1.999999!
-        val3.Location.Y = 40.74073!
-        val3.Name = "Max"
-        val3.Parent = ""
-        val3.ShowDecimalPoint = True
-        val3.ShowSign = Dundas.Gauges.WinControl.ShowSign.None
-        val3.Size.Height = 25.0!
-        val3.Size.Width = 45.0!
-        val3.ValueSource = "Default.Max"
-        val4.BackColor = System.Drawing.Color.Transparent
-        val4.BackGradientEndColor = System.Drawing.Color.Transparent
-        val4.BackGradientType = Dundas.Gauges.WinControl.GradientType.None
-        val4.BorderColor = System.Drawing.Color.Transparent
-        val4.BorderWidth = 0
-        val4.DecimalColor = System.Drawing.Color.Orange
-        val4.DigitColor = System.Drawing.Color.Orange
-        val4.Digits = 20
-        val4.LedDimColor = System.Drawing.Color.FromArgb(CType(CType(20, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), _
+        NumericIndicator3.Location.X = 1.999999!
+        NumericIndicator3.Location.Y = 40.74073!
+        NumericIndicator3.Name = "Max"
+        NumericIndicator3.Parent = ""
+        NumericIndicator3.ShowDecimalPoint = True
+        NumericIndicator3.ShowSign = Dundas.Gauges.WinControl.ShowSign.None
+        NumericIndicator3.Size.Height = 25.0!
+        NumericIndicator3.Size.Width = 45.0!
+        NumericIndicator3.ValueSource = "Default.Max"
+        NumericIndicator4.BackColor = System.Drawing.Color.Transparent
+        NumericIndicator4.BackGradientEndColor = System.Drawing.Color.Transparent
+        NumericIndicator4.BackGradientType = Dundas.Gauges.WinControl.GradientType.None
+        NumericIndicator4.BorderColor = System.Drawing.Color.Transparent
+        NumericIndicator4.BorderWidth = 0
+        NumericIndicator4.DecimalColor = System.Drawing.Color.Orange
+        NumericIndicator4.DigitColor = System.Drawing.Color.Orange
+        NumericIndicator4.Digits = 20
+        NumericIndicator4.LedDimColor = System.Drawing.Color.FromArgb(CType(CType(20, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), _
                     Integer), CType(CType(0, Byte), Integer))
-        val4.Location.X = 5.0!
-        val4.Location.Y = 5.0!
-        val4.Name = "Caption"
-        val4.Parent = ""
-        val4.ShowSign = Dundas.Gauges.WinControl.ShowSign.None
-        val4.Size.Height = 15.0!
-        val4.Size.Width = 90.0!
-        val5.BackColor = System.Drawing.Color.Transparent
-        val5.BackGradientEndColor = System.Drawing.Color.Transparent
-        val5.BackGradientType = Dundas.Gauges.WinControl.GradientType.None
-        val5.BorderColor = System.Drawing.Color.Transparent
-        val5.BorderWidth = 0
-        val5.Digits = 10
-        val5.LedDimColor = System.Drawing.Color.FromArgb(CType(CType(20, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), _
+        NumericIndicator4.Location.X = 5.0!
+        NumericIndicator4.Location.Y = 5.0!
+        NumericIndicator4.Name = "Caption"
+        NumericIndicator4.Parent = ""
+        NumericIndicator4.ShowSign = Dundas.Gauges.WinControl.ShowSign.None
+        NumericIndicator4.Size.Height = 15.0!
+        NumericIndicator4.Size.Width = 90.0!
+        NumericIndicator5.BackColor = System.Drawing.Color.Transparent
+        NumericIndicator5.BackGradientEndColor = System.Drawing.Color.Transparent
+        NumericIndicator5.BackGradientType = Dundas.Gauges.WinControl.GradientType.None
+        NumericIndicator5.BorderColor = System.Drawing.Color.Transparent
+        NumericIndicator5.BorderWidth = 0
+        NumericIndicator5.Digits = 10
+        NumericIndicator5.LedDimColor = System.Drawing.Color.FromArgb(CType(CType(20, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), _
                     Integer), CType(CType(0, Byte), Integer))
-        val5.Location.X = 1.999999!
-        val5.Location.Y = 59.99998!
-        val5.Name = "Average"
-        val5.Parent = ""
-        val5.ShowDecimalPoint = True
-        val5.ShowSign = Dundas.Gauges.WinControl.ShowSign.None
-        val5.Size.Height = 25.0!
-        val5.Size.Width = 45.0!
-        val5.ValueSource = "Default.Average"
-        Me.TempGauge2.NumericIndicators.Add(val1)
-        Me.TempGauge2.NumericIndicators.Add(val2)
-        Me.TempGauge2.NumericIndicators.Add(val3)
-        Me.TempGauge2.NumericIndicators.Add(val4)
-        Me.TempGauge2.NumericIndicators.Add(val5)
+        NumericIndicator5.Location.X = 1.999999!
+        NumericIndicator5.Location.Y = 59.99998!
+        NumericIndicator5.Name = "Average"
+        NumericIndicator5.Parent = ""
+        NumericIndicator5.ShowDecimalPoint = True
+        NumericIndicator5.ShowSign = Dundas.Gauges.WinControl.ShowSign.None
+        NumericIndicator5.Size.Height = 25.0!
+        NumericIndicator5.Size.Width = 45.0!
+        NumericIndicator5.ValueSource = "Default.Average"
+        Me.TempGauge2.NumericIndicators.Add(NumericIndicator1)
+        Me.TempGauge2.NumericIndicators.Add(NumericIndicator2)
+        Me.TempGauge2.NumericIndicators.Add(NumericIndicator3)
+        Me.TempGauge2.NumericIndicators.Add(NumericIndicator4)
+        Me.TempGauge2.NumericIndicators.Add(NumericIndicator5)
         Me.TempGauge2.Size = New System.Drawing.Size(225, 120)
         Me.TempGauge2.TabIndex = 12
         '
         'TempGauge2.Values
         '
-        val7.BaseValueName = "Default"
-        val7.Name = "Average"
-        val8.BaseValueName = "Default"
-        val8.Name = "Min"
-        val9.BaseValueName = "Default"
-        val9.Name = "Max"
-        val6.CalculatedValues.Add(val7)
-        val6.CalculatedValues.Add(val8)
-        val6.CalculatedValues.Add(val9)
-        val6.HistoryDepth = CType(3600, Long)
-        val6.Name = "Default"
-        Me.TempGauge2.Values.Add(val6)
+        CalculatedValueAverage1.BaseValueName = "Default"
+        CalculatedValueAverage1.Name = "Average"
+        CalculatedValueMin1.BaseValueName = "Default"
+        CalculatedValueMin1.Name = "Min"
+        CalculatedValueMax1.BaseValueName = "Default"
+        CalculatedValueMax1.Name = "Max"
+        InputValue1.CalculatedValues.Add(CalculatedValueAverage1)
+        InputValue1.CalculatedValues.Add(CalculatedValueMin1)
+        InputValue1.CalculatedValues.Add(CalculatedValueMax1)
+        InputValue1.HistoryDepth = CType(3600, Long)
+        InputValue1.Name = "Default"
+        Me.TempGauge2.Values.Add(InputValue1)
         '
         'TempGauge1
         '
@@ -172,156 +172,156 @@ Partial Class frmMain
         '
         'TempGauge1.LinearGauges
         '
-        val10.BackFrame.BorderColor = System.Drawing.Color.Transparent
-        val10.BackFrame.FrameShape = Dundas.Gauges.WinControl.BackFrameShape.Rectangular
-        val10.BackFrame.FrameStyle = Dundas.Gauges.WinControl.BackFrameStyle.None
-        val10.BackFrame.FrameWidth = 0.0!
-        val10.Location.X = 2.0!
-        val10.Location.Y = 70.0!
-        val10.Name = "Default"
-        val11.DistanceFromScale = 0.0!
-        val11.EndValue = 10.0R
-        val11.EndWidth = 15.0!
-        val11.FillColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
-        val11.Name = "Positive"
-        val11.Placement = Dundas.Gauges.WinControl.Placement.Outside
-        val11.StartValue = 0.0R
-        val11.StartWidth = 15.0!
-        val12.DistanceFromScale = 0.0!
-        val12.EndValue = 0.0R
-        val12.FillColor = System.Drawing.Color.Blue
-        val12.FillGradientEndColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
-        val12.Name = "Negative"
-        val12.Placement = Dundas.Gauges.WinControl.Placement.Outside
-        val12.StartValue = -10.0R
-        val10.Ranges.Add(val11)
-        val10.Ranges.Add(val12)
-        val10.Size.Height = 30.0!
-        val10.Size.Width = 96.0!
-        Me.TempGauge1.LinearGauges.Add(val10)
+        LinearGauge1.BackFrame.BorderColor = System.Drawing.Color.Transparent
+        LinearGauge1.BackFrame.FrameShape = Dundas.Gauges.WinControl.BackFrameShape.Rectangular
+        LinearGauge1.BackFrame.FrameStyle = Dundas.Gauges.WinControl.BackFrameStyle.None
+        LinearGauge1.BackFrame.FrameWidth = 0.0!
+        LinearGauge1.Location.X = 2.0!
+        LinearGauge1.Location.Y = 70.0!
+        LinearGauge1.Name = "Default"
+        LinearRange1.DistanceFromScale = 0.0!
+        LinearRange1.EndValue = 10.0R
+        LinearRange1.EndWidth = 15.0!
+        LinearRange1.FillColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        LinearRange1.Name = "Positive"
+        LinearRange1.Placement = Dundas.Gauges.WinControl.Placement.Outside
+        LinearRange1.StartValue = 0.0R
+        LinearRange1.StartWidth = 15.0!
+        LinearRange2.DistanceFromScale = 0.0!
+        LinearRange2.EndValue = 0.0R
+        LinearRange2.FillColor = System.Drawing.Color.Blue
+        LinearRange2.FillGradientEndColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        LinearRange2.Name = "Negative"
+        LinearRange2.Placement = Dundas.Gauges.WinControl.Placement.Outside
+        LinearRange2.StartValue = -10.0R
+        LinearGauge1.Ranges.Add(LinearRange1)
+        LinearGauge1.Ranges.Add(LinearRange2)
+        LinearGauge1.Size.Height = 30.0!
+        LinearGauge1.Size.Width = 96.0!
+        Me.TempGauge1.LinearGauges.Add(LinearGauge1)
         Me.TempGauge1.Location = New System.Drawing.Point(4, 5)
         Me.TempGauge1.Name = "TempGauge1"
         '
         'TempGauge1.NumericIndicators
         '
-        val13.BackColor = System.Drawing.Color.Transparent
-        val13.BackGradientEndColor = System.Drawing.Color.Transparent
-        val13.BackGradientType = Dundas.Gauges.WinControl.GradientType.None
-        val13.BorderColor = System.Drawing.Color.Transparent
-        val13.BorderWidth = 0
-        val13.DecimalColor = System.Drawing.Color.Orange
-        val13.DigitColor = System.Drawing.Color.Orange
-        val13.Digits = 4
-        val13.LedDimColor = System.Drawing.Color.FromArgb(CType(CType(20, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), _
+        NumericIndicator6.BackColor = System.Drawing.Color.Transparent
+        NumericIndicator6.BackGradientEndColor = System.Drawing.Color.Transparent
+        NumericIndicator6.BackGradientType = Dundas.Gauges.WinControl.GradientType.None
+        NumericIndicator6.BorderColor = System.Drawing.Color.Transparent
+        NumericIndicator6.BorderWidth = 0
+        NumericIndicator6.DecimalColor = System.Drawing.Color.Orange
+        NumericIndicator6.DigitColor = System.Drawing.Color.Orange
+        NumericIndicator6.Digits = 4
+        NumericIndicator6.LedDimColor = System.Drawing.Color.FromArgb(CType(CType(20, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), _
                     Integer), CType(CType(0, Byte), Integer))
-        val13.Location.X = 48.0!
-        val13.Location.Y = 20.0!
-        val13.Name = "Current"
-        val13.Parent = ""
-        val13.ShowDecimalPoint = True
-        val13.ShowSign = Dundas.Gauges.WinControl.ShowSign.None
-        val13.Size.Height = 35.0!
-        val13.Size.Width = 50.0!
-        val13.ValueSource = "Default"
-        val14.BackColor = System.Drawing.Color.Transparent
-        val14.BackGradientEndColor = System.Drawing.Color.Transparent
-        val14.BackGradientType = Dundas.Gauges.WinControl.GradientType.None
-        val14.BorderColor = System.Drawing.Color.Transparent
-        val14.BorderWidth = 0
-        val14.DecimalColor = System.Drawing.Color.Orange
-        val14.DigitColor = System.Drawing.Color.Orange
-        val14.Digits = 10
-        val14.LedDimColor = System.Drawing.Color.FromArgb(CType(CType(20, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), _
+        NumericIndicator6.Location.X = 48.0!
+        NumericIndicator6.Location.Y = 20.0!
+        NumericIndicator6.Name = "Current"
+        NumericIndicator6.Parent = ""
+        NumericIndicator6.ShowDecimalPoint = True
+        NumericIndicator6.ShowSign = Dundas.Gauges.WinControl.ShowSign.None
+        NumericIndicator6.Size.Height = 35.0!
+        NumericIndicator6.Size.Width = 50.0!
+        NumericIndicator6.ValueSource = "Default"
+        NumericIndicator7.BackColor = System.Drawing.Color.Transparent
+        NumericIndicator7.BackGradientEndColor = System.Drawing.Color.Transparent
+        NumericIndicator7.BackGradientType = Dundas.Gauges.WinControl.GradientType.None
+        NumericIndicator7.BorderColor = System.Drawing.Color.Transparent
+        NumericIndicator7.BorderWidth = 0
+        NumericIndicator7.DecimalColor = System.Drawing.Color.Orange
+        NumericIndicator7.DigitColor = System.Drawing.Color.Orange
+        NumericIndicator7.Digits = 10
+        NumericIndicator7.LedDimColor = System.Drawing.Color.FromArgb(CType(CType(20, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), _
                     Integer), CType(CType(0, Byte), Integer))
-        val14.Location.X = 1.999999!
-        val14.Location.Y = 19.99999!
-        val14.Name = "Min"
-        val14.Parent = ""
-        val14.ShowDecimalPoint = True
-        val14.ShowSign = Dundas.Gauges.WinControl.ShowSign.None
-        val14.Size.Height = 25.0!
-        val14.Size.Width = 45.0!
-        val14.ValueSource = "Default.Min"
-        val15.BackColor = System.Drawing.Color.Transparent
-        val15.BackGradientEndColor = System.Drawing.Color.Transparent
-        val15.BackGradientType = Dundas.Gauges.WinControl.GradientType.None
-        val15.BorderColor = System.Drawing.Color.Transparent
-        val15.BorderWidth = 0
-        val15.DecimalColor = System.Drawing.Color.Orange
-        val15.DigitColor = System.Drawing.Color.Orange
-        val15.Digits = 10
-        val15.LedDimColor = System.Drawing.Color.FromArgb(CType(CType(20, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), _
+        NumericIndicator7.Location.X = 1.999999!
+        NumericIndicator7.Location.Y = 19.99999!
+        NumericIndicator7.Name = "Min"
+        NumericIndicator7.Parent = ""
+        NumericIndicator7.ShowDecimalPoint = True
+        NumericIndicator7.ShowSign = Dundas.Gauges.WinControl.ShowSign.None
+        NumericIndicator7.Size.Height = 25.0!
+        NumericIndicator7.Size.Width = 45.0!
+        NumericIndicator7.ValueSource = "Default.Min"
+        NumericIndicator8.BackColor = System.Drawing.Color.Transparent
+        NumericIndicator8.BackGradientEndColor = System.Drawing.Color.Transparent
+        NumericIndicator8.BackGradientType = Dundas.Gauges.WinControl.GradientType.None
+        NumericIndicator8.BorderColor = System.Drawing.Color.Transparent
+        NumericIndicator8.BorderWidth = 0
+        NumericIndicator8.DecimalColor = System.Drawing.Color.Orange
+        NumericIndicator8.DigitColor = System.Drawing.Color.Orange
+        NumericIndicator8.Digits = 10
+        NumericIndicator8.LedDimColor = System.Drawing.Color.FromArgb(CType(CType(20, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), _
                     Integer), CType(CType(0, Byte), Integer))
-        val15.Location.X = 1.999999!
-        val15.Location.Y = 40.74073!
-        val15.Name = "Max"
-        val15.Parent = ""
-        val15.ShowDecimalPoint = True
-        val15.ShowSign = Dundas.Gauges.WinControl.ShowSign.None
-        val15.Size.Height = 25.0!
-        val15.Size.Width = 45.0!
-        val15.ValueSource = "Default.Max"
-        val16.BackColor = System.Drawing.Color.Transparent
-        val16.BackGradientEndColor = System.Drawing.Color.Transparent
-        val16.BackGradientType = Dundas.Gauges.WinControl.GradientType.None
-        val16.BorderColor = System.Drawing.Color.Transparent
-        val16.BorderWidth = 0
-        val16.DecimalColor = System.Drawing.Color.Orange
-        val16.DigitColor = System.Drawing.Color.Orange
-        val16.Digits = 20
-        val16.LedDimColor = System.Drawing.Color.FromArgb(CType(CType(20, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), _
+        NumericIndicator8.Location.X = 1.999999!
+        NumericIndicator8.Location.Y = 40.74073!
+        NumericIndicator8.Name = "Max"
+        NumericIndicator8.Parent = ""
+        NumericIndicator8.ShowDecimalPoint = True
+        NumericIndicator8.ShowSign = Dundas.Gauges.WinControl.ShowSign.None
+        NumericIndicator8.Size.Height = 25.0!
+        NumericIndicator8.Size.Width = 45.0!
+        NumericIndicator8.ValueSource = "Default.Max"
+        NumericIndicator9.BackColor = System.Drawing.Color.Transparent
+        NumericIndicator9.BackGradientEndColor = System.Drawing.Color.Transparent
+        NumericIndicator9.BackGradientType = Dundas.Gauges.WinControl.GradientType.None
+        NumericIndicator9.BorderColor = System.Drawing.Color.Transparent
+        NumericIndicator9.BorderWidth = 0
+        NumericIndicator9.DecimalColor = System.Drawing.Color.Orange
+        NumericIndicator9.DigitColor = System.Drawing.Color.Orange
+        NumericIndicator9.Digits = 20
+        NumericIndicator9.LedDimColor = System.Drawing.Color.FromArgb(CType(CType(20, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), _
                     Integer), CType(CType(0, Byte), Integer))
-        val16.Location.X = 5.392156!
-        val16.Location.Y = 4.259259!
-        val16.Name = "Caption"
-        val16.Parent = ""
-        val16.ShowSign = Dundas.Gauges.WinControl.ShowSign.None
-        val16.Size.Height = 15.0!
-        val16.Size.Width = 90.0!
-        val17.BackColor = System.Drawing.Color.Transparent
-        val17.BackGradientEndColor = System.Drawing.Color.Transparent
-        val17.BackGradientType = Dundas.Gauges.WinControl.GradientType.None
-        val17.BorderColor = System.Drawing.Color.Transparent
-        val17.BorderWidth = 0
-        val17.Digits = 10
-        val17.LedDimColor = System.Drawing.Color.FromArgb(CType(CType(20, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), _
+        NumericIndicator9.Location.X = 5.392156!
+        NumericIndicator9.Location.Y = 4.259259!
+        NumericIndicator9.Name = "Caption"
+        NumericIndicator9.Parent = ""
+        NumericIndicator9.ShowSign = Dundas.Gauges.WinControl.ShowSign.None
+        NumericIndicator9.Size.Height = 15.0!
+        NumericIndicator9.Size.Width = 90.0!
+        NumericIndicator10.BackColor = System.Drawing.Color.Transparent
+        NumericIndicator10.BackGradientEndColor = System.Drawing.Color.Transparent
+        NumericIndicator10.BackGradientType = Dundas.Gauges.WinControl.GradientType.None
+        NumericIndicator10.BorderColor = System.Drawing.Color.Transparent
+        NumericIndicator10.BorderWidth = 0
+        NumericIndicator10.Digits = 10
+        NumericIndicator10.LedDimColor = System.Drawing.Color.FromArgb(CType(CType(20, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), _
                     Integer), CType(CType(0, Byte), Integer))
-        val17.Location.X = 1.999999!
-        val17.Location.Y = 59.99998!
-        val17.Name = "Average"
-        val17.Parent = ""
-        val17.ShowDecimalPoint = True
-        val17.ShowSign = Dundas.Gauges.WinControl.ShowSign.None
-        val17.Size.Height = 25.0!
-        val17.Size.Width = 45.0!
-        val17.ValueSource = "Default.Average"
-        Me.TempGauge1.NumericIndicators.Add(val13)
-        Me.TempGauge1.NumericIndicators.Add(val14)
-        Me.TempGauge1.NumericIndicators.Add(val15)
-        Me.TempGauge1.NumericIndicators.Add(val16)
-        Me.TempGauge1.NumericIndicators.Add(val17)
+        NumericIndicator10.Location.X = 1.999999!
+        NumericIndicator10.Location.Y = 59.99998!
+        NumericIndicator10.Name = "Average"
+        NumericIndicator10.Parent = ""
+        NumericIndicator10.ShowDecimalPoint = True
+        NumericIndicator10.ShowSign = Dundas.Gauges.WinControl.ShowSign.None
+        NumericIndicator10.Size.Height = 25.0!
+        NumericIndicator10.Size.Width = 45.0!
+        NumericIndicator10.ValueSource = "Default.Average"
+        Me.TempGauge1.NumericIndicators.Add(NumericIndicator6)
+        Me.TempGauge1.NumericIndicators.Add(NumericIndicator7)
+        Me.TempGauge1.NumericIndicators.Add(NumericIndicator8)
+        Me.TempGauge1.NumericIndicators.Add(NumericIndicator9)
+        Me.TempGauge1.NumericIndicators.Add(NumericIndicator10)
         Me.TempGauge1.Size = New System.Drawing.Size(225, 120)
         Me.TempGauge1.TabIndex = 11
         '
         'TempGauge1.Values
         '
-        val19.BaseValueName = "Default"
-        val19.Name = "Average"
-        val20.BaseValueName = "Default"
-        val20.Name = "Min"
-        val21.BaseValueName = "Default"
-        val21.Name = "Max"
-        val22.Adder = 32.0R
-        val22.BaseValueName = "Default"
-        val22.Multiplier = 18.0R
-        val22.Name = "Linear4"
-        val18.CalculatedValues.Add(val19)
-        val18.CalculatedValues.Add(val20)
-        val18.CalculatedValues.Add(val21)
-        val18.CalculatedValues.Add(val22)
-        val18.HistoryDepth = CType(3600, Long)
-        val18.Name = "Default"
-        Me.TempGauge1.Values.Add(val18)
+        CalculatedValueAverage2.BaseValueName = "Default"
+        CalculatedValueAverage2.Name = "Average"
+        CalculatedValueMin2.BaseValueName = "Default"
+        CalculatedValueMin2.Name = "Min"
+        CalculatedValueMax2.BaseValueName = "Default"
+        CalculatedValueMax2.Name = "Max"
+        CalculatedValueLinear1.Adder = 32.0R
+        CalculatedValueLinear1.BaseValueName = "Default"
+        CalculatedValueLinear1.Multiplier = 18.0R
+        CalculatedValueLinear1.Name = "Linear4"
+        InputValue2.CalculatedValues.Add(CalculatedValueAverage2)
+        InputValue2.CalculatedValues.Add(CalculatedValueMin2)
+        InputValue2.CalculatedValues.Add(CalculatedValueMax2)
+        InputValue2.CalculatedValues.Add(CalculatedValueLinear1)
+        InputValue2.HistoryDepth = CType(3600, Long)
+        InputValue2.Name = "Default"
+        Me.TempGauge1.Values.Add(InputValue2)
         '
         'PanelGraphs
         '
@@ -340,33 +340,33 @@ Partial Class frmMain
         Me.FanChart.BorderLineWidth = 0
         Me.FanChart.BorderSkin.FrameBackColor = System.Drawing.Color.Transparent
         Me.FanChart.BorderSkin.PageColor = System.Drawing.Color.AliceBlue
-        val23.AxisX.LabelStyle.Format = "T"
-        val23.AxisY.LineColor = System.Drawing.Color.White
-        val23.Name = "Default"
-        Me.FanChart.ChartAreas.Add(val23)
-        val24.Docking = Dundas.Charting.WinControl.LegendDocking.Top
-        val24.DockToChartArea = "Default"
-        val24.Enabled = False
-        val24.Name = "Default"
-        Me.FanChart.Legends.Add(val24)
+        ChartArea1.AxisX.LabelStyle.Format = "T"
+        ChartArea1.AxisY.LineColor = System.Drawing.Color.White
+        ChartArea1.Name = "Default"
+        Me.FanChart.ChartAreas.Add(ChartArea1)
+        Legend1.Docking = Dundas.Charting.WinControl.LegendDocking.Top
+        Legend1.DockToChartArea = "Default"
+        Legend1.Enabled = False
+        Legend1.Name = "Default"
+        Me.FanChart.Legends.Add(Legend1)
         Me.FanChart.Location = New System.Drawing.Point(220, 4)
         Me.FanChart.Name = "FanChart"
-        val25.BorderColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        val25.BorderWidth = 2
-        val25.ChartType = "Spline"
-        val25.Name = "Series1"
-        val25.PaletteCustomColors = New System.Drawing.Color(-1) {}
-        val25.ShadowOffset = 1
-        val25.XValueType = Dundas.Charting.WinControl.ChartValueTypes.DateTime
-        Me.FanChart.Series.Add(val25)
+        Series1.BorderColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Series1.BorderWidth = 2
+        Series1.ChartType = "Spline"
+        Series1.Name = "Series1"
+        Series1.PaletteCustomColors = New System.Drawing.Color(-1) {}
+        Series1.ShadowOffset = 1
+        Series1.XValueType = Dundas.Charting.WinControl.ChartValueTypes.DateTime
+        Me.FanChart.Series.Add(Series1)
         Me.FanChart.Size = New System.Drawing.Size(220, 207)
         Me.FanChart.TabIndex = 14
         Me.FanChart.Text = "Chart1"
-        val26.Color = System.Drawing.Color.White
-        val26.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        val26.Name = "Title1"
-        val26.Text = "Temperature change"
-        Me.FanChart.Titles.Add(val26)
+        Title1.Color = System.Drawing.Color.White
+        Title1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Title1.Name = "Title1"
+        Title1.Text = "Temperature change"
+        Me.FanChart.Titles.Add(Title1)
         '
         'TempChart
         '
@@ -375,33 +375,33 @@ Partial Class frmMain
         Me.TempChart.BorderLineWidth = 0
         Me.TempChart.BorderSkin.FrameBackColor = System.Drawing.Color.Transparent
         Me.TempChart.BorderSkin.PageColor = System.Drawing.Color.AliceBlue
-        val27.AxisX.LabelStyle.Format = "T"
-        val27.AxisY.LineColor = System.Drawing.Color.White
-        val27.Name = "Default"
-        Me.TempChart.ChartAreas.Add(val27)
-        val28.Docking = Dundas.Charting.WinControl.LegendDocking.Top
-        val28.DockToChartArea = "Default"
-        val28.Enabled = False
-        val28.Name = "Default"
-        Me.TempChart.Legends.Add(val28)
+        ChartArea2.AxisX.LabelStyle.Format = "T"
+        ChartArea2.AxisY.LineColor = System.Drawing.Color.White
+        ChartArea2.Name = "Default"
+        Me.TempChart.ChartAreas.Add(ChartArea2)
+        Legend2.Docking = Dundas.Charting.WinControl.LegendDocking.Top
+        Legend2.DockToChartArea = "Default"
+        Legend2.Enabled = False
+        Legend2.Name = "Default"
+        Me.TempChart.Legends.Add(Legend2)
         Me.TempChart.Location = New System.Drawing.Point(8, 10)
         Me.TempChart.Name = "TempChart"
-        val29.BorderColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        val29.BorderWidth = 2
-        val29.ChartType = "Spline"
-        val29.Name = "Series1"
-        val29.PaletteCustomColors = New System.Drawing.Color(-1) {}
-        val29.ShadowOffset = 1
-        val29.XValueType = Dundas.Charting.WinControl.ChartValueTypes.DateTime
-        Me.TempChart.Series.Add(val29)
+        Series2.BorderColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Series2.BorderWidth = 2
+        Series2.ChartType = "Spline"
+        Series2.Name = "Series1"
+        Series2.PaletteCustomColors = New System.Drawing.Color(-1) {}
+        Series2.ShadowOffset = 1
+        Series2.XValueType = Dundas.Charting.WinControl.ChartValueTypes.DateTime
+        Me.TempChart.Series.Add(Series2)
         Me.TempChart.Size = New System.Drawing.Size(222, 208)
         Me.TempChart.TabIndex = 13
         Me.TempChart.Text = "Chart1"
-        val30.Color = System.Drawing.Color.White
-        val30.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        val30.Name = "Title1"
-        val30.Text = "Temperature change"
-        Me.TempChart.Titles.Add(val30)
+        Title2.Color = System.Drawing.Color.White
+        Title2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Title2.Name = "Title1"
+        Title2.Text = "Temperature change"
+        Me.TempChart.Titles.Add(Title2)
         '
         'PanelSettings
         '
