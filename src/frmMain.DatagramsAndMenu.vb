@@ -38,7 +38,6 @@ Partial Public Class frmMain
 
 #Region "Datagram Scripting"
 
-    'F1 Tray - Completed
     '---------------------------------------------------------------------------------
     Private Function Datagram_pc2scp_displine(ByRef handle As UInteger, ByRef data() As Byte, _
                                               ByRef BytesWriteRequest As Integer, ByRef BytesSucceed As Integer, _
@@ -111,7 +110,7 @@ Partial Public Class frmMain
     Private Function Datagram_pc2scp_userprofile(ByRef handle As UInteger, ByRef data() As Byte, _
                                                  ByRef BytesWriteRequest As Integer, ByRef BytesSucceed As Integer) As Integer
 
-        '~ 4x20 character LCD profile screen update Complete
+        '~ 4x20 character LCD profile screen update
 
         'fan[i]: Refers to our SCP Fan data structure
 

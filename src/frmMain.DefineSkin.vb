@@ -1,5 +1,3 @@
-Imports GalnoRo.mySyntillaBase
-
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 

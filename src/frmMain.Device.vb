@@ -23,8 +23,8 @@ Partial Public Class frmMain
             System.Diagnostics.Debug.Print("Debugmode: " & define.myDebugBool)
 
 
-            ' Left off here. ConnectToUSBDevice turns it on in every outcome except firmware
-            ' update mode or an exception.
+            ' Off until ConnectToUSBDevice turns it on, as it does in every outcome except
+            ' firmware update mode or an exception.
             Timer1.Enabled = False
             Timer1.Interval = 2000 ' every 2 seconds
 

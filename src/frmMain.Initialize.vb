@@ -1,7 +1,5 @@
-Imports GalnoRo.Solrelio
 Imports System.Runtime.InteropServices
 Imports System.Windows.Forms
-Imports GalnoRo.myConst
 
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
