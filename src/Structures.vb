@@ -165,7 +165,7 @@ Friend Structure myMenuButtonsGraphics
     Public FanRPM As Image
     Public Graphs As Image
     Public FanSetup As Image
-    Public TemperatureSetup As Image
+    Public SystemInfo As Image
     Public SoftwareSetup As Image
     Public Hover As Image
     Public Click As Image

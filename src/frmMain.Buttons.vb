@@ -13,7 +13,7 @@ Partial Public Class frmMain
     ' Ouputs: Nothing    
     ' Description:
     '       Handles the MouseEnter of all Buttons
-    Private Sub Buttons_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SysInfoButton_OS.MouseEnter, SysInfoButton_MB.MouseEnter, SysInfoButton_CPU.MouseEnter, SysInfoButton_BIOS.MouseEnter, SysInfoButton_VGA.MouseEnter, SysInfoButton_SC.MouseEnter, Button_FW_SetMode.MouseEnter, helpButton.MouseEnter, closeButton.MouseEnter, minimizeButton.MouseEnter, subMenuButton_F1.MouseEnter, subMenuButton_F2.MouseEnter, subMenuButton_T1.MouseEnter, subMenuButton_T2.MouseEnter, subMenuButton_Reset.MouseEnter, menuButton_temperature.MouseEnter, menuButton_fanrpm.MouseEnter, menuButton_graphs.MouseEnter, menuButton_fansettings.MouseEnter, menuButton_settings.MouseEnter, menuButton_temperaturesettings.MouseEnter
+    Private Sub Buttons_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SysInfoButton_OS.MouseEnter, SysInfoButton_MB.MouseEnter, SysInfoButton_CPU.MouseEnter, SysInfoButton_BIOS.MouseEnter, SysInfoButton_VGA.MouseEnter, SysInfoButton_SC.MouseEnter, Button_FW_SetMode.MouseEnter, helpButton.MouseEnter, closeButton.MouseEnter, minimizeButton.MouseEnter, subMenuButton_F1.MouseEnter, subMenuButton_F2.MouseEnter, subMenuButton_T1.MouseEnter, subMenuButton_T2.MouseEnter, subMenuButton_Reset.MouseEnter, menuButton_temperature.MouseEnter, menuButton_fanrpm.MouseEnter, menuButton_graphs.MouseEnter, menuButton_fansettings.MouseEnter, menuButton_settings.MouseEnter, menuButton_systeminfo.MouseEnter
         Try
 
             Select Case sender.name
@@ -47,7 +47,7 @@ Partial Public Class frmMain
     ' Ouputs: Nothing    
     ' Description:
     '       Handles the MouseDown of all Buttons
-    Private Sub Buttons_MouseDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SysInfoButton_OS.MouseDown, SysInfoButton_MB.MouseDown, SysInfoButton_CPU.MouseDown, SysInfoButton_BIOS.MouseDown, SysInfoButton_VGA.MouseDown, SysInfoButton_SC.MouseDown, Button_FW_SetMode.MouseDown, helpButton.MouseDown, closeButton.MouseDown, minimizeButton.MouseDown, subMenuButton_F1.MouseDown, subMenuButton_F2.MouseDown, subMenuButton_T1.MouseDown, subMenuButton_T2.MouseDown, subMenuButton_Reset.MouseDown, menuButton_temperature.MouseDown, menuButton_fanrpm.MouseDown, menuButton_graphs.MouseDown, menuButton_fansettings.MouseDown, menuButton_settings.MouseDown, menuButton_temperaturesettings.MouseDown
+    Private Sub Buttons_MouseDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SysInfoButton_OS.MouseDown, SysInfoButton_MB.MouseDown, SysInfoButton_CPU.MouseDown, SysInfoButton_BIOS.MouseDown, SysInfoButton_VGA.MouseDown, SysInfoButton_SC.MouseDown, Button_FW_SetMode.MouseDown, helpButton.MouseDown, closeButton.MouseDown, minimizeButton.MouseDown, subMenuButton_F1.MouseDown, subMenuButton_F2.MouseDown, subMenuButton_T1.MouseDown, subMenuButton_T2.MouseDown, subMenuButton_Reset.MouseDown, menuButton_temperature.MouseDown, menuButton_fanrpm.MouseDown, menuButton_graphs.MouseDown, menuButton_fansettings.MouseDown, menuButton_settings.MouseDown, menuButton_systeminfo.MouseDown
         Try
 
             ' Help, close and minimize each have their own pressed image. The fan and temperature

@@ -239,7 +239,7 @@ Partial Public Class frmMain
     '-----------------------------------------------------------------------
     'Button Events
     '-----------------------------------------------------------------------
-    Private Sub MenuButtons_MouseClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_FW_SetMode.Click, SysInfoButton_VGA.MouseClick, SysInfoButton_SC.MouseClick, SysInfoButton_OS.MouseClick, SysInfoButton_MB.MouseClick, SysInfoButton_BIOS.MouseClick, SysInfoButton_CPU.MouseClick, LabelExtreme.MouseClick, LabelSilent.MouseClick, LabelUser.MouseClick, helpButton.MouseClick, minimizeButton.MouseClick, closeButton.MouseClick, menuButton_temperature.MouseClick, menuButton_fanrpm.MouseClick, menuButton_graphs.MouseClick, menuButton_fansettings.MouseClick, menuButton_settings.MouseClick, menuButton_temperaturesettings.MouseClick
+    Private Sub MenuButtons_MouseClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_FW_SetMode.Click, SysInfoButton_VGA.MouseClick, SysInfoButton_SC.MouseClick, SysInfoButton_OS.MouseClick, SysInfoButton_MB.MouseClick, SysInfoButton_BIOS.MouseClick, SysInfoButton_CPU.MouseClick, LabelExtreme.MouseClick, LabelSilent.MouseClick, LabelUser.MouseClick, helpButton.MouseClick, minimizeButton.MouseClick, closeButton.MouseClick, menuButton_temperature.MouseClick, menuButton_fanrpm.MouseClick, menuButton_graphs.MouseClick, menuButton_fansettings.MouseClick, menuButton_settings.MouseClick, menuButton_systeminfo.MouseClick
         Try
 
             'reset all sub menus invisible
@@ -294,8 +294,8 @@ Partial Public Class frmMain
                     myRENSAZO.Software.MenuButtonIndex = 5
 
 
-                Case menuButton_temperaturesettings.Name
-                    PanelTemperatureSettings.Visible = True
+                Case menuButton_systeminfo.Name
+                    PanelSystemInfo.Visible = True
                     myRENSAZO.Software.MenuButtonIndex = 6
 
                     'clear infobox or setup default screen
@@ -307,7 +307,7 @@ Partial Public Class frmMain
                     ' Timer1 is off during the system query and is turned back on only after the
                     ' query returns. If the query throws, the Catch leaves Timer1 disabled.
                     Me.Timer1.Enabled = False
-                    PanelTemperatureSettings.Visible = True
+                    PanelSystemInfo.Visible = True
                     'clear infobox or setup default screen
                     Me.InfoBoxmain.Items.Clear()
                     Me.InfoBoxmain.Items.Add("Please wait...")
@@ -320,7 +320,7 @@ Partial Public Class frmMain
 
                 Case SysInfoButton_CPU.Name
                     Me.Timer1.Enabled = False
-                    PanelTemperatureSettings.Visible = True
+                    PanelSystemInfo.Visible = True
                     'clear infobox or setup default screen
                     Me.InfoBoxmain.Items.Clear()
                     Me.InfoBoxmain.Items.Add("Please wait...")
@@ -331,7 +331,7 @@ Partial Public Class frmMain
 
                 Case SysInfoButton_MB.Name
                     Me.Timer1.Enabled = False
-                    PanelTemperatureSettings.Visible = True
+                    PanelSystemInfo.Visible = True
                     'clear infobox or setup default screen
                     Me.InfoBoxmain.Items.Clear()
                     Me.InfoBoxmain.Items.Add("Please wait...")
@@ -342,7 +342,7 @@ Partial Public Class frmMain
 
                 Case SysInfoButton_OS.Name
                     Me.Timer1.Enabled = False
-                    PanelTemperatureSettings.Visible = True
+                    PanelSystemInfo.Visible = True
                     'clear infobox or setup default screen
                     Me.InfoBoxmain.Items.Clear()
                     Me.InfoBoxmain.Items.Add("Please wait...")
@@ -353,7 +353,7 @@ Partial Public Class frmMain
 
                 Case SysInfoButton_SC.Name
                     Me.Timer1.Enabled = False
-                    PanelTemperatureSettings.Visible = True
+                    PanelSystemInfo.Visible = True
                     'clear infobox or setup default screen
                     Me.InfoBoxmain.Items.Clear()
                     Me.InfoBoxmain.Items.Add("Please wait...")
@@ -364,7 +364,7 @@ Partial Public Class frmMain
 
                 Case SysInfoButton_VGA.Name
                     Me.Timer1.Enabled = False
-                    PanelTemperatureSettings.Visible = True
+                    PanelSystemInfo.Visible = True
                     'clear infobox or setup default screen
                     Me.InfoBoxmain.Items.Clear()
                     Me.InfoBoxmain.Items.Add("Please wait...")
@@ -405,7 +405,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub Buttons_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_FW_SetMode.MouseLeave, SysInfoButton_VGA.MouseLeave, SysInfoButton_SC.MouseLeave, SysInfoButton_OS.MouseLeave, SysInfoButton_MB.MouseLeave, SysInfoButton_BIOS.MouseLeave, SysInfoButton_CPU.MouseLeave, helpButton.MouseLeave, closeButton.MouseLeave, minimizeButton.MouseLeave, subMenuButton_F1.MouseLeave, subMenuButton_F2.MouseLeave, subMenuButton_T1.MouseLeave, subMenuButton_T2.MouseLeave, subMenuButton_Reset.MouseLeave, menuButton_temperature.MouseLeave, menuButton_fanrpm.MouseLeave, menuButton_graphs.MouseLeave, menuButton_fansettings.MouseLeave, menuButton_settings.MouseLeave, menuButton_temperaturesettings.MouseLeave
+    Private Sub Buttons_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_FW_SetMode.MouseLeave, SysInfoButton_VGA.MouseLeave, SysInfoButton_SC.MouseLeave, SysInfoButton_OS.MouseLeave, SysInfoButton_MB.MouseLeave, SysInfoButton_BIOS.MouseLeave, SysInfoButton_CPU.MouseLeave, helpButton.MouseLeave, closeButton.MouseLeave, minimizeButton.MouseLeave, subMenuButton_F1.MouseLeave, subMenuButton_F2.MouseLeave, subMenuButton_T1.MouseLeave, subMenuButton_T2.MouseLeave, subMenuButton_Reset.MouseLeave, menuButton_temperature.MouseLeave, menuButton_fanrpm.MouseLeave, menuButton_graphs.MouseLeave, menuButton_fansettings.MouseLeave, menuButton_settings.MouseLeave, menuButton_systeminfo.MouseLeave
         Try
             Select Case sender.name
 
@@ -424,7 +424,7 @@ Partial Public Class frmMain
                     Next i
                     TempButtonCollection(myRENSAZO.Software.TemperatureIndex).image = myGraphics.Buttons.Click
 
-                Case menuButton_temperature.Name, menuButton_fanrpm.Name, menuButton_graphs.Name, menuButton_fansettings.Name, menuButton_settings.Name, menuButton_temperaturesettings.Name
+                Case menuButton_temperature.Name, menuButton_fanrpm.Name, menuButton_graphs.Name, menuButton_fansettings.Name, menuButton_settings.Name, menuButton_systeminfo.Name
                     ' The selected menu button keeps its click image after the pointer leaves.
                     ' Clearing all six first makes sure only one button stays marked.
                     For i = 1 To 6
@@ -452,7 +452,7 @@ Partial Public Class frmMain
     End Sub
 
 
-    Private Sub Buttons_MouseUp(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_FW_SetMode.MouseUp, SysInfoButton_VGA.MouseUp, SysInfoButton_SC.MouseUp, SysInfoButton_OS.MouseUp, SysInfoButton_MB.MouseUp, SysInfoButton_BIOS.MouseUp, SysInfoButton_CPU.MouseUp, helpButton.MouseUp, closeButton.MouseUp, minimizeButton.MouseUp, subMenuButton_F1.MouseUp, subMenuButton_F2.MouseUp, subMenuButton_T1.MouseUp, subMenuButton_T2.MouseUp, subMenuButton_Reset.MouseUp, menuButton_temperature.MouseUp, menuButton_fanrpm.MouseUp, menuButton_graphs.MouseUp, menuButton_fansettings.MouseUp, menuButton_settings.MouseUp, menuButton_temperaturesettings.MouseUp
+    Private Sub Buttons_MouseUp(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_FW_SetMode.MouseUp, SysInfoButton_VGA.MouseUp, SysInfoButton_SC.MouseUp, SysInfoButton_OS.MouseUp, SysInfoButton_MB.MouseUp, SysInfoButton_BIOS.MouseUp, SysInfoButton_CPU.MouseUp, helpButton.MouseUp, closeButton.MouseUp, minimizeButton.MouseUp, subMenuButton_F1.MouseUp, subMenuButton_F2.MouseUp, subMenuButton_T1.MouseUp, subMenuButton_T2.MouseUp, subMenuButton_Reset.MouseUp, menuButton_temperature.MouseUp, menuButton_fanrpm.MouseUp, menuButton_graphs.MouseUp, menuButton_fansettings.MouseUp, menuButton_settings.MouseUp, menuButton_systeminfo.MouseUp
         Try
             Select Case sender.name
 

@@ -50,7 +50,7 @@ Partial Public Class frmMain
             myGraphics.MenuButtons.FanRPM = My.Resources.Night_MenuButton_FanRPM
             myGraphics.MenuButtons.Graphs = My.Resources.Night_MenuButton_Graphs
             myGraphics.MenuButtons.FanSetup = My.Resources.Night_MenuButton_Fan_Control
-            myGraphics.MenuButtons.TemperatureSetup = My.Resources.Night_MenuButton_SystemInfo
+            myGraphics.MenuButtons.SystemInfo = My.Resources.Night_MenuButton_SystemInfo
             myGraphics.MenuButtons.SoftwareSetup = My.Resources.Night_MenuButton_Settings
 
             myGraphics.CheckBox.CheckBox = My.Resources.Night_Checkbox
@@ -228,7 +228,7 @@ Partial Public Class frmMain
             myGraphics.MenuButtons.FanRPM = My.Resources.Ocean_MenuButton_FanRPM
             myGraphics.MenuButtons.Graphs = My.Resources.Ocean_MenuButton_Graphs
             myGraphics.MenuButtons.FanSetup = My.Resources.Ocean_SysInfoButton_Fan_Control
-            myGraphics.MenuButtons.TemperatureSetup = My.Resources.Ocean_MenuButton_SystemInfo
+            myGraphics.MenuButtons.SystemInfo = My.Resources.Ocean_MenuButton_SystemInfo
             myGraphics.MenuButtons.SoftwareSetup = My.Resources.Ocean_MenuButton_Settings
 
             myGraphics.CheckBox.CheckBox = My.Resources.Ocean_Checkbox

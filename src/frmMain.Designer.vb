@@ -154,9 +154,9 @@ Partial Class frmMain
         Me.closeButton = New System.Windows.Forms.PictureBox
         Me.minimizeButton_capL = New System.Windows.Forms.PictureBox
         Me.closeButton_capR = New System.Windows.Forms.PictureBox
-        Me.menuButton_temperaturesettings = New System.Windows.Forms.PictureBox
+        Me.menuButton_systeminfo = New System.Windows.Forms.PictureBox
         Me.menuButton_fansettings = New System.Windows.Forms.PictureBox
-        Me.PanelTemperatureSettings = New System.Windows.Forms.Panel
+        Me.PanelSystemInfo = New System.Windows.Forms.Panel
         Me.SysInfoButton_MB = New System.Windows.Forms.PictureBox
         Me.SysInfoButton_BIOS = New System.Windows.Forms.PictureBox
         Me.SysInfoButton_CPU = New System.Windows.Forms.PictureBox
@@ -337,9 +337,9 @@ Partial Class frmMain
         CType(Me.closeButton, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.minimizeButton_capL, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.closeButton_capR, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.menuButton_temperaturesettings, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.menuButton_systeminfo, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.menuButton_fansettings, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.PanelTemperatureSettings.SuspendLayout()
+        Me.PanelSystemInfo.SuspendLayout()
         CType(Me.SysInfoButton_MB, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.SysInfoButton_BIOS, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.SysInfoButton_CPU, System.ComponentModel.ISupportInitialize).BeginInit()

@@ -45,7 +45,7 @@ Partial Public Class frmMain
             MenuButtonCollection.Add(Me.menuButton_graphs)
             MenuButtonCollection.Add(Me.menuButton_fansettings)
             MenuButtonCollection.Add(Me.menuButton_settings)
-            MenuButtonCollection.Add(Me.menuButton_temperaturesettings)
+            MenuButtonCollection.Add(Me.menuButton_systeminfo)
 
             FanButtonCollection.Add(Me.subMenuButton_F1)
             FanButtonCollection.Add(Me.subMenuButton_F2)

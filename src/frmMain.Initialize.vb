@@ -12,7 +12,7 @@ Partial Public Class frmMain
                 Select Case control.name
                     ' All of these share one 460 x 260 area at (9, 84) and start hidden. The
                     ' caller decides which one to show.
-                    Case "PanelTemperature", "PanelFanRPM", "PanelGraphs", "PanelSettings", "PanelFanSettings", "PanelTemperatureSettings", "PanelFWUpdate", "InfoBox"
+                    Case "PanelTemperature", "PanelFanRPM", "PanelGraphs", "PanelSettings", "PanelFanSettings", "PanelSystemInfo", "PanelFWUpdate", "InfoBox"
                         With control
                             .BackColor = Color.Transparent
                             .Width = 460
@@ -359,8 +359,8 @@ Partial Public Class frmMain
 
                 If 0 = objIniFile.GetInteger("MainButtons", "SystemInfoButton", 1) Then
                 Else
-                    With menuButton_temperaturesettings
-                        .BackgroundImage = myGraphics.MenuButtons.TemperatureSetup
+                    With menuButton_systeminfo
+                        .BackgroundImage = myGraphics.MenuButtons.SystemInfo
                         .Location = position
                         position.X += .Width - 1
                     End With

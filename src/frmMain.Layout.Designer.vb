@@ -327,7 +327,7 @@ Partial Class frmMain
         Me.Controls.Add(Me.Slider_FanSpeed)
         Me.Controls.Add(Me.menuButton_fansettings)
         Me.Controls.Add(Me.PanelSettings)
-        Me.Controls.Add(Me.menuButton_temperaturesettings)
+        Me.Controls.Add(Me.menuButton_systeminfo)
         Me.Controls.Add(Me.menuButton_capR)
         Me.Controls.Add(Me.menuButton_settings)
         Me.Controls.Add(Me.menuButton_graphs)
@@ -337,7 +337,7 @@ Partial Class frmMain
         Me.Controls.Add(Me.PanelGraphs)
         Me.Controls.Add(Me.PanelTemperature)
         Me.Controls.Add(Me.PanelFanRPM)
-        Me.Controls.Add(Me.PanelTemperatureSettings)
+        Me.Controls.Add(Me.PanelSystemInfo)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Icon = My.Resources.Resources.Cymetra_ccv_icon
         Me.MaximizeBox = False
@@ -404,9 +404,9 @@ Partial Class frmMain
         CType(Me.closeButton, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.minimizeButton_capL, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.closeButton_capR, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.menuButton_temperaturesettings, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.menuButton_systeminfo, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.menuButton_fansettings, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.PanelTemperatureSettings.ResumeLayout(False)
+        Me.PanelSystemInfo.ResumeLayout(False)
         CType(Me.SysInfoButton_MB, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.SysInfoButton_BIOS, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.SysInfoButton_CPU, System.ComponentModel.ISupportInitialize).EndInit()

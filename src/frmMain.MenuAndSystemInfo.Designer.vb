@@ -414,16 +414,16 @@ Partial Class frmMain
         Me.closeButton_capR.TabIndex = 26
         Me.closeButton_capR.TabStop = False
         '
-        'menuButton_temperaturesettings
+        'menuButton_systeminfo
         '
-        Me.menuButton_temperaturesettings.BackColor = System.Drawing.Color.Transparent
-        Me.menuButton_temperaturesettings.BackgroundImage = CType(resources.GetObject("menuButton_temperaturesettings.BackgroundImage"), System.Drawing.Image)
-        Me.menuButton_temperaturesettings.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.menuButton_temperaturesettings.Location = New System.Drawing.Point(895, 37)
-        Me.menuButton_temperaturesettings.Name = "menuButton_temperaturesettings"
-        Me.menuButton_temperaturesettings.Size = New System.Drawing.Size(65, 25)
-        Me.menuButton_temperaturesettings.TabIndex = 27
-        Me.menuButton_temperaturesettings.TabStop = False
+        Me.menuButton_systeminfo.BackColor = System.Drawing.Color.Transparent
+        Me.menuButton_systeminfo.BackgroundImage = CType(resources.GetObject("menuButton_systeminfo.BackgroundImage"), System.Drawing.Image)
+        Me.menuButton_systeminfo.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        Me.menuButton_systeminfo.Location = New System.Drawing.Point(895, 37)
+        Me.menuButton_systeminfo.Name = "menuButton_systeminfo"
+        Me.menuButton_systeminfo.Size = New System.Drawing.Size(65, 25)
+        Me.menuButton_systeminfo.TabIndex = 27
+        Me.menuButton_systeminfo.TabStop = False
         '
         'menuButton_fansettings
         '
@@ -436,32 +436,32 @@ Partial Class frmMain
         Me.menuButton_fansettings.TabIndex = 28
         Me.menuButton_fansettings.TabStop = False
         '
-        'PanelTemperatureSettings
+        'PanelSystemInfo
         '
-        Me.PanelTemperatureSettings.BackColor = System.Drawing.Color.DimGray
-        Me.PanelTemperatureSettings.Controls.Add(Me.SysInfoButton_MB)
-        Me.PanelTemperatureSettings.Controls.Add(Me.SysInfoButton_BIOS)
-        Me.PanelTemperatureSettings.Controls.Add(Me.SysInfoButton_CPU)
-        Me.PanelTemperatureSettings.Controls.Add(Me.InfoBoxmain)
-        Me.PanelTemperatureSettings.Controls.Add(Me.SysInfoVGA_capR)
-        Me.PanelTemperatureSettings.Controls.Add(Me.SysInfoButton_VGA)
-        Me.PanelTemperatureSettings.Controls.Add(Me.SysInfoCPU_capL)
-        Me.PanelTemperatureSettings.Controls.Add(Me.SysInfoVGA_capL)
-        Me.PanelTemperatureSettings.Controls.Add(Me.SysInfoCPU_capR)
-        Me.PanelTemperatureSettings.Controls.Add(Me.SysInfoBIOS_capL)
-        Me.PanelTemperatureSettings.Controls.Add(Me.SysInfoSC_capR)
-        Me.PanelTemperatureSettings.Controls.Add(Me.SysInfoBIOS_capR)
-        Me.PanelTemperatureSettings.Controls.Add(Me.SysInfoButton_SC)
-        Me.PanelTemperatureSettings.Controls.Add(Me.SysInfoMB_capL)
-        Me.PanelTemperatureSettings.Controls.Add(Me.SysInfoSC_capL)
-        Me.PanelTemperatureSettings.Controls.Add(Me.SysInfoMB_capR)
-        Me.PanelTemperatureSettings.Controls.Add(Me.SysInfoOS_capL)
-        Me.PanelTemperatureSettings.Controls.Add(Me.SysInfoOS_capR)
-        Me.PanelTemperatureSettings.Controls.Add(Me.SysInfoButton_OS)
-        Me.PanelTemperatureSettings.Location = New System.Drawing.Point(592, 478)
-        Me.PanelTemperatureSettings.Name = "PanelTemperatureSettings"
-        Me.PanelTemperatureSettings.Size = New System.Drawing.Size(460, 293)
-        Me.PanelTemperatureSettings.TabIndex = 29
+        Me.PanelSystemInfo.BackColor = System.Drawing.Color.DimGray
+        Me.PanelSystemInfo.Controls.Add(Me.SysInfoButton_MB)
+        Me.PanelSystemInfo.Controls.Add(Me.SysInfoButton_BIOS)
+        Me.PanelSystemInfo.Controls.Add(Me.SysInfoButton_CPU)
+        Me.PanelSystemInfo.Controls.Add(Me.InfoBoxmain)
+        Me.PanelSystemInfo.Controls.Add(Me.SysInfoVGA_capR)
+        Me.PanelSystemInfo.Controls.Add(Me.SysInfoButton_VGA)
+        Me.PanelSystemInfo.Controls.Add(Me.SysInfoCPU_capL)
+        Me.PanelSystemInfo.Controls.Add(Me.SysInfoVGA_capL)
+        Me.PanelSystemInfo.Controls.Add(Me.SysInfoCPU_capR)
+        Me.PanelSystemInfo.Controls.Add(Me.SysInfoBIOS_capL)
+        Me.PanelSystemInfo.Controls.Add(Me.SysInfoSC_capR)
+        Me.PanelSystemInfo.Controls.Add(Me.SysInfoBIOS_capR)
+        Me.PanelSystemInfo.Controls.Add(Me.SysInfoButton_SC)
+        Me.PanelSystemInfo.Controls.Add(Me.SysInfoMB_capL)
+        Me.PanelSystemInfo.Controls.Add(Me.SysInfoSC_capL)
+        Me.PanelSystemInfo.Controls.Add(Me.SysInfoMB_capR)
+        Me.PanelSystemInfo.Controls.Add(Me.SysInfoOS_capL)
+        Me.PanelSystemInfo.Controls.Add(Me.SysInfoOS_capR)
+        Me.PanelSystemInfo.Controls.Add(Me.SysInfoButton_OS)
+        Me.PanelSystemInfo.Location = New System.Drawing.Point(592, 478)
+        Me.PanelSystemInfo.Name = "PanelSystemInfo"
+        Me.PanelSystemInfo.Size = New System.Drawing.Size(460, 293)
+        Me.PanelSystemInfo.TabIndex = 29
         '
         'SysInfoButton_MB
         '

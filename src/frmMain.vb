@@ -38,7 +38,7 @@ Partial Public Class frmMain
     Friend WithEvents closeButton As System.Windows.Forms.PictureBox
     Friend WithEvents minimizeButton_capL As System.Windows.Forms.PictureBox
     Friend WithEvents closeButton_capR As System.Windows.Forms.PictureBox
-    Friend WithEvents menuButton_temperaturesettings As System.Windows.Forms.PictureBox
+    Friend WithEvents menuButton_systeminfo As System.Windows.Forms.PictureBox
     Friend WithEvents menuButton_fansettings As System.Windows.Forms.PictureBox
     ''' <summary>
     ''' A PictureBox stands in for the check box, so there is no Checked property and no
@@ -96,7 +96,7 @@ Partial Public Class frmMain
     ''' </summary>
     Friend WithEvents myNumericUpDown_LogInterval As System.Windows.Forms.PictureBox
     Friend WithEvents myNumericUpDownTextBox_LogInterval As System.Windows.Forms.TextBox
-    Friend WithEvents PanelTemperatureSettings As System.Windows.Forms.Panel
+    Friend WithEvents PanelSystemInfo As System.Windows.Forms.Panel
     Friend WithEvents Panel22 As System.Windows.Forms.Panel
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents myNumericUpDown_Statistics As System.Windows.Forms.PictureBox

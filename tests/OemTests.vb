@@ -19,7 +19,7 @@ Public Class OemTests
             p.Tick()
             Assert.StartsWith("runtime red=10 green=20 blue=30", p.DeviceLog().First())
             ' Temperature, fan RPM, graphs, settings and system info, in that order, with no fan setup.
-            Dim row = {p.Form.menuButton_temperature, p.Form.menuButton_fanrpm, p.Form.menuButton_graphs, p.Form.menuButton_settings, p.Form.menuButton_temperaturesettings}
+            Dim row = {p.Form.menuButton_temperature, p.Form.menuButton_fanrpm, p.Form.menuButton_graphs, p.Form.menuButton_settings, p.Form.menuButton_systeminfo}
             For i = 1 To row.Length - 1
                 Assert.Equal(row(i - 1).Right - 1, row(i).Left)
                 Assert.Equal(row(0).Top, row(i).Top)
