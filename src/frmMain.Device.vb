@@ -244,9 +244,9 @@ Partial Public Class frmMain
             Dim bData(maxBufferSize) As Byte
             Dim counter As Integer
 
-            Dim mystr0_19, myStr20_39 As String
-            Dim mystrTemp() As String
-            Dim mystrText() As String
+            Dim mystrValue, mystrThreshold As String
+            Dim mystrLine0() As String
+            Dim mystrLine1() As String
             Dim FanString, TempString As String
 
             BytesSucceed = 0
@@ -314,8 +314,8 @@ Partial Public Class frmMain
             Static IntroScreenIndex As Integer = 1
 
             ' Eleven slots; at most five are filled (two fans, two temperatures, user text).
-            ReDim mystrTemp(10)
-            ReDim mystrText(10)
+            ReDim mystrLine0(10)
+            ReDim mystrLine1(10)
 
             FanString = " RPM"
             TempString = " " & Chr(1) & IIf(myRENSAZO.Software.ConvertToFahrenheit, "F", "C")
@@ -324,14 +324,14 @@ Partial Public Class frmMain
             For I = 1 To 2
                 If myRENSAZO.Software.LCDLEDDisplays.LCDShow_Fan(I) Then
                     counter += 1
-                    mystrTemp(counter) = myRENSAZO.Fan(I).Name
-                    mystr0_19 = FormatNumber(Me.FanGaugeCollection(I).Values("Default").Value, 0) & FanString
-                    myStr20_39 = FormatNumber(myRENSAZO.Fan(I).Alarm.Threshold, 0) & FanString
+                    mystrLine0(counter) = myRENSAZO.Fan(I).Name
+                    mystrValue = FormatNumber(Me.FanGaugeCollection(I).Values("Default").Value, 0) & FanString
+                    mystrThreshold = FormatNumber(myRENSAZO.Fan(I).Alarm.Threshold, 0) & FanString
                     ' Builds a 20-character line: the value padded to 9, "//", then the threshold
                     ' right-aligned in 9. For example "1,350 RPM" and "800 RPM" give "1,350 RPM//
                     ' 800 RPM". A string longer than 9 makes StrDup throw, and the catch skips the
                     ' rest of the cycle.
-                    mystrText(counter) = mystr0_19 & StrDup(9 - Len(mystr0_19), " ") & "//" & StrDup(9 - Len(myStr20_39), " ") & myStr20_39
+                    mystrLine1(counter) = mystrValue & StrDup(9 - Len(mystrValue), " ") & "//" & StrDup(9 - Len(mystrThreshold), " ") & mystrThreshold
                 End If
             Next
 
@@ -339,10 +339,10 @@ Partial Public Class frmMain
             For I = 1 To 2
                 If myRENSAZO.Software.LCDLEDDisplays.LCDShow_Temp(I) Then
                     counter += 1
-                    mystrTemp(counter) = myRENSAZO.Temperature(I).Name
-                    mystr0_19 = FormatNumber(TempGaugeCollection(I).Values("Default").Value, 1) & TempString
-                    myStr20_39 = FormatNumber(myRENSAZO.Temperature(I).Alarm.Threshold, 1) & TempString
-                    mystrText(counter) = mystr0_19 & StrDup(9 - Len(mystr0_19), " ") & "//" & StrDup(9 - Len(myStr20_39), " ") & myStr20_39
+                    mystrLine0(counter) = myRENSAZO.Temperature(I).Name
+                    mystrValue = FormatNumber(TempGaugeCollection(I).Values("Default").Value, 1) & TempString
+                    mystrThreshold = FormatNumber(myRENSAZO.Temperature(I).Alarm.Threshold, 1) & TempString
+                    mystrLine1(counter) = mystrValue & StrDup(9 - Len(mystrValue), " ") & "//" & StrDup(9 - Len(mystrThreshold), " ") & mystrThreshold
                 End If
             Next
 
@@ -350,8 +350,8 @@ Partial Public Class frmMain
             'Loop through user text
             If myRENSAZO.Software.LCDLEDDisplays.LCDShow_User Then
                 counter += 1
-                mystrTemp(counter) = myRENSAZO.Software.LCDLEDDisplays.LCDText0_19
-                mystrText(counter) = myRENSAZO.Software.LCDLEDDisplays.LCDText20_39
+                mystrLine0(counter) = myRENSAZO.Software.LCDLEDDisplays.LCDText0_19
+                mystrLine1(counter) = myRENSAZO.Software.LCDLEDDisplays.LCDText20_39
             End If
 
             ' Wraps the rotation when screens were switched off since the last cycle.
@@ -363,12 +363,12 @@ Partial Public Class frmMain
                 ' SEND IT TO LINE 0
 
                 System.Threading.Thread.Sleep(20)
-                USB.Status = Datagram_pc2scp_displine(USB.hUSBDevice, bData, BytesWriteRequest, BytesSucceed, 0, mystrTemp(IntroScreenIndex))
+                USB.Status = Datagram_pc2scp_displine(USB.hUSBDevice, bData, BytesWriteRequest, BytesSucceed, 0, mystrLine0(IntroScreenIndex))
 
                 System.Threading.Thread.Sleep(20)
 
                 ' SEND TO LINE 1
-                USB.Status = Datagram_pc2scp_displine(USB.hUSBDevice, bData, BytesWriteRequest, BytesSucceed, 1, mystrText(IntroScreenIndex))
+                USB.Status = Datagram_pc2scp_displine(USB.hUSBDevice, bData, BytesWriteRequest, BytesSucceed, 1, mystrLine1(IntroScreenIndex))
 
                 ' Advances only while the LCD is active, so the rotation pauses when it is off.
                 IntroScreenIndex += 1

@@ -95,7 +95,7 @@ Partial Public Class frmMain
           For I As Integer = 0 To 131 Step 3
             ' The exponent I/1.6/30 equals I/48, so the curve over 0..129 ends near the Celsius
             ' one. The last bar is 5 + 65·e^(129/48 − 3.25) ≈ 42 high, against 39 for Celsius.
-            Dim STI_STATE As Single = CSng(Math.Exp(I / 1.6 / 30 - (13 / 4)) * 65) + 5
+            Dim barHeight As Single = CSng(Math.Exp(I / 1.6 / 30 - (13 / 4)) * 65) + 5
             Dim NodeSM As New StateIndicator
 
             Me.TempGauge1.StateIndicators.Add(NodeSM)
@@ -108,9 +108,9 @@ Partial Public Class frmMain
             NodeSM.Location.X = ((I * 1.2F) + 2) / 1.65
             ' Y is 95 minus the rounded height, so every bar's bottom edge sits at 95 and the bars
             ' grow upward. Y and height must use the same rounding, or the bottoms stop lining up.
-            NodeSM.Location.Y = 95 - Math.Round(STI_STATE)
+            NodeSM.Location.Y = 95 - Math.Round(barHeight)
             NodeSM.Size.Width = 2.25
-            NodeSM.Size.Height = Math.Round(STI_STATE)
+            NodeSM.Size.Height = Math.Round(barHeight)
             ' Every bar reads the same "Default" value, so one reading drives the whole row.
             NodeSM.ValueSource = "Default"
 
@@ -146,7 +146,7 @@ Partial Public Class frmMain
           For I As Integer = 0 To 78 Step 2
             ' Bar height grows exponentially with I. At I=0, 65·e^−3.25 + 5 ≈ 7.5, drawn 8 high at
             ' Y 87. At I=78 it is ≈ 38.9, drawn 39 high at Y 56.
-            Dim STI_STATE As Single = CSng(Math.Exp((I) / 30 - (13 / 4)) * 65) + 5
+            Dim barHeight As Single = CSng(Math.Exp((I) / 30 - (13 / 4)) * 65) + 5
             Dim NodeSM As New StateIndicator
 
             Me.TempGauge1.StateIndicators.Add(NodeSM)
@@ -157,9 +157,9 @@ Partial Public Class frmMain
             NodeSM.ShadowOffset = 0
             NodeSM.Parent = ""
             NodeSM.Location.X = ((I * 1.2F) + 2)
-            NodeSM.Location.Y = 95 - Math.Round(STI_STATE)
+            NodeSM.Location.Y = 95 - Math.Round(barHeight)
             NodeSM.Size.Width = 2.25
-            NodeSM.Size.Height = Math.Round(STI_STATE)
+            NodeSM.Size.Height = Math.Round(barHeight)
             NodeSM.ValueSource = "Default"
 
             Dim NodeSt As New State
@@ -252,7 +252,7 @@ Partial Public Class frmMain
 
         ' State Indicators
         For I As Integer = 0 To 78 Step 2
-          Dim STI_STATE As Single = CSng(Math.Exp((I) / 30 - (13 / 4)) * 65) + 5
+          Dim barHeight As Single = CSng(Math.Exp((I) / 30 - (13 / 4)) * 65) + 5
           Dim NodeSM As New StateIndicator
 
           Me.TempGauge2.StateIndicators.Add(NodeSM)
@@ -263,9 +263,9 @@ Partial Public Class frmMain
           NodeSM.ShadowOffset = 0
           NodeSM.Parent = ""
           NodeSM.Location.X = ((I * 1.2F) + 2)
-          NodeSM.Location.Y = 95 - Math.Round(STI_STATE)
+          NodeSM.Location.Y = 95 - Math.Round(barHeight)
           NodeSM.Size.Width = 2.25
-          NodeSM.Size.Height = Math.Round(STI_STATE)
+          NodeSM.Size.Height = Math.Round(barHeight)
           NodeSM.ValueSource = "Default"
 
           Dim NodeSt As New State
